@@ -1,0 +1,4 @@
+Partial Class Form22
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,21 @@
+Public Class Form26
+
+    Private Sub Φωτοκουίζ_2BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Φωτοκουίζ_2BindingNavigatorSaveItem.Click
+        ' Validate and EndEdit commit the cell still being edited, so UpdateAll also saves it.
+        Me.Validate()
+        Me.Φωτοκουίζ_2BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+
+    End Sub
+
+    Private Sub Form26_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' ClearBeforeFill is set, so this replaces rows instead of appending.
+        Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form19.Show()
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,418 @@
+Partial Public Class _MyDatabase_2DataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class _Ασκήσεις_Σωστού_ΛάθουςDataTable
+        Inherits Global.System.Data.TypedTableBase(Of _Ασκήσεις_Σωστού_ΛάθουςRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Απάντηση_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnΑπάντηση_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Ερώτηση_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnΕρώτηση_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Απάντηση_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnΑπάντηση_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Ερώτηση_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnΕρώτηση_3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Απάντηση_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnΑπάντηση_3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Ερώτηση_4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnΕρώτηση_4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Απάντηση_4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnΑπάντηση_4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Ερώτηση_5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnΕρώτηση_5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Απάντηση_5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnΑπάντηση_5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _Ασκήσεις_Σωστού_ΛάθουςRow
+            Get
+                Return CType(Me.Rows(index),_Ασκήσεις_Σωστού_ΛάθουςRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event _Ασκήσεις_Σωστού_ΛάθουςRowChanging As _Ασκήσεις_Σωστού_ΛάθουςRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event _Ασκήσεις_Σωστού_ΛάθουςRowChanged As _Ασκήσεις_Σωστού_ΛάθουςRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event _Ασκήσεις_Σωστού_ΛάθουςRowDeleting As _Ασκήσεις_Σωστού_ΛάθουςRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event _Ασκήσεις_Σωστού_ΛάθουςRowDeleted As _Ασκήσεις_Σωστού_ΛάθουςRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub Add_Ασκήσεις_Σωστού_ΛάθουςRow(ByVal row As _Ασκήσεις_Σωστού_ΛάθουςRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function Add_Ασκήσεις_Σωστού_ΛάθουςRow(ByVal Ενότητα As String, ByVal Ομάδα As String, ByVal Ερώτηση_1 As String, ByVal Απάντηση_1 As Boolean, ByVal Ερώτηση_2 As String, ByVal Απάντηση_2 As Boolean, ByVal Ερώτηση_3 As String, ByVal Απάντηση_3 As Boolean, ByVal Ερώτηση_4 As String, ByVal Απάντηση_4 As Boolean, ByVal Ερώτηση_5 As String, ByVal Απάντηση_5 As Boolean) As _Ασκήσεις_Σωστού_ΛάθουςRow
+            Dim row_Ασκήσεις_Σωστού_Λάθους As _Ασκήσεις_Σωστού_ΛάθουςRow = CType(Me.NewRow,_Ασκήσεις_Σωστού_ΛάθουςRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Ενότητα, Ομάδα, Ερώτηση_1, Απάντηση_1, Ερώτηση_2, Απάντηση_2, Ερώτηση_3, Απάντηση_3, Ερώτηση_4, Απάντηση_4, Ερώτηση_5, Απάντηση_5}
+            row_Ασκήσεις_Σωστού_Λάθους.ItemArray = columnValuesArray
+            Me.Rows.Add(row_Ασκήσεις_Σωστού_Λάθους)
+            Return row_Ασκήσεις_Σωστού_Λάθους
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByΚωδικός_άσκησης(ByVal Κωδικός_άσκησης As Integer) As _Ασκήσεις_Σωστού_ΛάθουςRow
+            Return CType(Me.Rows.Find(New Object() {Κωδικός_άσκησης}),_Ασκήσεις_Σωστού_ΛάθουςRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As _Ασκήσεις_Σωστού_ΛάθουςDataTable = CType(MyBase.Clone,_Ασκήσεις_Σωστού_ΛάθουςDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New _Ασκήσεις_Σωστού_ΛάθουςDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnΚωδικός_άσκησης = MyBase.Columns("Κωδικός άσκησης")
+            Me.columnΕνότητα = MyBase.Columns("Ενότητα")
+            Me.columnΟμάδα = MyBase.Columns("Ομάδα")
+            Me.columnΕρώτηση_1 = MyBase.Columns("Ερώτηση 1")
+            Me.columnΑπάντηση_1 = MyBase.Columns("Απάντηση 1")
+            Me.columnΕρώτηση_2 = MyBase.Columns("Ερώτηση 2")
+            Me.columnΑπάντηση_2 = MyBase.Columns("Απάντηση 2")
+            Me.columnΕρώτηση_3 = MyBase.Columns("Ερώτηση 3")
+            Me.columnΑπάντηση_3 = MyBase.Columns("Απάντηση 3")
+            Me.columnΕρώτηση_4 = MyBase.Columns("Ερώτηση 4")
+            Me.columnΑπάντηση_4 = MyBase.Columns("Απάντηση 4")
+            Me.columnΕρώτηση_5 = MyBase.Columns("Ερώτηση 5")
+            Me.columnΑπάντηση_5 = MyBase.Columns("Απάντηση 5")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnΚωδικός_άσκησης = New Global.System.Data.DataColumn("Κωδικός άσκησης", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΚωδικός_άσκησης)
+            Me.columnΕνότητα = New Global.System.Data.DataColumn("Ενότητα", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΕνότητα)
+            Me.columnΟμάδα = New Global.System.Data.DataColumn("Ομάδα", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΟμάδα)
+            Me.columnΕρώτηση_1 = New Global.System.Data.DataColumn("Ερώτηση 1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΕρώτηση_1)
+            Me.columnΑπάντηση_1 = New Global.System.Data.DataColumn("Απάντηση 1", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΑπάντηση_1)
+            Me.columnΕρώτηση_2 = New Global.System.Data.DataColumn("Ερώτηση 2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΕρώτηση_2)
+            Me.columnΑπάντηση_2 = New Global.System.Data.DataColumn("Απάντηση 2", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΑπάντηση_2)
+            Me.columnΕρώτηση_3 = New Global.System.Data.DataColumn("Ερώτηση 3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΕρώτηση_3)
+            Me.columnΑπάντηση_3 = New Global.System.Data.DataColumn("Απάντηση 3", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΑπάντηση_3)
+            Me.columnΕρώτηση_4 = New Global.System.Data.DataColumn("Ερώτηση 4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΕρώτηση_4)
+            Me.columnΑπάντηση_4 = New Global.System.Data.DataColumn("Απάντηση 4", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΑπάντηση_4)
+            Me.columnΕρώτηση_5 = New Global.System.Data.DataColumn("Ερώτηση 5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΕρώτηση_5)
+            Me.columnΑπάντηση_5 = New Global.System.Data.DataColumn("Απάντηση 5", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnΑπάντηση_5)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnΚωδικός_άσκησης}, true))
+            Me.columnΚωδικός_άσκησης.AutoIncrement = true
+            Me.columnΚωδικός_άσκησης.AutoIncrementSeed = -1
+            Me.columnΚωδικός_άσκησης.AutoIncrementStep = -1
+            Me.columnΚωδικός_άσκησης.AllowDBNull = false
+            Me.columnΚωδικός_άσκησης.ReadOnly = true
+            Me.columnΚωδικός_άσκησης.Unique = true
+            Me.columnΕνότητα.MaxLength = 100
+            Me.columnΟμάδα.MaxLength = 100
+            Me.columnΕρώτηση_1.MaxLength = 1000
+            Me.columnΕρώτηση_2.MaxLength = 1000
+            Me.columnΕρώτηση_3.MaxLength = 1000
+            Me.columnΕρώτηση_4.MaxLength = 1000
+            Me.columnΕρώτηση_5.MaxLength = 1000
+            Me.ExtendedProperties.Add("Generator_TableVarName", "_tableΑσκήσεις_Σωστού_Λάθους")
+            Me.ExtendedProperties.Add("Generator_UserTableName", "Ασκήσεις Σωστού-Λάθους")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function New_Ασκήσεις_Σωστού_ΛάθουςRow() As _Ασκήσεις_Σωστού_ΛάθουςRow
+            Return CType(Me.NewRow,_Ασκήσεις_Σωστού_ΛάθουςRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New _Ασκήσεις_Σωστού_ΛάθουςRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(_Ασκήσεις_Σωστού_ΛάθουςRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent _Ασκήσεις_Σωστού_ΛάθουςRowChanged(Me, New _Ασκήσεις_Σωστού_ΛάθουςRowChangeEvent(CType(e.Row,_Ασκήσεις_Σωστού_ΛάθουςRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent _Ασκήσεις_Σωστού_ΛάθουςRowChanging(Me, New _Ασκήσεις_Σωστού_ΛάθουςRowChangeEvent(CType(e.Row,_Ασκήσεις_Σωστού_ΛάθουςRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent _Ασκήσεις_Σωστού_ΛάθουςRowDeleted(Me, New _Ασκήσεις_Σωστού_ΛάθουςRowChangeEvent(CType(e.Row,_Ασκήσεις_Σωστού_ΛάθουςRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent _Ασκήσεις_Σωστού_ΛάθουςRowDeleting(Me, New _Ασκήσεις_Σωστού_ΛάθουςRowChangeEvent(CType(e.Row,_Ασκήσεις_Σωστού_ΛάθουςRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Remove_Ασκήσεις_Σωστού_ΛάθουςRow(ByVal row As _Ασκήσεις_Σωστού_ΛάθουςRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As _MyDatabase_2DataSet = New _MyDatabase_2DataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "_Ασκήσεις_Σωστού_ΛάθουςDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class Εισαγωγή_ΜαθητώνDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Εισαγωγή_ΜαθητώνRow)
+        
+        Private columnΚωδικός_μαθητή As Global.System.Data.DataColumn
+        
+        Private columnΕπώνυμο As Global.System.Data.DataColumn
+        
+        Private columnΌνομα As Global.System.Data.DataColumn
+        
+        Private columnΠατρώνυμο As Global.System.Data.DataColumn
+        
+        Private columnΤάξη As Global.System.Data.DataColumn
+        
+        Private columnΦωτο As Global.System.Data.DataColumn
+        
+        Private columnEmail As Global.System.Data.DataColumn
+        
+        Private columnPhone As Global.System.Data.DataColumn
+        
+        Private columnLesson_1 As Global.System.Data.DataColumn
+        
+        Private columnPeriod_A1 As Global.System.Data.DataColumn
+        
+        Private columnPeriod_B1 As Global.System.Data.DataColumn
+        
+        Private columnPeriod_C1 As Global.System.Data.DataColumn
+        
+        Private columnFinal_Exams_1 As Global.System.Data.DataColumn
+        
+        Private columnFinal_Grade_1 As Global.System.Data.DataColumn
+        
+        Private columnLesson_2 As Global.System.Data.DataColumn
+        
+        Private columnPeriod_A2 As Global.System.Data.DataColumn
+        
+        Private columnPeriod_B2 As Global.System.Data.DataColumn
+        
+        Private columnPeriod_C2 As Global.System.Data.DataColumn
+        
+        Private columnFinal_Exams_2 As Global.System.Data.DataColumn
+        
+        Private columnFinal_Grade_2 As Global.System.Data.DataColumn
+        
+        Private columnLesson_3 As Global.System.Data.DataColumn
+        
+        Private columnPeriod_A3 As Global.System.Data.DataColumn
+        
+        Private columnPeriod_B3 As Global.System.Data.DataColumn
+        
+        Private columnPeriod_C3 As Global.System.Data.DataColumn
+        
+        Private columnFinal_Exams_3 As Global.System.Data.DataColumn
+        
+        Private columnFinal_Grade_3 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Εισαγωγή Μαθητών"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+    End Class
+    
+End Class
