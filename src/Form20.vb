@@ -1,0 +1,3 @@
+Public Class Form20
+
+End Class
