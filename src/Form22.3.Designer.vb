@@ -1,4 +1,0 @@
-Partial Class Form22
-    Inherits System.Windows.Forms.Form
-
-End Class
