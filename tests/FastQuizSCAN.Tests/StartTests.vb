@@ -1,0 +1,99 @@
+Public Class StartTests
+
+    <Fact>
+    Public Sub FirstRunStartsTheTrialAndTrialOpensTheMainMenu()
+        Ui.Run(Sub()
+                   Dim menu = Ui.StartProgram()
+                   Dim serial = New FastQuizSCAN.SecurityManager().GetSerial()
+                   Assert.True(menu.Visible)
+                   Assert.Equal(DateTime.Now.AddDays(30).Date, FastQuizSCAN.My.MySettings.Default.expday.Date)
+                   Assert.Equal("FQS" & serial, FastQuizSCAN.My.MySettings.Default.algorithm & serial)
+                   Assert.Empty(Ui.Messages)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ActivationScreenShowsSerialOrderCodeAndExpiry()
+        Ui.Run(Sub()
+                   Ui.StartProgram()
+                   FastQuizSCAN.My.MySettings.Default.Reset()
+                   Dim activation = FastQuizSCAN.My.MyProject.Forms.ActivationForm
+                   activation.Show()
+                   Dim serial = New FastQuizSCAN.SecurityManager().GetSerial()
+                   Assert.Equal(CStr(serial), activation.Maclbl.Text)
+                   Assert.Equal("FQS" & serial, activation.Label2.Text)
+                   Assert.Equal(CStr(CDate(DateTime.Now.AddDays(30).ToString())), activation.explbl.Text)
+                   Assert.True(activation.btnTrial.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExpiredTrialIsRefused()
+        Ui.Run(Sub()
+                   Ui.StartProgram()
+                   Dim started = DateTime.Now.AddMonths(-2)
+                   FastQuizSCAN.My.MySettings.Default.day = started.Day
+                   FastQuizSCAN.My.MySettings.Default.month = started.Month
+                   FastQuizSCAN.My.MySettings.Default.year = started.Year
+                   Dim activation = FastQuizSCAN.My.MyProject.Forms.ActivationForm
+                   activation.Show()
+                   Ui.Pump()
+                   Assert.Contains("Your trial period is finished." & Environment.NewLine & "Please order an activation code.", Ui.Messages)
+                   Assert.False(activation.btnTrial.Enabled)
+                   Assert.True(FastQuizSCAN.My.MySettings.Default.expire)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EveryActivationKeyIsRefused()
+        Ui.Run(Sub()
+                   Ui.StartProgram()
+                   Dim activation = FastQuizSCAN.My.MyProject.Forms.ActivationForm
+                   activation.Show()
+                   activation.txtKey.Text = "12AB"
+                   activation.btnActivate.PerformClick()
+                   activation.txtKey.Text = "123456789"
+                   activation.btnActivate.PerformClick()
+                   Assert.Equal({"Invalid activation key", "Activation was unsuccessful"}, Ui.Messages)
+                   Assert.False(FastQuizSCAN.My.MySettings.Default.active)
+                   Assert.False(activation.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OrderOpensTheShopPageInTheBrowser()
+        Dim opened = Path.Combine(Path.GetTempPath(), "fqs-browser-" & Guid.NewGuid().ToString("N"))
+        Dim browser = opened & ".sh"
+        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opened & """" & vbLf)
+        Process.Start("chmod", "+x """ & browser & """").WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", browser)
+        Ui.Run(Sub()
+                   Ui.StartProgram()
+                   Dim activation = FastQuizSCAN.My.MyProject.Forms.ActivationForm
+                   activation.Show()
+                   activation.btnOrder.PerformClick()
+               End Sub)
+        Dim until = DateTime.Now.AddSeconds(20)
+        Do Until File.Exists(opened) AndAlso File.ReadAllText(opened).Length > 0 OrElse DateTime.Now > until
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.Equal("http://shop.example/buy-now.html", File.ReadAllText(opened).Trim())
+    End Sub
+
+    ' Each button of the main menu and of the tests screen opens the screen whose title it bears.
+    <Fact>
+    Public Sub MenusOpenEveryScreen()
+        Ui.Run(Sub()
+                   Dim menu = Ui.StartProgram()
+                   Dim screens As New List(Of Button)(menu.Controls.OfType(Of Button)())
+                   menu.Button9.PerformClick()
+                   screens.AddRange(Ui.Open(Of FastQuizSCAN.Form20)().Controls.OfType(Of Button)())
+                   For Each b In screens
+                       b.PerformClick()
+                       Ui.Pump()
+                       Assert.True(Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Visible AndAlso f.Text.Trim() = b.Text), b.Text)
+                   Next
+               End Sub)
+    End Sub
+
+End Class
