@@ -28,11 +28,8 @@ Public Class Form9
         Dim m_XlBook As Excel.Workbook
         Dim m_XlSheet As Excel.Worksheet
 
-        Const EXCEL_CLSID = "00024500-0000-0000-C000-000000000046"
-
-        ' This starts a new Excel instance through COM from its class ID, so a registered Excel
-        ' install is required.
-        m_XlApp = System.Activator.CreateInstance(System.Type.GetTypeFromCLSID(New Guid(EXCEL_CLSID)))
+        ' This starts a new Excel instance, as Form7 does.
+        m_XlApp = New Excel.Application()
 
         m_XlBook = m_XlApp.Workbooks.Add()
         m_XlSheet = m_XlBook.ActiveSheet()
@@ -87,9 +84,7 @@ Public Class Form9
         Dim m_XlBook As Excel.Workbook
         Dim m_XlSheet As Excel.Worksheet
 
-        Const EXCEL_CLSID = "00024500-0000-0000-C000-000000000046"
-
-        m_XlApp = System.Activator.CreateInstance(System.Type.GetTypeFromCLSID(New Guid(EXCEL_CLSID)))
+        m_XlApp = New Excel.Application()
 
         m_XlBook = m_XlApp.Workbooks.Add()
         m_XlSheet = m_XlBook.ActiveSheet()
