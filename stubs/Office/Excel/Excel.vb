@@ -40,10 +40,20 @@ Public Class Worksheet
         End Set
     End Property
 
-    ''' <summary>Writes rows 1 to the last one used, each with columns 1 to the last one used.</summary>
+    ''' <summary>
+    ''' Writes rows 1 to the last one used, each with columns 1 to the last one used; as in Excel,
+    ''' a cell given Nothing, DBNull or "" stays empty.
+    ''' </summary>
     Public Sub SaveAs(Filename As String)
-        Dim lastRow = If(values.Count = 0, 0, values.Keys.Max())
-        Dim lastColumn = If(values.Count = 0, 0, values.Values.Max(Function(r) r.Keys.Max()))
+        Dim lastRow = 0, lastColumn = 0
+        For Each row In values
+            For Each cell In row.Value
+                If Convert.ToString(cell.Value) <> "" Then
+                    lastRow = Math.Max(lastRow, row.Key)
+                    lastColumn = Math.Max(lastColumn, cell.Key)
+                End If
+            Next
+        Next
         Dim text As New System.Text.StringBuilder
         For r = 1 To lastRow
             Dim cellsText As New List(Of String)
