@@ -11,6 +11,384 @@ Partial Public Class _MyDatabase_2DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableΕισαγωγή_εξέτασης = CType(Me.Table,Εισαγωγή_εξέτασηςDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κωδικός_εξέτασης() As Integer
+            Get
+                Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Κωδικός_εξέτασηςColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Κωδικός_εξέτασηςColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κωδικός_μαθητή() As Integer
+            Get
+                Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Κωδικός_μαθητήColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Κωδικός_μαθητήColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Επώνυμο() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.ΕπώνυμοColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Επώνυμο' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.ΕπώνυμοColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Όνομα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.ΌνομαColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Όνομα' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.ΌνομαColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ημερομηνία() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.ΗμερομηνίαColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ημερομηνία' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.ΗμερομηνίαColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property _Σωστό_Λάθος() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης._Σωστό_ΛάθοςColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Σωστό-Λάθος' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης._Σωστό_ΛάθοςColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Αντιστοίχηση() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.ΑντιστοίχησηColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Αντιστοίχηση' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.ΑντιστοίχησηColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Επιλογή_σωστού() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Επιλογή_σωστούColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Επιλογή σωστού' in table 'Εισαγωγή εξέτασης' is DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Επιλογή_σωστούColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Συμπλήρωση_κενού() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Συμπλήρωση_κενούColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Συμπλήρωση κενού' in table 'Εισαγωγή εξέτασης' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Συμπλήρωση_κενούColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Προφορική_εξέταση() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Προφορική_εξέτασηColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Προφορική εξέταση' in table 'Εισαγωγή εξέτασης' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Προφορική_εξέτασηColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Γραπτό_διαγώνισμα() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Γραπτό_διαγώνισμαColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Γραπτό διαγώνισμα' in table 'Εισαγωγή εξέτασης' is DB"& _ 
+                            "Null.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Γραπτό_διαγώνισμαColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Γραπτό_τέστ() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Γραπτό_τέστColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Γραπτό τέστ' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Γραπτό_τέστColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Φωτοκουίζ_1() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Φωτοκουίζ_1Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Φωτοκουίζ 1' in table 'Εισαγωγή εξέτασης' is DBNull"& _ 
+                            ".", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Φωτοκουίζ_1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Φωτοκουίζ_2() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Φωτοκουίζ_2Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Φωτοκουίζ 2' in table 'Εισαγωγή εξέτασης' is DBNull"& _ 
+                            ".", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Φωτοκουίζ_2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ενότητα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.ΕνότηταColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ενότητα' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.ΕνότηταColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ομάδα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.ΟμάδαColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ομάδα' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.ΟμάδαColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property _Total_Score__() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης._Total_Score__Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total Score %' in table 'Εισαγωγή εξέτασης' is DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης._Total_Score__Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Total_Score_20() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Total_Score_20Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total Score 20' in table 'Εισαγωγή εξέτασης' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Total_Score_20Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Εισαγωγή_ΜαθητώνRow() As Εισαγωγή_ΜαθητώνRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("Εισαγωγή Μαθητών_Εισαγωγή εξέτασης")),Εισαγωγή_ΜαθητώνRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("Εισαγωγή Μαθητών_Εισαγωγή εξέτασης"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΕπώνυμοNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_εξέτασης.ΕπώνυμοColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΕπώνυμοNull()
+            Me(Me.tableΕισαγωγή_εξέτασης.ΕπώνυμοColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΌνομαNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_εξέτασης.ΌνομαColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΌνομαNull()
+            Me(Me.tableΕισαγωγή_εξέτασης.ΌνομαColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΗμερομηνίαNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_εξέτασης.ΗμερομηνίαColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΗμερομηνίαNull()
+            Me(Me.tableΕισαγωγή_εξέτασης.ΗμερομηνίαColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Is_Σωστό_ΛάθοςNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_εξέτασης._Σωστό_ΛάθοςColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Set_Σωστό_ΛάθοςNull()
+            Me(Me.tableΕισαγωγή_εξέτασης._Σωστό_ΛάθοςColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑντιστοίχησηNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_εξέτασης.ΑντιστοίχησηColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑντιστοίχησηNull()
+            Me(Me.tableΕισαγωγή_εξέτασης.ΑντιστοίχησηColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΕπιλογή_σωστούNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_εξέτασης.Επιλογή_σωστούColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΕπιλογή_σωστούNull()
+            Me(Me.tableΕισαγωγή_εξέτασης.Επιλογή_σωστούColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΣυμπλήρωση_κενούNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_εξέτασης.Συμπλήρωση_κενούColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΣυμπλήρωση_κενούNull()
+            Me(Me.tableΕισαγωγή_εξέτασης.Συμπλήρωση_κενούColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΠροφορική_εξέτασηNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_εξέτασης.Προφορική_εξέτασηColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetΠροφορική_εξέτασηNull()
             Me(Me.tableΕισαγωγή_εξέτασης.Προφορική_εξέτασηColumn) = Global.System.Convert.DBNull
         End Sub

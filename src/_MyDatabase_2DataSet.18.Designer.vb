@@ -11,6 +11,705 @@ Partial Public Class _MyDatabase_2DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableΑσκήσεις_Φωτοκουίζ_1 = CType(Me.Table,Ασκήσεις_Φωτοκουίζ_1DataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κωδικός() As Integer
+            Get
+                Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΚωδικόςColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΚωδικόςColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ενότητα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΕνότηταColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ενότητα' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΕνότηταColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ομάδα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΟμάδαColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ομάδα' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΟμάδαColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Φωτο1() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο1Column),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Φωτο1' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Φωτο2() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο2Column),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Φωτο2' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Φωτο3() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο3Column),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Φωτο3' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Φωτο4() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο4Column),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Φωτο4' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Όνομα1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Όνομα1' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Όνομα2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Όνομα2' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Όνομα3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Όνομα3' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Όνομα4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Όνομα4' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κενό1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Κενό1' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κενό2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Κενό2' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κενό3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Κενό3' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κενό4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Κενό4' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση1' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση2' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση3' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση4' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση5' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Φωτο5() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο5Column),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Φωτο5' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Όνομα5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Όνομα5' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κενό5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Κενό5' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Imloc1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Imloc1' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Imloc2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Imloc2' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Imloc3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Imloc3' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Imloc4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Imloc4' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Imloc5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Imloc5' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΕνότηταNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΕνότηταColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΕνότηταNull()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΕνότηταColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΟμάδαNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΟμάδαColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΟμάδαNull()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΟμάδαColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΦωτο1Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΦωτο1Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΦωτο2Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΦωτο2Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΦωτο3Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΦωτο3Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΦωτο4Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΦωτο4Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΌνομα1Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΌνομα1Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΌνομα2Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΌνομα2Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΌνομα3Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΌνομα3Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΌνομα4Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΌνομα4Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΚενό1Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΚενό1Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΚενό2Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΚενό2Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΚενό3Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΚενό3Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΚενό4Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΚενό4Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση1Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση1Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση2Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση2Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση3Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση3Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση4Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση4Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση5Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση5Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΦωτο5Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΦωτο5Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΌνομα5Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΌνομα5Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΚενό5Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΚενό5Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsImloc1Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetImloc1Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsImloc2Null() As Boolean
             Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc2Column)
         End Function
