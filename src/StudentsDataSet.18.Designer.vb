@@ -11,6 +11,24 @@ Partial Public Class StudentsDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableΑσκήσεις_αντιστοίχησης = CType(Me.Table,Ασκήσεις_αντιστοίχησηςDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κωδικός_άσκησης() As Integer
+            Get
+                Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Κωδικός_άσκησηςColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Κωδικός_άσκησηςColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Ομάδα() As String
             Get
                 Try 

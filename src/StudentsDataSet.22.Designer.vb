@@ -11,6 +11,39 @@ Partial Public Class StudentsDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableΑσκήσεις_Φωτοκουίζ_1 = CType(Me.Table,Ασκήσεις_Φωτοκουίζ_1DataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κωδικός() As Integer
+            Get
+                Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΚωδικόςColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΚωδικόςColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ενότητα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΕνότηταColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ενότητα' in table 'Ασκήσεις Φωτοκουίζ 1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.ΕνότηταColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Ομάδα() As String
             Get
                 Try 
@@ -517,6 +550,210 @@ Partial Public Class StudentsDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetΌνομα4Null()
             Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΚενό1Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΚενό1Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΚενό2Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΚενό2Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΚενό3Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΚενό3Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΚενό4Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΚενό4Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση1Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση1Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση2Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση2Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση3Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση3Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση4Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση4Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση5Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση5Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Απάντηση5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΦωτο5Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΦωτο5Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Φωτο5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΌνομα5Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΌνομα5Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Όνομα5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΚενό5Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΚενό5Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Κενό5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsImloc1Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetImloc1Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsImloc2Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetImloc2Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsImloc3Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetImloc3Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsImloc4Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetImloc4Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsImloc5Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetImloc5Null()
+            Me(Me.tableΑσκήσεις_Φωτοκουίζ_1.Imloc5Column) = Global.System.Convert.DBNull
         End Sub
         
     End Class

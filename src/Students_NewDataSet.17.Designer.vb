@@ -8,6 +8,369 @@ Partial Public Class Students_NewDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableΑσκήσεις_αντιστοίχησης = CType(Me.Table,Ασκήσεις_αντιστοίχησηςDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κωδικός_άσκησης() As Integer
+            Get
+                Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Κωδικός_άσκησηςColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Κωδικός_άσκησηςColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ομάδα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.ΟμάδαColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ομάδα' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.ΟμάδαColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Πρόταση_Α() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΑColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Πρόταση Α' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΑColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Πρόταση_Β() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΒColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Πρόταση Β' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΒColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Πρόταση_Γ() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΓColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Πρόταση Γ' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΓColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Πρόταση_Δ() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΔColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Πρόταση Δ' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΔColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Πρόταση_Ε() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΕColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Πρόταση Ε' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΕColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Πρόταση_1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Πρόταση 1' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Πρόταση_2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Πρόταση 2' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Πρόταση_3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Πρόταση 3' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Πρόταση_4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Πρόταση 4' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Πρόταση_5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Πρόταση 5' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ενότητα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.ΕνότηταColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ενότητα' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.ΕνότηταColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_Α() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Απάντηση_ΑColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση Α' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Απάντηση_ΑColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_Β() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Απάντηση_ΒColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση Β' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Απάντηση_ΒColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_Γ() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Απάντηση_ΓColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση Γ' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Απάντηση_ΓColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_Δ() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Απάντηση_ΔColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση Δ' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Απάντηση_ΔColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_Ε() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_αντιστοίχησης.Απάντηση_ΕColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση Ε' in table 'Ασκήσεις αντιστοίχησης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_αντιστοίχησης.Απάντηση_ΕColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΟμάδαNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_αντιστοίχησης.ΟμάδαColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΟμάδαNull()
+            Me(Me.tableΑσκήσεις_αντιστοίχησης.ΟμάδαColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΠρόταση_ΑNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΑColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΠρόταση_ΑNull()
+            Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΑColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΠρόταση_ΒNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΒColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΠρόταση_ΒNull()
+            Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΒColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΠρόταση_ΓNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΓColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΠρόταση_ΓNull()
+            Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΓColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΠρόταση_ΔNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΔColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΠρόταση_ΔNull()
+            Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΔColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΠρόταση_ΕNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΕColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΠρόταση_ΕNull()
+            Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_ΕColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΠρόταση_1Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΠρόταση_1Null()
+            Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΠρόταση_2Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetΠρόταση_2Null()
             Me(Me.tableΑσκήσεις_αντιστοίχησης.Πρόταση_2Column) = Global.System.Convert.DBNull
         End Sub

@@ -516,6 +516,722 @@ Partial Public Class Students_NewDataSet
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_3ε() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3εColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση 3ε' in table 'Ασκήσεις επιλογής του σωστού' is DB"& _ 
+                            "Null.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3εColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Έλεγχος_3ε() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3εColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Έλεγχος 3ε' in table 'Ασκήσεις επιλογής του σωστού' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3εColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΕνότηταNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.ΕνότηταColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΕνότηταNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.ΕνότηταColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΟμάδαNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.ΟμάδαColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΟμάδαNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.ΟμάδαColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΕρώτηση_1Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Ερώτηση_1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΕρώτηση_1Null()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Ερώτηση_1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_1αNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_1αColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_1αNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_1αColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_1αNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_1αColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_1αNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_1αColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_1βNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_1βColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_1βNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_1βColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_1βNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_1βColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_1βNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_1βColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_1γNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_1γColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_1γNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_1γColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_1γNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_1γColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_1γNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_1γColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_1δNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_1δColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_1δNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_1δColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_1δNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_1δColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_1δNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_1δColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΕρώτηση_2Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Ερώτηση_2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΕρώτηση_2Null()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Ερώτηση_2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_2αNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_2αColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_2αNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_2αColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_2αNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_2αColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_2αNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_2αColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_2βNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_2βColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_2βNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_2βColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_2βNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_2βColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_2βNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_2βColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_2γNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_2γColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_2γNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_2γColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_2γNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_2γColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_2γNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_2γColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_2δNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_2δColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_2δNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_2δColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_2δNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_2δColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_2δNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_2δColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΕρώτηση_3Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Ερώτηση_3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΕρώτηση_3Null()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Ερώτηση_3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_3αNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3αColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_3αNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3αColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_3αNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3αColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_3αNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3αColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_3βNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3βColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_3βNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3βColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_3βNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3βColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_3βNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3βColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_3γNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3γColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_3γNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3γColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_3γNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3γColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_3γNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3γColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_3δNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3δColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_3δNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3δColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_3δNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3δColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_3δNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3δColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΕρώτηση_4Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Ερώτηση_4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΕρώτηση_4Null()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Ερώτηση_4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_4αNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_4αColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_4αNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_4αColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_4αNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_4αColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_4αNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_4αColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_4βNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_4βColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_4βNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_4βColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_4βNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_4βColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_4βNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_4βColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_4γNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_4γColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_4γNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_4γColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_4γNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_4γColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_4γNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_4γColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_4δNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_4δColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_4δNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_4δColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_4δNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_4δColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_4δNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_4δColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_4εNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_4εColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_4εNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_4εColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_4εNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_4εColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_4εNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_4εColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΕρώτηση_5Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Ερώτηση_5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΕρώτηση_5Null()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Ερώτηση_5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_5αNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_5αColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_5αNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_5αColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_5αNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_5αColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_5αNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_5αColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_5βNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_5βColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_5βNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_5βColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_5β_Null() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_5β_Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_5β_Null()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_5β_Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_5γNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_5γColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_5γNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_5γColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_5γNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_5γColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_5γNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_5γColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_5δNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_5δColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_5δNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_5δColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_5δNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_5δColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_5δNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_5δColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_5εNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_5εColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_5εNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_5εColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_5εNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_5εColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_5εNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_5εColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_1εNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_1εColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_1εNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_1εColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_1εNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_1εColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_1εNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_1εColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_2εNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_2εColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_2εNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_2εColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_2εNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_2εColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_2εNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_2εColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΑπάντηση_3εNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3εColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΑπάντηση_3εNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Απάντηση_3εColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΈλεγχος_3εNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3εColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΈλεγχος_3εNull()
+            Me(Me.tableΑσκήσεις_επιλογής_του_σωστού.Έλεγχος_3εColumn) = Global.System.Convert.DBNull
+        End Sub
+        
     End Class
     
 End Class

@@ -11,6 +11,247 @@ Partial Public Class Students_NewDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableΑσκήσεις_συμπλήρωσης_κενού = CType(Me.Table,Ασκήσεις_συμπλήρωσης_κενούDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κωδικός_άσκησης() As Integer
+            Get
+                Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Κωδικός_άσκησηςColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Κωδικός_άσκησηςColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ενότητα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.ΕνότηταColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ενότητα' in table 'Ασκήσεις συμπλήρωσης κενού' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.ΕνότηταColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ομάδα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.ΟμάδαColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ομάδα' in table 'Ασκήσεις συμπλήρωσης κενού' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.ΟμάδαColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ερώτηση_1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Ερώτηση_1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ερώτηση 1' in table 'Ασκήσεις συμπλήρωσης κενού' is D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Ερώτηση_1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Απάντηση_1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση 1' in table 'Ασκήσεις συμπλήρωσης κενού' is"& _ 
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Απάντηση_1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ερώτηση_2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Ερώτηση_2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ερώτηση 2' in table 'Ασκήσεις συμπλήρωσης κενού' is D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Ερώτηση_2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Απάντηση_2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση 2' in table 'Ασκήσεις συμπλήρωσης κενού' is"& _ 
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Απάντηση_2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ερώτηση_3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Ερώτηση_3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ερώτηση 3' in table 'Ασκήσεις συμπλήρωσης κενού' is D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Ερώτηση_3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Απάντηση_3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση 3' in table 'Ασκήσεις συμπλήρωσης κενού' is"& _ 
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Απάντηση_3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ερώτηση_4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Ερώτηση_4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ερώτηση 4' in table 'Ασκήσεις συμπλήρωσης κενού' is D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Ερώτηση_4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Απάντηση_4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση 4' in table 'Ασκήσεις συμπλήρωσης κενού' is"& _ 
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Απάντηση_4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ερώτηση_5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Ερώτηση_5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ερώτηση 5' in table 'Ασκήσεις συμπλήρωσης κενού' is D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Ερώτηση_5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Απάντηση_5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Απάντηση_5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Απάντηση 5' in table 'Ασκήσεις συμπλήρωσης κενού' is"& _ 
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Απάντηση_5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Word1A() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1AColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Word1A' in table 'Ασκήσεις συμπλήρωσης κενού' is DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1AColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Word1B() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1BColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Word1B' in table 'Ασκήσεις συμπλήρωσης κενού' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1BColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Word1C() As String
             Get
                 Try 
@@ -515,6 +756,288 @@ Partial Public Class Students_NewDataSet
         Public Function IsWord1BNull() As Boolean
             Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1BColumn)
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord1BNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1BColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord1CNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1CColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord1CNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1CColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord1DNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1DColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord1DNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1DColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord1ENull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1EColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord1ENull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word1EColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord2ANull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word2AColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord2ANull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word2AColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord2BNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word2BColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord2BNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word2BColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord2CNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word2CColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord2CNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word2CColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord2DNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word2DColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord2DNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word2DColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord2ENull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word2EColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord2ENull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word2EColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord3ANull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word3AColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord3ANull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word3AColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord3BNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word3BColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord3BNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word3BColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord3CNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word3CColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord3CNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word3CColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord3DNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word3DColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord3DNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word3DColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord3ENull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word3EColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord3ENull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word3EColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord4ANull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word4AColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord4ANull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word4AColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord4BNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word4BColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord4BNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word4BColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord4CNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word4CColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord4CNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word4CColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord4DNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word4DColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord4DNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word4DColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord4ENull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word4EColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord4ENull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word4EColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord5ANull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word5AColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord5ANull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word5AColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord5BNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word5BColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord5BNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word5BColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord5CNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word5CColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord5CNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word5CColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord5DNull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word5DColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord5DNull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word5DColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWord5ENull() As Boolean
+            Return Me.IsNull(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word5EColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWord5ENull()
+            Me(Me.tableΑσκήσεις_συμπλήρωσης_κενού.Word5EColumn) = Global.System.Convert.DBNull
+        End Sub
         
     End Class
     

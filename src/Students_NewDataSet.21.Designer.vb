@@ -11,6 +11,110 @@ Partial Public Class Students_NewDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableΕισαγωγή_εξέτασης = CType(Me.Table,Εισαγωγή_εξέτασηςDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κωδικός_εξέτασης() As Integer
+            Get
+                Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Κωδικός_εξέτασηςColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Κωδικός_εξέτασηςColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Κωδικός_μαθητή() As Integer
+            Get
+                Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Κωδικός_μαθητήColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.Κωδικός_μαθητήColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Επώνυμο() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.ΕπώνυμοColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Επώνυμο' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.ΕπώνυμοColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Όνομα() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.ΌνομαColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Όνομα' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.ΌνομαColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Ημερομηνία() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.ΗμερομηνίαColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ημερομηνία' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.ΗμερομηνίαColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property _Σωστό_Λάθος() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης._Σωστό_ΛάθοςColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Σωστό-Λάθος' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης._Σωστό_ΛάθοςColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Αντιστοίχηση() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.ΑντιστοίχησηColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Αντιστοίχηση' in table 'Εισαγωγή εξέτασης' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_εξέτασης.ΑντιστοίχησηColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Επιλογή_σωστού() As Integer
             Get
                 Try 
@@ -520,6 +624,531 @@ Partial Public Class Students_NewDataSet
                 Me(Me.tableΕισαγωγή_Μαθητών.Lesson_1Column) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Period_A1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Period_A1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Period A1' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Period_A1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Period_B1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Period_B1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Period B1' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Period_B1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Period_C1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Period_C1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Period C1' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Period_C1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Final_Exams_1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Final_Exams_1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Final Exams 1' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Final_Exams_1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Final_Grade_1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Final_Grade_1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Final Grade 1' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Final_Grade_1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Lesson_2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Lesson_2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Lesson 2' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Lesson_2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Period_A2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Period_A2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Period A2' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Period_A2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Period_B2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Period_B2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Period B2' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Period_B2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Period_C2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Period_C2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Period C2' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Period_C2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Final_Exams_2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Final_Exams_2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Final Exams 2' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Final_Exams_2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Final_Grade_2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Final_Grade_2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Final Grade 2' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Final_Grade_2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Lesson_3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Lesson_3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Lesson 3' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Lesson_3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Period_A3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Period_A3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Period A3' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Period_A3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Period_B3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Period_B3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Period B3' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Period_B3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Period_C3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Period_C3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Period C3' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Period_C3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Final_Exams_3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Final_Exams_3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Final Exams 3' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Final_Exams_3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Final_Grade_3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableΕισαγωγή_Μαθητών.Final_Grade_3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Final Grade 3' in table 'Εισαγωγή Μαθητών' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableΕισαγωγή_Μαθητών.Final_Grade_3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΕπώνυμοNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.ΕπώνυμοColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΕπώνυμοNull()
+            Me(Me.tableΕισαγωγή_Μαθητών.ΕπώνυμοColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΌνομαNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.ΌνομαColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΌνομαNull()
+            Me(Me.tableΕισαγωγή_Μαθητών.ΌνομαColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΠατρώνυμοNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.ΠατρώνυμοColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΠατρώνυμοNull()
+            Me(Me.tableΕισαγωγή_Μαθητών.ΠατρώνυμοColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΤάξηNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.ΤάξηColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΤάξηNull()
+            Me(Me.tableΕισαγωγή_Μαθητών.ΤάξηColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsΦωτοNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.ΦωτοColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetΦωτοNull()
+            Me(Me.tableΕισαγωγή_Μαθητών.ΦωτοColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEmailNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.EmailColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEmailNull()
+            Me(Me.tableΕισαγωγή_Μαθητών.EmailColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPhoneNull() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.PhoneColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPhoneNull()
+            Me(Me.tableΕισαγωγή_Μαθητών.PhoneColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLesson_1Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Lesson_1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLesson_1Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Lesson_1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPeriod_A1Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Period_A1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPeriod_A1Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Period_A1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPeriod_B1Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Period_B1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPeriod_B1Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Period_B1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPeriod_C1Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Period_C1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPeriod_C1Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Period_C1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFinal_Exams_1Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Final_Exams_1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFinal_Exams_1Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Final_Exams_1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFinal_Grade_1Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Final_Grade_1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFinal_Grade_1Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Final_Grade_1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLesson_2Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Lesson_2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLesson_2Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Lesson_2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPeriod_A2Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Period_A2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPeriod_A2Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Period_A2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPeriod_B2Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Period_B2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPeriod_B2Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Period_B2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPeriod_C2Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Period_C2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPeriod_C2Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Period_C2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFinal_Exams_2Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Final_Exams_2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFinal_Exams_2Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Final_Exams_2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFinal_Grade_2Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Final_Grade_2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFinal_Grade_2Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Final_Grade_2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLesson_3Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Lesson_3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLesson_3Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Lesson_3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPeriod_A3Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Period_A3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPeriod_A3Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Period_A3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPeriod_B3Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Period_B3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPeriod_B3Null()
+            Me(Me.tableΕισαγωγή_Μαθητών.Period_B3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPeriod_C3Null() As Boolean
+            Return Me.IsNull(Me.tableΕισαγωγή_Μαθητών.Period_C3Column)
+        End Function
         
     End Class
     

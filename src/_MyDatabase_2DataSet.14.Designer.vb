@@ -256,10 +256,10 @@ Partial Public Class _MyDatabase_2DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property _Total_Score__() As Decimal
+        Public Property _Total_Score__() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης._Total_Score__Column),Decimal)
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης._Total_Score__Column),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total Score %' in table 'Εισαγωγή εξέτασης' is DBNul"& _ 
                             "l.", e)
@@ -272,10 +272,10 @@ Partial Public Class _MyDatabase_2DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Total_Score_20() As Decimal
+        Public Property Total_Score_20() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Total_Score_20Column),Decimal)
+                    Return CType(Me(Me.tableΕισαγωγή_εξέτασης.Total_Score_20Column),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total Score 20' in table 'Εισαγωγή εξέτασης' is DBNu"& _ 
                             "ll.", e)
