@@ -42,6 +42,7 @@ Public Class SqlCeCommand
         Return New SqlCeParameter()
     End Function
 
+    ' SQLite prepares each statement as it runs it, and runs it on the caller's thread.
     Public Overrides Sub Prepare()
     End Sub
 
