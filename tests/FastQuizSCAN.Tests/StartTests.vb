@@ -60,13 +60,19 @@ Public Class StartTests
                End Sub)
     End Sub
 
+    ' Debian's Mono finds xdg-open for a web address but never runs it, so a program named as the
+    ' address, first on PATH, hands it to xdg-open as Mono's shell-execute would; xdg-open then runs
+    ' $BROWSER, a script that records the address.
     <Fact>
     Public Sub OrderOpensTheShopPageInTheBrowser()
-        Dim opened = Path.Combine(Path.GetTempPath(), "fqs-browser-" & Guid.NewGuid().ToString("N"))
-        Dim browser = opened & ".sh"
-        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opened & """" & vbLf)
-        Process.Start("chmod", "+x """ & browser & """").WaitForExit()
-        Environment.SetEnvironmentVariable("BROWSER", browser)
+        Dim dir = Path.Combine(Path.GetTempPath(), "fqs-browser-" & Guid.NewGuid().ToString("N"))
+        Dim opened = Path.Combine(dir, "opened")
+        Directory.CreateDirectory(Path.Combine(dir, "http:", "shop.example"))
+        File.WriteAllText(Path.Combine(dir, "http:", "shop.example", "buy-now.html"), "#!/bin/sh" & vbLf & "exec xdg-open ""http://${0#*/http://}""" & vbLf)
+        File.WriteAllText(Path.Combine(dir, "browser"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opened & """" & vbLf)
+        Process.Start("chmod", "+x """ & Path.Combine(dir, "browser") & """ """ & Path.Combine(dir, "http:", "shop.example", "buy-now.html") & """").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("BROWSER", Path.Combine(dir, "browser"))
         Ui.Run(Sub()
                    Ui.StartProgram()
                    Dim activation = FastQuizSCAN.My.MyProject.Forms.ActivationForm
