@@ -305,19 +305,23 @@ Partial Public Class Form21
         totsum = (sumpq1 * numex1 + sumpq2 * numex2 + summatc * numex3 + summult * numex4 + sumfil * numex5 + sumtrf * numex6) / totnumex
         totsum20 = totsum * 20 / 100
 
+        ' The new exam row, a child of the student found, takes the scores of the kinds the test
+        ' holds; the bound labels show them.
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
-        ΕπώνυμοLabel2.Text = ΕπώνυμοLabel1.Text
-        ΌνομαLabel2.Text = ΌνομαLabel1.Text
-        ΕνότηταLabel1.Text = Course_PQ1Label1.Text
-        ΟμάδαLabel1.Text = Capter_PQ1Label1.Text
-        If numex1 = 1 Then Φωτοκουίζ_1Label1.Text = sumpq1
-        If numex2 = 1 Then Φωτοκουίζ_2Label1.Text = sumpq2
-        If numex3 = 1 Then ΑντιστοίχησηLabel1.Text = summatc
-        If numex4 = 1 Then Επιλογή_σωστούLabel1.Text = summult
-        If numex5 = 1 Then Συμπλήρωση_κενούLabel1.Text = sumfil
-        If numex6 = 1 Then Σωστό_ΛάθοςLabel1.Text = sumtrf
-        Total_Score__Label1.Text = totsum
-        Total_Score_20Label1.Text = totsum20
+        Dim exam As DataRowView = CType(Me.Εισαγωγή_εξέτασηςBindingSource.Current, DataRowView)
+        exam("Ημερομηνία") = ΗμερομηνίαDateTimePicker.Value
+        exam("Επώνυμο") = ΕπώνυμοLabel1.Text
+        exam("Όνομα") = ΌνομαLabel1.Text
+        exam("Ενότητα") = Course_PQ1Label1.Text
+        exam("Ομάδα") = Capter_PQ1Label1.Text
+        If numex1 = 1 Then exam("Φωτοκουίζ 1") = sumpq1
+        If numex2 = 1 Then exam("Φωτοκουίζ 2") = sumpq2
+        If numex3 = 1 Then exam("Αντιστοίχηση") = summatc
+        If numex4 = 1 Then exam("Επιλογή σωστού") = summult
+        If numex5 = 1 Then exam("Συμπλήρωση κενού") = sumfil
+        If numex6 = 1 Then exam("Σωστό-Λάθος") = sumtrf
+        exam("Total Score %") = totsum
+        exam("Total Score 20") = totsum20
         Εισαγωγή_εξέτασηςBindingNavigatorSaveItem_Click(sender, e)
         Button3.Enabled = True
     End Sub

@@ -1135,8 +1135,8 @@ Partial Class Form21
         '
         'Εισαγωγή_εξέτασηςBindingSource
         '
-        Me.Εισαγωγή_εξέτασηςBindingSource.DataMember = "Εισαγωγή Μαθητών_Εισαγωγή εξέτασης"
         Me.Εισαγωγή_εξέτασηςBindingSource.DataSource = Me.Εισαγωγή_ΜαθητώνBindingSource
+        Me.Εισαγωγή_εξέτασηςBindingSource.DataMember = "Εισαγωγή Μαθητών_Εισαγωγή εξέτασης"
         '
         'FillByIDEXERToolStrip
         '
