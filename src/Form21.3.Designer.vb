@@ -377,7 +377,7 @@ Partial Class Form21
         PictureBox105.TabStop = False
         'PQ2A1CheckBox
         PQ2A1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2A1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A1", True))
+        PQ2A1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2A1CheckBox.Enabled = False
         PQ2A1CheckBox.Location = New System.Drawing.Point(171, 7)
         PQ2A1CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -387,7 +387,7 @@ Partial Class Form21
         PQ2A1CheckBox.UseVisualStyleBackColor = True
         'PQ2E5CheckBox
         PQ2E5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2E5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E5", True))
+        PQ2E5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2E5CheckBox.Enabled = False
         PQ2E5CheckBox.Location = New System.Drawing.Point(369, 98)
         PQ2E5CheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)
@@ -397,7 +397,7 @@ Partial Class Form21
         PQ2E5CheckBox.UseVisualStyleBackColor = True
         'PQ2D5CheckBox
         PQ2D5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2D5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D5", True))
+        PQ2D5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2D5CheckBox.Enabled = False
         PQ2D5CheckBox.Location = New System.Drawing.Point(369, 76)
         PQ2D5CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -407,7 +407,7 @@ Partial Class Form21
         PQ2D5CheckBox.UseVisualStyleBackColor = True
         'PQ2C5CheckBox
         PQ2C5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2C5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C5", True))
+        PQ2C5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2C5CheckBox.Enabled = False
         PQ2C5CheckBox.Location = New System.Drawing.Point(369, 53)
         PQ2C5CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -417,7 +417,7 @@ Partial Class Form21
         PQ2C5CheckBox.UseVisualStyleBackColor = True
         'PQ2B5CheckBox
         PQ2B5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2B5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B5", True))
+        PQ2B5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2B5CheckBox.Enabled = False
         PQ2B5CheckBox.Location = New System.Drawing.Point(369, 30)
         PQ2B5CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -427,7 +427,7 @@ Partial Class Form21
         PQ2B5CheckBox.UseVisualStyleBackColor = True
         'PQ2A5CheckBox
         PQ2A5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2A5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A5", True))
+        PQ2A5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2A5CheckBox.Enabled = False
         PQ2A5CheckBox.Location = New System.Drawing.Point(369, 7)
         PQ2A5CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -437,7 +437,7 @@ Partial Class Form21
         PQ2A5CheckBox.UseVisualStyleBackColor = True
         'PQ2A4CheckBox
         PQ2A4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2A4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A4", True))
+        PQ2A4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2A4CheckBox.Enabled = False
         PQ2A4CheckBox.Location = New System.Drawing.Point(319, 7)
         PQ2A4CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -447,7 +447,7 @@ Partial Class Form21
         PQ2A4CheckBox.UseVisualStyleBackColor = True
         'PQ2B4CheckBox
         PQ2B4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2B4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B4", True))
+        PQ2B4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2B4CheckBox.Enabled = False
         PQ2B4CheckBox.Location = New System.Drawing.Point(319, 30)
         PQ2B4CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -457,7 +457,7 @@ Partial Class Form21
         PQ2B4CheckBox.UseVisualStyleBackColor = True
         'PQ2C4CheckBox
         PQ2C4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2C4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C4", True))
+        PQ2C4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2C4CheckBox.Enabled = False
         PQ2C4CheckBox.Location = New System.Drawing.Point(319, 53)
         PQ2C4CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -467,7 +467,7 @@ Partial Class Form21
         PQ2C4CheckBox.UseVisualStyleBackColor = True
         'PQ2D4CheckBox
         PQ2D4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2D4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D4", True))
+        PQ2D4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2D4CheckBox.Enabled = False
         PQ2D4CheckBox.Location = New System.Drawing.Point(319, 76)
         PQ2D4CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -477,7 +477,7 @@ Partial Class Form21
         PQ2D4CheckBox.UseVisualStyleBackColor = True
         'PQ2E4CheckBox
         PQ2E4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2E4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E4", True))
+        PQ2E4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2E4CheckBox.Enabled = False
         PQ2E4CheckBox.Location = New System.Drawing.Point(319, 98)
         PQ2E4CheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)
@@ -487,7 +487,7 @@ Partial Class Form21
         PQ2E4CheckBox.UseVisualStyleBackColor = True
         'PQ2A3CheckBox
         PQ2A3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2A3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A3", True))
+        PQ2A3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2A3CheckBox.Enabled = False
         PQ2A3CheckBox.Location = New System.Drawing.Point(270, 7)
         PQ2A3CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -497,7 +497,7 @@ Partial Class Form21
         PQ2A3CheckBox.UseVisualStyleBackColor = True
         'PQ2A2CheckBox
         PQ2A2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2A2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A2", True))
+        PQ2A2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2A2CheckBox.Enabled = False
         PQ2A2CheckBox.Location = New System.Drawing.Point(222, 7)
         PQ2A2CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -507,7 +507,7 @@ Partial Class Form21
         PQ2A2CheckBox.UseVisualStyleBackColor = True
         'PQ2B3CheckBox
         PQ2B3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2B3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B3", True))
+        PQ2B3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2B3CheckBox.Enabled = False
         PQ2B3CheckBox.Location = New System.Drawing.Point(270, 30)
         PQ2B3CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -517,7 +517,7 @@ Partial Class Form21
         PQ2B3CheckBox.UseVisualStyleBackColor = True
         'PQ2B1CheckBox
         PQ2B1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2B1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B1", True))
+        PQ2B1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2B1CheckBox.Enabled = False
         PQ2B1CheckBox.Location = New System.Drawing.Point(171, 30)
         PQ2B1CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -527,7 +527,7 @@ Partial Class Form21
         PQ2B1CheckBox.UseVisualStyleBackColor = True
         'PQ2C3CheckBox
         PQ2C3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2C3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C3", True))
+        PQ2C3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2C3CheckBox.Enabled = False
         PQ2C3CheckBox.Location = New System.Drawing.Point(270, 53)
         PQ2C3CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -537,7 +537,7 @@ Partial Class Form21
         PQ2C3CheckBox.UseVisualStyleBackColor = True
         'PQ2C1CheckBox
         PQ2C1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2C1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C1", True))
+        PQ2C1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2C1CheckBox.Enabled = False
         PQ2C1CheckBox.Location = New System.Drawing.Point(171, 53)
         PQ2C1CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -547,7 +547,7 @@ Partial Class Form21
         PQ2C1CheckBox.UseVisualStyleBackColor = True
         'PQ2D3CheckBox
         PQ2D3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2D3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D3", True))
+        PQ2D3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2D3CheckBox.Enabled = False
         PQ2D3CheckBox.Location = New System.Drawing.Point(270, 76)
         PQ2D3CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -557,7 +557,7 @@ Partial Class Form21
         PQ2D3CheckBox.UseVisualStyleBackColor = True
         'PQ2B2CheckBox
         PQ2B2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2B2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B2", True))
+        PQ2B2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2B2CheckBox.Enabled = False
         PQ2B2CheckBox.Location = New System.Drawing.Point(222, 30)
         PQ2B2CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -567,7 +567,7 @@ Partial Class Form21
         PQ2B2CheckBox.UseVisualStyleBackColor = True
         'PQ2E3CheckBox
         PQ2E3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2E3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E3", True))
+        PQ2E3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2E3CheckBox.Enabled = False
         PQ2E3CheckBox.Location = New System.Drawing.Point(270, 98)
         PQ2E3CheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)
@@ -577,7 +577,7 @@ Partial Class Form21
         PQ2E3CheckBox.UseVisualStyleBackColor = True
         'PQ2D1CheckBox
         PQ2D1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2D1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D1", True))
+        PQ2D1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2D1CheckBox.Enabled = False
         PQ2D1CheckBox.Location = New System.Drawing.Point(171, 76)
         PQ2D1CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -587,7 +587,7 @@ Partial Class Form21
         PQ2D1CheckBox.UseVisualStyleBackColor = True
         'PQ2E1CheckBox
         PQ2E1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2E1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E1", True))
+        PQ2E1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2E1CheckBox.Enabled = False
         PQ2E1CheckBox.Location = New System.Drawing.Point(171, 98)
         PQ2E1CheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)
@@ -597,7 +597,7 @@ Partial Class Form21
         PQ2E1CheckBox.UseVisualStyleBackColor = True
         'PQ2C2CheckBox
         PQ2C2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2C2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C2", True))
+        PQ2C2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2C2CheckBox.Enabled = False
         PQ2C2CheckBox.Location = New System.Drawing.Point(222, 53)
         PQ2C2CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -625,7 +625,7 @@ Partial Class Form21
         PictureBox91.TabStop = False
         'PQ2D2CheckBox
         PQ2D2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2D2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D2", True))
+        PQ2D2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2D2CheckBox.Enabled = False
         PQ2D2CheckBox.Location = New System.Drawing.Point(222, 76)
         PQ2D2CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -653,7 +653,7 @@ Partial Class Form21
         PictureBox101.TabStop = False
         'PQ2E2CheckBox
         PQ2E2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        PQ2E2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E2", True))
+        PQ2E2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         PQ2E2CheckBox.Enabled = False
         PQ2E2CheckBox.Location = New System.Drawing.Point(222, 98)
         PQ2E2CheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)

@@ -728,7 +728,7 @@ Partial Class Form21
         'RBB1CheckBox
         '
         Me.RBB1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBB1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB1", True))
+        Me.RBB1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBB1CheckBox.Enabled = False
         Me.RBB1CheckBox.Location = New System.Drawing.Point(132, 30)
         Me.RBB1CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -740,7 +740,7 @@ Partial Class Form21
         'RBC1CheckBox
         '
         Me.RBC1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBC1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC1", True))
+        Me.RBC1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBC1CheckBox.Enabled = False
         Me.RBC1CheckBox.Location = New System.Drawing.Point(132, 53)
         Me.RBC1CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -752,7 +752,7 @@ Partial Class Form21
         'RBD1CheckBox
         '
         Me.RBD1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBD1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD1", True))
+        Me.RBD1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBD1CheckBox.Enabled = False
         Me.RBD1CheckBox.Location = New System.Drawing.Point(132, 76)
         Me.RBD1CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -786,7 +786,7 @@ Partial Class Form21
         'RBE5CheckBox
         '
         Me.RBE5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBE5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE5", True))
+        Me.RBE5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBE5CheckBox.Enabled = False
         Me.RBE5CheckBox.Location = New System.Drawing.Point(329, 98)
         Me.RBE5CheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)
@@ -798,7 +798,7 @@ Partial Class Form21
         'RBE4CheckBox
         '
         Me.RBE4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBE4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE4", True))
+        Me.RBE4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBE4CheckBox.Enabled = False
         Me.RBE4CheckBox.Location = New System.Drawing.Point(280, 98)
         Me.RBE4CheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)
@@ -810,7 +810,7 @@ Partial Class Form21
         'RBE3CheckBox
         '
         Me.RBE3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBE3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE3", True))
+        Me.RBE3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBE3CheckBox.Enabled = False
         Me.RBE3CheckBox.Location = New System.Drawing.Point(231, 98)
         Me.RBE3CheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)
@@ -822,7 +822,7 @@ Partial Class Form21
         'RBE2CheckBox
         '
         Me.RBE2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBE2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE2", True))
+        Me.RBE2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBE2CheckBox.Enabled = False
         Me.RBE2CheckBox.Location = New System.Drawing.Point(182, 98)
         Me.RBE2CheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)
@@ -834,7 +834,7 @@ Partial Class Form21
         'RBE1CheckBox
         '
         Me.RBE1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBE1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE1", True))
+        Me.RBE1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBE1CheckBox.Enabled = False
         Me.RBE1CheckBox.Location = New System.Drawing.Point(132, 98)
     End Sub

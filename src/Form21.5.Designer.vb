@@ -18,7 +18,7 @@ Partial Class Form21
         'RBD5CheckBox
         '
         Me.RBD5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBD5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD5", True))
+        Me.RBD5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBD5CheckBox.Enabled = False
         Me.RBD5CheckBox.Location = New System.Drawing.Point(329, 76)
         Me.RBD5CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -30,7 +30,7 @@ Partial Class Form21
         'RBC5CheckBox
         '
         Me.RBC5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBC5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC5", True))
+        Me.RBC5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBC5CheckBox.Enabled = False
         Me.RBC5CheckBox.Location = New System.Drawing.Point(329, 53)
         Me.RBC5CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -42,7 +42,7 @@ Partial Class Form21
         'RBB5CheckBox
         '
         Me.RBB5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBB5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB5", True))
+        Me.RBB5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBB5CheckBox.Enabled = False
         Me.RBB5CheckBox.Location = New System.Drawing.Point(329, 30)
         Me.RBB5CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -54,7 +54,7 @@ Partial Class Form21
         'RBA5CheckBox
         '
         Me.RBA5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBA5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA5", True))
+        Me.RBA5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBA5CheckBox.Enabled = False
         Me.RBA5CheckBox.ForeColor = System.Drawing.SystemColors.ControlText
         Me.RBA5CheckBox.Location = New System.Drawing.Point(329, 7)
@@ -67,7 +67,7 @@ Partial Class Form21
         'RBA4CheckBox
         '
         Me.RBA4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBA4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA4", True))
+        Me.RBA4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBA4CheckBox.Enabled = False
         Me.RBA4CheckBox.Location = New System.Drawing.Point(280, 7)
         Me.RBA4CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -79,7 +79,7 @@ Partial Class Form21
         'RBB4CheckBox
         '
         Me.RBB4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBB4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB4", True))
+        Me.RBB4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBB4CheckBox.Enabled = False
         Me.RBB4CheckBox.Location = New System.Drawing.Point(280, 30)
         Me.RBB4CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -91,7 +91,7 @@ Partial Class Form21
         'RBC4CheckBox
         '
         Me.RBC4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBC4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC4", True))
+        Me.RBC4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBC4CheckBox.Enabled = False
         Me.RBC4CheckBox.Location = New System.Drawing.Point(280, 53)
         Me.RBC4CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -103,7 +103,7 @@ Partial Class Form21
         'RBD4CheckBox
         '
         Me.RBD4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBD4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD4", True))
+        Me.RBD4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBD4CheckBox.Enabled = False
         Me.RBD4CheckBox.Location = New System.Drawing.Point(280, 76)
         Me.RBD4CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -115,7 +115,7 @@ Partial Class Form21
         'RBA3CheckBox
         '
         Me.RBA3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBA3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA3", True))
+        Me.RBA3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBA3CheckBox.Enabled = False
         Me.RBA3CheckBox.Location = New System.Drawing.Point(231, 7)
         Me.RBA3CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -128,7 +128,7 @@ Partial Class Form21
         '
         Me.RBA2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.RBA2CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.RBA2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA2", True))
+        Me.RBA2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBA2CheckBox.Enabled = False
         Me.RBA2CheckBox.Location = New System.Drawing.Point(182, 7)
         Me.RBA2CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -140,7 +140,7 @@ Partial Class Form21
         'RBB3CheckBox
         '
         Me.RBB3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBB3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB3", True))
+        Me.RBB3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBB3CheckBox.Enabled = False
         Me.RBB3CheckBox.Location = New System.Drawing.Point(231, 30)
         Me.RBB3CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -163,7 +163,7 @@ Partial Class Form21
         'RBC3CheckBox
         '
         Me.RBC3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBC3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC3", True))
+        Me.RBC3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBC3CheckBox.Enabled = False
         Me.RBC3CheckBox.Location = New System.Drawing.Point(231, 53)
         Me.RBC3CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -186,7 +186,7 @@ Partial Class Form21
         'RBD3CheckBox
         '
         Me.RBD3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBD3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD3", True))
+        Me.RBD3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBD3CheckBox.Enabled = False
         Me.RBD3CheckBox.Location = New System.Drawing.Point(231, 76)
         Me.RBD3CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -198,7 +198,7 @@ Partial Class Form21
         'RBB2CheckBox
         '
         Me.RBB2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBB2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB2", True))
+        Me.RBB2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBB2CheckBox.Enabled = False
         Me.RBB2CheckBox.Location = New System.Drawing.Point(182, 30)
         Me.RBB2CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -210,7 +210,7 @@ Partial Class Form21
         'RBC2CheckBox
         '
         Me.RBC2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBC2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC2", True))
+        Me.RBC2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBC2CheckBox.Enabled = False
         Me.RBC2CheckBox.Location = New System.Drawing.Point(182, 53)
         Me.RBC2CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -222,7 +222,7 @@ Partial Class Form21
         'RBD2CheckBox
         '
         Me.RBD2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.RBD2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD2", True))
+        Me.RBD2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBD2CheckBox.Enabled = False
         Me.RBD2CheckBox.Location = New System.Drawing.Point(182, 76)
         Me.RBD2CheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -436,7 +436,7 @@ Partial Class Form21
         '
         Me.RBA1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.RBA1CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.RBA1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA1", True))
+        Me.RBA1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RBA1CheckBox.Enabled = False
         Me.RBA1CheckBox.ForeColor = System.Drawing.Color.Black
         Me.RBA1CheckBox.Location = New System.Drawing.Point(132, 7)
@@ -696,7 +696,7 @@ Partial Class Form21
         'TF1TCheckBox
         '
         Me.TF1TCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.TF1TCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF1T", True))
+        Me.TF1TCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF1T", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TF1TCheckBox.Enabled = False
         Me.TF1TCheckBox.Location = New System.Drawing.Point(202, 7)
         Me.TF1TCheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -708,7 +708,7 @@ Partial Class Form21
         'TF5FCheckBox
         '
         Me.TF5FCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.TF5FCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF5F", True))
+        Me.TF5FCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF5F", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TF5FCheckBox.Enabled = False
         Me.TF5FCheckBox.Location = New System.Drawing.Point(253, 98)
         Me.TF5FCheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)
@@ -720,7 +720,7 @@ Partial Class Form21
         'TF4FCheckBox
         '
         Me.TF4FCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.TF4FCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF4F", True))
+        Me.TF4FCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF4F", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TF4FCheckBox.Enabled = False
         Me.TF4FCheckBox.Location = New System.Drawing.Point(253, 76)
         Me.TF4FCheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -732,7 +732,7 @@ Partial Class Form21
         'TF3FCheckBox
         '
         Me.TF3FCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.TF3FCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF3F", True))
+        Me.TF3FCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF3F", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TF3FCheckBox.Enabled = False
         Me.TF3FCheckBox.Location = New System.Drawing.Point(253, 53)
         Me.TF3FCheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -744,7 +744,7 @@ Partial Class Form21
         'TF2FCheckBox
         '
         Me.TF2FCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.TF2FCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF2F", True))
+        Me.TF2FCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF2F", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TF2FCheckBox.Enabled = False
         Me.TF2FCheckBox.Location = New System.Drawing.Point(253, 30)
         Me.TF2FCheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -756,7 +756,7 @@ Partial Class Form21
         'TF1FCheckBox
         '
         Me.TF1FCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.TF1FCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF1F", True))
+        Me.TF1FCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF1F", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TF1FCheckBox.Enabled = False
         Me.TF1FCheckBox.Location = New System.Drawing.Point(253, 7)
         Me.TF1FCheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -768,7 +768,7 @@ Partial Class Form21
         'TF2TCheckBox
         '
         Me.TF2TCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.TF2TCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF2T", True))
+        Me.TF2TCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF2T", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TF2TCheckBox.Enabled = False
         Me.TF2TCheckBox.Location = New System.Drawing.Point(202, 30)
         Me.TF2TCheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -780,7 +780,7 @@ Partial Class Form21
         'TF3TCheckBox
         '
         Me.TF3TCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.TF3TCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF3T", True))
+        Me.TF3TCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF3T", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TF3TCheckBox.Enabled = False
         Me.TF3TCheckBox.Location = New System.Drawing.Point(202, 53)
         Me.TF3TCheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -792,7 +792,7 @@ Partial Class Form21
         'TF4TCheckBox
         '
         Me.TF4TCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.TF4TCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF4T", True))
+        Me.TF4TCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF4T", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TF4TCheckBox.Enabled = False
         Me.TF4TCheckBox.Location = New System.Drawing.Point(202, 76)
         Me.TF4TCheckBox.Margin = New System.Windows.Forms.Padding(2, 4, 0, 0)
@@ -804,7 +804,7 @@ Partial Class Form21
         'TF5TCheckBox
         '
         Me.TF5TCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.TF5TCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF5T", True))
+        Me.TF5TCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF5T", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.TF5TCheckBox.Enabled = False
         Me.TF5TCheckBox.Location = New System.Drawing.Point(202, 98)
         Me.TF5TCheckBox.Margin = New System.Windows.Forms.Padding(2, 3, 0, 1)

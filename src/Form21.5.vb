@@ -233,74 +233,74 @@ Partial Public Class Form21
         End If
 
         ' A question scores 20 when its marked bubbles are exactly its right answers.
-        If col60 = Ticked(RBA1CheckBox) And col61 = Ticked(RBA2CheckBox) And col62 = Ticked(RBA3CheckBox) And col63 = Ticked(RBA4CheckBox) And col64 = Ticked(RBA5CheckBox) Then pq1a = 20 Else pq1a = 0
-        If col65 = Ticked(RBB1CheckBox) And col66 = Ticked(RBB2CheckBox) And col67 = Ticked(RBB3CheckBox) And col68 = Ticked(RBB4CheckBox) And col69 = Ticked(RBB5CheckBox) Then pq1b = 20 Else pq1b = 0
-        If col70 = Ticked(RBC1CheckBox) And col71 = Ticked(RBC2CheckBox) And col72 = Ticked(RBC3CheckBox) And col73 = Ticked(RBC4CheckBox) And col74 = Ticked(RBC5CheckBox) Then pq1c = 20 Else pq1c = 0
-        If col75 = Ticked(RBD1CheckBox) And col76 = Ticked(RBD2CheckBox) And col77 = Ticked(RBD3CheckBox) And col78 = Ticked(RBD4CheckBox) And col79 = Ticked(RBD5CheckBox) Then pq1d = 20 Else pq1d = 0
-        If col80 = Ticked(RBE1CheckBox) And col81 = Ticked(RBE2CheckBox) And col82 = Ticked(RBE3CheckBox) And col83 = Ticked(RBE4CheckBox) And col84 = Ticked(RBE5CheckBox) Then pq1e = 20 Else pq1e = 0
+        If col60 = RBA1CheckBox.Checked And col61 = RBA2CheckBox.Checked And col62 = RBA3CheckBox.Checked And col63 = RBA4CheckBox.Checked And col64 = RBA5CheckBox.Checked Then pq1a = 20 Else pq1a = 0
+        If col65 = RBB1CheckBox.Checked And col66 = RBB2CheckBox.Checked And col67 = RBB3CheckBox.Checked And col68 = RBB4CheckBox.Checked And col69 = RBB5CheckBox.Checked Then pq1b = 20 Else pq1b = 0
+        If col70 = RBC1CheckBox.Checked And col71 = RBC2CheckBox.Checked And col72 = RBC3CheckBox.Checked And col73 = RBC4CheckBox.Checked And col74 = RBC5CheckBox.Checked Then pq1c = 20 Else pq1c = 0
+        If col75 = RBD1CheckBox.Checked And col76 = RBD2CheckBox.Checked And col77 = RBD3CheckBox.Checked And col78 = RBD4CheckBox.Checked And col79 = RBD5CheckBox.Checked Then pq1d = 20 Else pq1d = 0
+        If col80 = RBE1CheckBox.Checked And col81 = RBE2CheckBox.Checked And col82 = RBE3CheckBox.Checked And col83 = RBE4CheckBox.Checked And col84 = RBE5CheckBox.Checked Then pq1e = 20 Else pq1e = 0
         sumpq1 = pq1a + pq1b + pq1c + pq1d + pq1e
-        If col85 = Ticked(PQ2A1CheckBox) And col86 = Ticked(PQ2A2CheckBox) And col87 = Ticked(PQ2A3CheckBox) And col88 = Ticked(PQ2A4CheckBox) And col89 = Ticked(PQ2A5CheckBox) Then pq2a = 20 Else pq2a = 0
-        If col90 = Ticked(PQ2B1CheckBox) And col91 = Ticked(PQ2B2CheckBox) And col92 = Ticked(PQ2B3CheckBox) And col93 = Ticked(PQ2B4CheckBox) And col94 = Ticked(PQ2B5CheckBox) Then pq2b = 20 Else pq2b = 0
-        If col95 = Ticked(PQ2C1CheckBox) And col96 = Ticked(PQ2C2CheckBox) And col97 = Ticked(PQ2C3CheckBox) And col98 = Ticked(PQ2C4CheckBox) And col99 = Ticked(PQ2C5CheckBox) Then pq2c = 20 Else pq2c = 0
-        If col100 = Ticked(PQ2D1CheckBox) And col101 = Ticked(PQ2D2CheckBox) And col102 = Ticked(PQ2D3CheckBox) And col103 = Ticked(PQ2D4CheckBox) And col104 = Ticked(PQ2D5CheckBox) Then pq2d = 20 Else pq2d = 0
-        If col105 = Ticked(PQ2E1CheckBox) And col106 = Ticked(PQ2E2CheckBox) And col107 = Ticked(PQ2E3CheckBox) And col108 = Ticked(PQ2E4CheckBox) And col109 = Ticked(PQ2E5CheckBox) Then pq2e = 20 Else pq2e = 0
+        If col85 = PQ2A1CheckBox.Checked And col86 = PQ2A2CheckBox.Checked And col87 = PQ2A3CheckBox.Checked And col88 = PQ2A4CheckBox.Checked And col89 = PQ2A5CheckBox.Checked Then pq2a = 20 Else pq2a = 0
+        If col90 = PQ2B1CheckBox.Checked And col91 = PQ2B2CheckBox.Checked And col92 = PQ2B3CheckBox.Checked And col93 = PQ2B4CheckBox.Checked And col94 = PQ2B5CheckBox.Checked Then pq2b = 20 Else pq2b = 0
+        If col95 = PQ2C1CheckBox.Checked And col96 = PQ2C2CheckBox.Checked And col97 = PQ2C3CheckBox.Checked And col98 = PQ2C4CheckBox.Checked And col99 = PQ2C5CheckBox.Checked Then pq2c = 20 Else pq2c = 0
+        If col100 = PQ2D1CheckBox.Checked And col101 = PQ2D2CheckBox.Checked And col102 = PQ2D3CheckBox.Checked And col103 = PQ2D4CheckBox.Checked And col104 = PQ2D5CheckBox.Checked Then pq2d = 20 Else pq2d = 0
+        If col105 = PQ2E1CheckBox.Checked And col106 = PQ2E2CheckBox.Checked And col107 = PQ2E3CheckBox.Checked And col108 = PQ2E4CheckBox.Checked And col109 = PQ2E5CheckBox.Checked Then pq2e = 20 Else pq2e = 0
         sumpq2 = pq2a + pq2b + pq2c + pq2d + pq2e
-        If col110 = Ticked(MATCA1CheckBox) And col111 = Ticked(MATCA2CheckBox) And col112 = Ticked(MATCA3CheckBox) And col113 = Ticked(MATCA4CheckBox) And col114 = Ticked(MATCA5CheckBox) Then matca = 20 Else matca = 0
-        If col115 = Ticked(MATCB1CheckBox) And col116 = Ticked(MATCB2CheckBox) And col117 = Ticked(MATCB3CheckBox) And col118 = Ticked(MATCB4CheckBox) And col119 = Ticked(MATCB5CheckBox) Then matcb = 20 Else matcb = 0
-        If col120 = Ticked(MATCC1CheckBox) And col121 = Ticked(MATCC2CheckBox) And col122 = Ticked(MATCC3CheckBox) And col123 = Ticked(MATCC4CheckBox) And col124 = Ticked(MATCC5CheckBox) Then matcc = 20 Else matcc = 0
-        If col125 = Ticked(MATCD1CheckBox) And col126 = Ticked(MATCD2CheckBox) And col127 = Ticked(MATCD3CheckBox) And col128 = Ticked(MATCD4CheckBox) And col129 = Ticked(MATCD5CheckBox) Then matcd = 20 Else matcd = 0
-        If col130 = Ticked(MATCE1CheckBox) And col131 = Ticked(MATCE2CheckBox) And col132 = Ticked(MATCE3CheckBox) And col133 = Ticked(MATCE4CheckBox) And col134 = Ticked(MATCE5CheckBox) Then matce = 20 Else matce = 0
+        If col110 = MATCA1CheckBox.Checked And col111 = MATCA2CheckBox.Checked And col112 = MATCA3CheckBox.Checked And col113 = MATCA4CheckBox.Checked And col114 = MATCA5CheckBox.Checked Then matca = 20 Else matca = 0
+        If col115 = MATCB1CheckBox.Checked And col116 = MATCB2CheckBox.Checked And col117 = MATCB3CheckBox.Checked And col118 = MATCB4CheckBox.Checked And col119 = MATCB5CheckBox.Checked Then matcb = 20 Else matcb = 0
+        If col120 = MATCC1CheckBox.Checked And col121 = MATCC2CheckBox.Checked And col122 = MATCC3CheckBox.Checked And col123 = MATCC4CheckBox.Checked And col124 = MATCC5CheckBox.Checked Then matcc = 20 Else matcc = 0
+        If col125 = MATCD1CheckBox.Checked And col126 = MATCD2CheckBox.Checked And col127 = MATCD3CheckBox.Checked And col128 = MATCD4CheckBox.Checked And col129 = MATCD5CheckBox.Checked Then matcd = 20 Else matcd = 0
+        If col130 = MATCE1CheckBox.Checked And col131 = MATCE2CheckBox.Checked And col132 = MATCE3CheckBox.Checked And col133 = MATCE4CheckBox.Checked And col134 = MATCE5CheckBox.Checked Then matce = 20 Else matce = 0
         summatc = matca + matcb + matcc + matcd + matce
-        If col135 = Ticked(MC1ACheckBox) And col136 = Ticked(MC1BCheckBox) And col137 = Ticked(MC1CCheckBox) And col138 = Ticked(MC1DCheckBox) And col139 = Ticked(MC1ECheckBox) Then mult1 = 20 Else mult1 = 0
-        If col140 = Ticked(MC2ACheckBox) And col141 = Ticked(MC2BCheckBox) And col142 = Ticked(MC2CCheckBox) And col143 = Ticked(MC2DCheckBox) And col144 = Ticked(MC2ECheckBox) Then mult2 = 20 Else mult2 = 0
-        If col145 = Ticked(MC3ACheckBox) And col146 = Ticked(MC3BCheckBox) And col147 = Ticked(MC3CCheckBox) And col148 = Ticked(MC3DCheckBox) And col149 = Ticked(MC3ECheckBox) Then mult3 = 20 Else mult3 = 0
-        If col150 = Ticked(MC4ACheckBox) And col151 = Ticked(MC4BCheckBox) And col152 = Ticked(MC4CCheckBox) And col153 = Ticked(MC4DCheckBox) And col154 = Ticked(MC4ECheckBox) Then mult4 = 20 Else mult4 = 0
-        If col155 = Ticked(MC5ACheckBox) And col156 = Ticked(MC5BCheckBox) And col157 = Ticked(MC5CCheckBox) And col158 = Ticked(MC5DCheckBox) And col159 = Ticked(MC5ECheckBox) Then mult5 = 20 Else mult5 = 0
+        If col135 = MC1ACheckBox.Checked And col136 = MC1BCheckBox.Checked And col137 = MC1CCheckBox.Checked And col138 = MC1DCheckBox.Checked And col139 = MC1ECheckBox.Checked Then mult1 = 20 Else mult1 = 0
+        If col140 = MC2ACheckBox.Checked And col141 = MC2BCheckBox.Checked And col142 = MC2CCheckBox.Checked And col143 = MC2DCheckBox.Checked And col144 = MC2ECheckBox.Checked Then mult2 = 20 Else mult2 = 0
+        If col145 = MC3ACheckBox.Checked And col146 = MC3BCheckBox.Checked And col147 = MC3CCheckBox.Checked And col148 = MC3DCheckBox.Checked And col149 = MC3ECheckBox.Checked Then mult3 = 20 Else mult3 = 0
+        If col150 = MC4ACheckBox.Checked And col151 = MC4BCheckBox.Checked And col152 = MC4CCheckBox.Checked And col153 = MC4DCheckBox.Checked And col154 = MC4ECheckBox.Checked Then mult4 = 20 Else mult4 = 0
+        If col155 = MC5ACheckBox.Checked And col156 = MC5BCheckBox.Checked And col157 = MC5CCheckBox.Checked And col158 = MC5DCheckBox.Checked And col159 = MC5ECheckBox.Checked Then mult5 = 20 Else mult5 = 0
         summult = mult1 + mult2 + mult3 + mult4 + mult5
-        If col160 = Ticked(FW1ACheckBox) And col161 = Ticked(FW1BCheckBox) And col162 = Ticked(FW1CCheckBox) And col163 = Ticked(FW1DCheckBox) And col164 = Ticked(FW1ECheckBox) Then fil1 = 20 Else fil1 = 0
-        If col165 = Ticked(FW2ACheckBox) And col166 = Ticked(FW2BCheckBox) And col167 = Ticked(FW2CCheckBox) And col168 = Ticked(FW2DCheckBox) And col169 = Ticked(FW2ECheckBox) Then fil2 = 20 Else fil2 = 0
-        If col170 = Ticked(FW3ACheckBox) And col171 = Ticked(FW3BCheckBox) And col172 = Ticked(FW3CCheckBox) And col173 = Ticked(FW3DCheckBox) And col174 = Ticked(FW3ECheckBox) Then fil3 = 20 Else fil3 = 0
-        If col175 = Ticked(FW4ACheckBox) And col176 = Ticked(FW4BCheckBox) And col177 = Ticked(FW4CCheckBox) And col178 = Ticked(FW4DCheckBox) And col179 = Ticked(FW4ECheckBox) Then fil4 = 20 Else fil4 = 0
-        If col180 = Ticked(FW5ACheckBox) And col181 = Ticked(FW5BCheckBox) And col182 = Ticked(FW5CCheckBox) And col183 = Ticked(FW5DCheckBox) And col184 = Ticked(FW5ECheckBox) Then fil5 = 20 Else fil5 = 0
+        If col160 = FW1ACheckBox.Checked And col161 = FW1BCheckBox.Checked And col162 = FW1CCheckBox.Checked And col163 = FW1DCheckBox.Checked And col164 = FW1ECheckBox.Checked Then fil1 = 20 Else fil1 = 0
+        If col165 = FW2ACheckBox.Checked And col166 = FW2BCheckBox.Checked And col167 = FW2CCheckBox.Checked And col168 = FW2DCheckBox.Checked And col169 = FW2ECheckBox.Checked Then fil2 = 20 Else fil2 = 0
+        If col170 = FW3ACheckBox.Checked And col171 = FW3BCheckBox.Checked And col172 = FW3CCheckBox.Checked And col173 = FW3DCheckBox.Checked And col174 = FW3ECheckBox.Checked Then fil3 = 20 Else fil3 = 0
+        If col175 = FW4ACheckBox.Checked And col176 = FW4BCheckBox.Checked And col177 = FW4CCheckBox.Checked And col178 = FW4DCheckBox.Checked And col179 = FW4ECheckBox.Checked Then fil4 = 20 Else fil4 = 0
+        If col180 = FW5ACheckBox.Checked And col181 = FW5BCheckBox.Checked And col182 = FW5CCheckBox.Checked And col183 = FW5DCheckBox.Checked And col184 = FW5ECheckBox.Checked Then fil5 = 20 Else fil5 = 0
         sumfil = fil1 + fil2 + fil3 + fil4 + fil5
-        If col185 = Ticked(TF1TCheckBox) And col186 = Ticked(TF1FCheckBox) Then trf1 = 20 Else trf1 = 0
-        If col187 = Ticked(TF2TCheckBox) And col188 = Ticked(TF2FCheckBox) Then trf2 = 20 Else trf2 = 0
-        If col189 = Ticked(TF3TCheckBox) And col190 = Ticked(TF3FCheckBox) Then trf3 = 20 Else trf3 = 0
-        If col191 = Ticked(TF4TCheckBox) And col192 = Ticked(TF4FCheckBox) Then trf4 = 20 Else trf4 = 0
-        If col193 = Ticked(TF5TCheckBox) And col194 = Ticked(TF5FCheckBox) Then trf5 = 20 Else trf5 = 0
+        If col185 = TF1TCheckBox.Checked And col186 = TF1FCheckBox.Checked Then trf1 = 20 Else trf1 = 0
+        If col187 = TF2TCheckBox.Checked And col188 = TF2FCheckBox.Checked Then trf2 = 20 Else trf2 = 0
+        If col189 = TF3TCheckBox.Checked And col190 = TF3FCheckBox.Checked Then trf3 = 20 Else trf3 = 0
+        If col191 = TF4TCheckBox.Checked And col192 = TF4FCheckBox.Checked Then trf4 = 20 Else trf4 = 0
+        If col193 = TF5TCheckBox.Checked And col194 = TF5FCheckBox.Checked Then trf5 = 20 Else trf5 = 0
         sumtrf = trf1 + trf2 + trf3 + trf4 + trf5
 
         ' A kind belongs to the test when any of its right answers is ticked.
-        If Ticked(RBA1CheckBox) Or Ticked(RBA2CheckBox) Or Ticked(RBA3CheckBox) Or Ticked(RBA4CheckBox) Or Ticked(RBA5CheckBox) Or _
-           Ticked(RBB1CheckBox) Or Ticked(RBB2CheckBox) Or Ticked(RBB3CheckBox) Or Ticked(RBB4CheckBox) Or Ticked(RBB5CheckBox) Or _
-           Ticked(RBC1CheckBox) Or Ticked(RBC2CheckBox) Or Ticked(RBC3CheckBox) Or Ticked(RBC4CheckBox) Or Ticked(RBC5CheckBox) Or _
-           Ticked(RBD1CheckBox) Or Ticked(RBD2CheckBox) Or Ticked(RBD3CheckBox) Or Ticked(RBD4CheckBox) Or Ticked(RBD5CheckBox) Or _
-           Ticked(RBE1CheckBox) Or Ticked(RBE2CheckBox) Or Ticked(RBE3CheckBox) Or Ticked(RBE4CheckBox) Or Ticked(RBE5CheckBox) Then numex1 = 1 Else numex1 = 0
-        If Ticked(PQ2A1CheckBox) Or Ticked(PQ2A2CheckBox) Or Ticked(PQ2A3CheckBox) Or Ticked(PQ2A4CheckBox) Or Ticked(PQ2A5CheckBox) Or _
-           Ticked(PQ2B1CheckBox) Or Ticked(PQ2B2CheckBox) Or Ticked(PQ2B3CheckBox) Or Ticked(PQ2B4CheckBox) Or Ticked(PQ2B5CheckBox) Or _
-           Ticked(PQ2C1CheckBox) Or Ticked(PQ2C2CheckBox) Or Ticked(PQ2C3CheckBox) Or Ticked(PQ2C4CheckBox) Or Ticked(PQ2C5CheckBox) Or _
-           Ticked(PQ2D1CheckBox) Or Ticked(PQ2D2CheckBox) Or Ticked(PQ2D3CheckBox) Or Ticked(PQ2D4CheckBox) Or Ticked(PQ2D5CheckBox) Or _
-           Ticked(PQ2E1CheckBox) Or Ticked(PQ2E2CheckBox) Or Ticked(PQ2E3CheckBox) Or Ticked(PQ2E4CheckBox) Or Ticked(PQ2E5CheckBox) Then numex2 = 1 Else numex2 = 0
-        If Ticked(MATCA1CheckBox) Or Ticked(MATCA2CheckBox) Or Ticked(MATCA3CheckBox) Or Ticked(MATCA4CheckBox) Or Ticked(MATCA5CheckBox) Or _
-           Ticked(MATCB1CheckBox) Or Ticked(MATCB2CheckBox) Or Ticked(MATCB3CheckBox) Or Ticked(MATCB4CheckBox) Or Ticked(MATCB5CheckBox) Or _
-           Ticked(MATCC1CheckBox) Or Ticked(MATCC2CheckBox) Or Ticked(MATCC3CheckBox) Or Ticked(MATCC4CheckBox) Or Ticked(MATCC5CheckBox) Or _
-           Ticked(MATCD1CheckBox) Or Ticked(MATCD2CheckBox) Or Ticked(MATCD3CheckBox) Or Ticked(MATCD4CheckBox) Or Ticked(MATCD5CheckBox) Or _
-           Ticked(MATCE1CheckBox) Or Ticked(MATCE2CheckBox) Or Ticked(MATCE3CheckBox) Or Ticked(MATCE4CheckBox) Or Ticked(MATCE5CheckBox) Then numex3 = 1 Else numex3 = 0
-        If Ticked(MC1ACheckBox) Or Ticked(MC1BCheckBox) Or Ticked(MC1CCheckBox) Or Ticked(MC1DCheckBox) Or Ticked(MC1ECheckBox) Or _
-           Ticked(MC2ACheckBox) Or Ticked(MC2BCheckBox) Or Ticked(MC2CCheckBox) Or Ticked(MC2DCheckBox) Or Ticked(MC2ECheckBox) Or _
-           Ticked(MC3ACheckBox) Or Ticked(MC3BCheckBox) Or Ticked(MC3CCheckBox) Or Ticked(MC3DCheckBox) Or Ticked(MC3ECheckBox) Or _
-           Ticked(MC4ACheckBox) Or Ticked(MC4BCheckBox) Or Ticked(MC4CCheckBox) Or Ticked(MC4DCheckBox) Or Ticked(MC4ECheckBox) Or _
-           Ticked(MC5ACheckBox) Or Ticked(MC5BCheckBox) Or Ticked(MC5CCheckBox) Or Ticked(MC5DCheckBox) Or Ticked(MC5ECheckBox) Then numex4 = 1 Else numex4 = 0
-        If Ticked(FW1ACheckBox) Or Ticked(FW1BCheckBox) Or Ticked(FW1CCheckBox) Or Ticked(FW1DCheckBox) Or Ticked(FW1ECheckBox) Or _
-           Ticked(FW2ACheckBox) Or Ticked(FW2BCheckBox) Or Ticked(FW2CCheckBox) Or Ticked(FW2DCheckBox) Or Ticked(FW2ECheckBox) Or _
-           Ticked(FW3ACheckBox) Or Ticked(FW3BCheckBox) Or Ticked(FW3CCheckBox) Or Ticked(FW3DCheckBox) Or Ticked(FW3ECheckBox) Or _
-           Ticked(FW4ACheckBox) Or Ticked(FW4BCheckBox) Or Ticked(FW4CCheckBox) Or Ticked(FW4DCheckBox) Or Ticked(FW4ECheckBox) Or _
-           Ticked(FW5ACheckBox) Or Ticked(FW5BCheckBox) Or Ticked(FW5CCheckBox) Or Ticked(FW5DCheckBox) Or Ticked(FW5ECheckBox) Then numex5 = 1 Else numex5 = 0
-        If Ticked(TF1TCheckBox) Or Ticked(TF1FCheckBox) Or _
-           Ticked(TF2TCheckBox) Or Ticked(TF2FCheckBox) Or _
-           Ticked(TF3TCheckBox) Or Ticked(TF3FCheckBox) Or _
-           Ticked(TF4TCheckBox) Or Ticked(TF4FCheckBox) Or _
-           Ticked(TF5TCheckBox) Or Ticked(TF5FCheckBox) Then numex6 = 1 Else numex6 = 0
+        If RBA1CheckBox.Checked Or RBA2CheckBox.Checked Or RBA3CheckBox.Checked Or RBA4CheckBox.Checked Or RBA5CheckBox.Checked Or _
+           RBB1CheckBox.Checked Or RBB2CheckBox.Checked Or RBB3CheckBox.Checked Or RBB4CheckBox.Checked Or RBB5CheckBox.Checked Or _
+           RBC1CheckBox.Checked Or RBC2CheckBox.Checked Or RBC3CheckBox.Checked Or RBC4CheckBox.Checked Or RBC5CheckBox.Checked Or _
+           RBD1CheckBox.Checked Or RBD2CheckBox.Checked Or RBD3CheckBox.Checked Or RBD4CheckBox.Checked Or RBD5CheckBox.Checked Or _
+           RBE1CheckBox.Checked Or RBE2CheckBox.Checked Or RBE3CheckBox.Checked Or RBE4CheckBox.Checked Or RBE5CheckBox.Checked Then numex1 = 1 Else numex1 = 0
+        If PQ2A1CheckBox.Checked Or PQ2A2CheckBox.Checked Or PQ2A3CheckBox.Checked Or PQ2A4CheckBox.Checked Or PQ2A5CheckBox.Checked Or _
+           PQ2B1CheckBox.Checked Or PQ2B2CheckBox.Checked Or PQ2B3CheckBox.Checked Or PQ2B4CheckBox.Checked Or PQ2B5CheckBox.Checked Or _
+           PQ2C1CheckBox.Checked Or PQ2C2CheckBox.Checked Or PQ2C3CheckBox.Checked Or PQ2C4CheckBox.Checked Or PQ2C5CheckBox.Checked Or _
+           PQ2D1CheckBox.Checked Or PQ2D2CheckBox.Checked Or PQ2D3CheckBox.Checked Or PQ2D4CheckBox.Checked Or PQ2D5CheckBox.Checked Or _
+           PQ2E1CheckBox.Checked Or PQ2E2CheckBox.Checked Or PQ2E3CheckBox.Checked Or PQ2E4CheckBox.Checked Or PQ2E5CheckBox.Checked Then numex2 = 1 Else numex2 = 0
+        If MATCA1CheckBox.Checked Or MATCA2CheckBox.Checked Or MATCA3CheckBox.Checked Or MATCA4CheckBox.Checked Or MATCA5CheckBox.Checked Or _
+           MATCB1CheckBox.Checked Or MATCB2CheckBox.Checked Or MATCB3CheckBox.Checked Or MATCB4CheckBox.Checked Or MATCB5CheckBox.Checked Or _
+           MATCC1CheckBox.Checked Or MATCC2CheckBox.Checked Or MATCC3CheckBox.Checked Or MATCC4CheckBox.Checked Or MATCC5CheckBox.Checked Or _
+           MATCD1CheckBox.Checked Or MATCD2CheckBox.Checked Or MATCD3CheckBox.Checked Or MATCD4CheckBox.Checked Or MATCD5CheckBox.Checked Or _
+           MATCE1CheckBox.Checked Or MATCE2CheckBox.Checked Or MATCE3CheckBox.Checked Or MATCE4CheckBox.Checked Or MATCE5CheckBox.Checked Then numex3 = 1 Else numex3 = 0
+        If MC1ACheckBox.Checked Or MC1BCheckBox.Checked Or MC1CCheckBox.Checked Or MC1DCheckBox.Checked Or MC1ECheckBox.Checked Or _
+           MC2ACheckBox.Checked Or MC2BCheckBox.Checked Or MC2CCheckBox.Checked Or MC2DCheckBox.Checked Or MC2ECheckBox.Checked Or _
+           MC3ACheckBox.Checked Or MC3BCheckBox.Checked Or MC3CCheckBox.Checked Or MC3DCheckBox.Checked Or MC3ECheckBox.Checked Or _
+           MC4ACheckBox.Checked Or MC4BCheckBox.Checked Or MC4CCheckBox.Checked Or MC4DCheckBox.Checked Or MC4ECheckBox.Checked Or _
+           MC5ACheckBox.Checked Or MC5BCheckBox.Checked Or MC5CCheckBox.Checked Or MC5DCheckBox.Checked Or MC5ECheckBox.Checked Then numex4 = 1 Else numex4 = 0
+        If FW1ACheckBox.Checked Or FW1BCheckBox.Checked Or FW1CCheckBox.Checked Or FW1DCheckBox.Checked Or FW1ECheckBox.Checked Or _
+           FW2ACheckBox.Checked Or FW2BCheckBox.Checked Or FW2CCheckBox.Checked Or FW2DCheckBox.Checked Or FW2ECheckBox.Checked Or _
+           FW3ACheckBox.Checked Or FW3BCheckBox.Checked Or FW3CCheckBox.Checked Or FW3DCheckBox.Checked Or FW3ECheckBox.Checked Or _
+           FW4ACheckBox.Checked Or FW4BCheckBox.Checked Or FW4CCheckBox.Checked Or FW4DCheckBox.Checked Or FW4ECheckBox.Checked Or _
+           FW5ACheckBox.Checked Or FW5BCheckBox.Checked Or FW5CCheckBox.Checked Or FW5DCheckBox.Checked Or FW5ECheckBox.Checked Then numex5 = 1 Else numex5 = 0
+        If TF1TCheckBox.Checked Or TF1FCheckBox.Checked Or _
+           TF2TCheckBox.Checked Or TF2FCheckBox.Checked Or _
+           TF3TCheckBox.Checked Or TF3FCheckBox.Checked Or _
+           TF4TCheckBox.Checked Or TF4FCheckBox.Checked Or _
+           TF5TCheckBox.Checked Or TF5FCheckBox.Checked Then numex6 = 1 Else numex6 = 0
         totnumex = numex1 + numex2 + numex3 + numex4 + numex5 + numex6
         totsum = (sumpq1 * numex1 + sumpq2 * numex2 + summatc * numex3 + summult * numex4 + sumfil * numex5 + sumtrf * numex6) / totnumex
         totsum20 = totsum * 20 / 100
@@ -338,9 +338,6 @@ Partial Public Class Form21
         Return dark * 2 > bmp.Width * bmp.Height
     End Function
 
-    Private Function Ticked(ByVal box As CheckBox) As Boolean
-        Return box.CheckState = CheckState.Checked
-    End Function
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Form20.Show()
         Me.Close()

@@ -268,7 +268,7 @@ Partial Class Form21
         'FW1ACheckBox
         '
         Me.FW1ACheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW1ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1A", True))
+        Me.FW1ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1A", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW1ACheckBox.Enabled = False
         Me.FW1ACheckBox.Location = New System.Drawing.Point(202, 5)
         Me.FW1ACheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -280,7 +280,7 @@ Partial Class Form21
         'FW2ACheckBox
         '
         Me.FW2ACheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW2ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2A", True))
+        Me.FW2ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2A", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW2ACheckBox.Enabled = False
         Me.FW2ACheckBox.Location = New System.Drawing.Point(202, 28)
         Me.FW2ACheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -292,7 +292,7 @@ Partial Class Form21
         'FW3ACheckBox
         '
         Me.FW3ACheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW3ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3A", True))
+        Me.FW3ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3A", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW3ACheckBox.Enabled = False
         Me.FW3ACheckBox.Location = New System.Drawing.Point(202, 51)
         Me.FW3ACheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -304,7 +304,7 @@ Partial Class Form21
         'FW4ACheckBox
         '
         Me.FW4ACheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW4ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4A", True))
+        Me.FW4ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4A", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW4ACheckBox.Enabled = False
         Me.FW4ACheckBox.Location = New System.Drawing.Point(202, 74)
         Me.FW4ACheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -316,7 +316,7 @@ Partial Class Form21
         'FW5ACheckBox
         '
         Me.FW5ACheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW5ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5A", True))
+        Me.FW5ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5A", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW5ACheckBox.Enabled = False
         Me.FW5ACheckBox.Location = New System.Drawing.Point(202, 97)
         Me.FW5ACheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -383,7 +383,7 @@ Partial Class Form21
         'FW1BCheckBox
         '
         Me.FW1BCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW1BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1B", True))
+        Me.FW1BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1B", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW1BCheckBox.Enabled = False
         Me.FW1BCheckBox.Location = New System.Drawing.Point(252, 5)
         Me.FW1BCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -395,7 +395,7 @@ Partial Class Form21
         'FW2BCheckBox
         '
         Me.FW2BCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW2BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2B", True))
+        Me.FW2BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2B", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW2BCheckBox.Enabled = False
         Me.FW2BCheckBox.Location = New System.Drawing.Point(252, 28)
         Me.FW2BCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -407,7 +407,7 @@ Partial Class Form21
         'FW3BCheckBox
         '
         Me.FW3BCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW3BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3B", True))
+        Me.FW3BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3B", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW3BCheckBox.Enabled = False
         Me.FW3BCheckBox.Location = New System.Drawing.Point(252, 51)
         Me.FW3BCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -419,7 +419,7 @@ Partial Class Form21
         'FW4BCheckBox
         '
         Me.FW4BCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW4BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4B", True))
+        Me.FW4BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4B", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW4BCheckBox.Enabled = False
         Me.FW4BCheckBox.Location = New System.Drawing.Point(252, 74)
         Me.FW4BCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -431,7 +431,7 @@ Partial Class Form21
         'FW5BCheckBox
         '
         Me.FW5BCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW5BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5B", True))
+        Me.FW5BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5B", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW5BCheckBox.Enabled = False
         Me.FW5BCheckBox.Location = New System.Drawing.Point(252, 97)
         Me.FW5BCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -498,7 +498,7 @@ Partial Class Form21
         'FW1CCheckBox
         '
         Me.FW1CCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW1CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1C", True))
+        Me.FW1CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1C", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW1CCheckBox.Enabled = False
         Me.FW1CCheckBox.Location = New System.Drawing.Point(301, 5)
         Me.FW1CCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -510,7 +510,7 @@ Partial Class Form21
         'FW2CCheckBox
         '
         Me.FW2CCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW2CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2C", True))
+        Me.FW2CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2C", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW2CCheckBox.Enabled = False
         Me.FW2CCheckBox.Location = New System.Drawing.Point(301, 28)
         Me.FW2CCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -522,7 +522,7 @@ Partial Class Form21
         'FW3CCheckBox
         '
         Me.FW3CCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW3CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3C", True))
+        Me.FW3CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3C", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW3CCheckBox.Enabled = False
         Me.FW3CCheckBox.Location = New System.Drawing.Point(301, 51)
         Me.FW3CCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -534,7 +534,7 @@ Partial Class Form21
         'FW4CCheckBox
         '
         Me.FW4CCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW4CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4C", True))
+        Me.FW4CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4C", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW4CCheckBox.Enabled = False
         Me.FW4CCheckBox.Location = New System.Drawing.Point(301, 74)
         Me.FW4CCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -546,7 +546,7 @@ Partial Class Form21
         'FW5CCheckBox
         '
         Me.FW5CCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW5CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5C", True))
+        Me.FW5CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5C", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW5CCheckBox.Enabled = False
         Me.FW5CCheckBox.Location = New System.Drawing.Point(301, 97)
         Me.FW5CCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -558,7 +558,7 @@ Partial Class Form21
         'FW5ECheckBox
         '
         Me.FW5ECheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW5ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5E", True))
+        Me.FW5ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5E", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW5ECheckBox.Enabled = False
         Me.FW5ECheckBox.Location = New System.Drawing.Point(400, 97)
         Me.FW5ECheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -570,7 +570,7 @@ Partial Class Form21
         'FW4ECheckBox
         '
         Me.FW4ECheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW4ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4E", True))
+        Me.FW4ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4E", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW4ECheckBox.Enabled = False
         Me.FW4ECheckBox.Location = New System.Drawing.Point(400, 74)
         Me.FW4ECheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -582,7 +582,7 @@ Partial Class Form21
         'FW3ECheckBox
         '
         Me.FW3ECheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW3ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3E", True))
+        Me.FW3ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3E", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW3ECheckBox.Enabled = False
         Me.FW3ECheckBox.Location = New System.Drawing.Point(400, 51)
         Me.FW3ECheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -594,7 +594,7 @@ Partial Class Form21
         'FW2ECheckBox
         '
         Me.FW2ECheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW2ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2E", True))
+        Me.FW2ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2E", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW2ECheckBox.Enabled = False
         Me.FW2ECheckBox.Location = New System.Drawing.Point(400, 28)
         Me.FW2ECheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -606,7 +606,7 @@ Partial Class Form21
         'FW1ECheckBox
         '
         Me.FW1ECheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW1ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1E", True))
+        Me.FW1ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1E", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW1ECheckBox.Enabled = False
         Me.FW1ECheckBox.Location = New System.Drawing.Point(400, 5)
         Me.FW1ECheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -618,7 +618,7 @@ Partial Class Form21
         'FW1DCheckBox
         '
         Me.FW1DCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW1DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1D", True))
+        Me.FW1DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1D", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW1DCheckBox.Enabled = False
         Me.FW1DCheckBox.Location = New System.Drawing.Point(350, 5)
         Me.FW1DCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -630,7 +630,7 @@ Partial Class Form21
         'FW2DCheckBox
         '
         Me.FW2DCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW2DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2D", True))
+        Me.FW2DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2D", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW2DCheckBox.Enabled = False
         Me.FW2DCheckBox.Location = New System.Drawing.Point(350, 28)
         Me.FW2DCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -642,7 +642,7 @@ Partial Class Form21
         'FW3DCheckBox
         '
         Me.FW3DCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW3DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3D", True))
+        Me.FW3DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3D", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW3DCheckBox.Enabled = False
         Me.FW3DCheckBox.Location = New System.Drawing.Point(350, 51)
         Me.FW3DCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -654,7 +654,7 @@ Partial Class Form21
         'FW4DCheckBox
         '
         Me.FW4DCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW4DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4D", True))
+        Me.FW4DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4D", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW4DCheckBox.Enabled = False
         Me.FW4DCheckBox.Location = New System.Drawing.Point(350, 74)
         Me.FW4DCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -666,7 +666,7 @@ Partial Class Form21
         'FW5DCheckBox
         '
         Me.FW5DCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.FW5DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5D", True))
+        Me.FW5DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5D", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FW5DCheckBox.Enabled = False
         Me.FW5DCheckBox.Location = New System.Drawing.Point(350, 97)
         Me.FW5DCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)

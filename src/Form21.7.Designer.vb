@@ -287,7 +287,7 @@ Partial Class Form21
         'MC5ECheckBox
         '
         MC5ECheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC5ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC5E", True))
+        MC5ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC5E", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC5ECheckBox.Enabled = False
         MC5ECheckBox.Location = New System.Drawing.Point(370, 97)
         MC5ECheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -299,7 +299,7 @@ Partial Class Form21
         'MC4ECheckBox
         '
         MC4ECheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC4ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC4E", True))
+        MC4ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC4E", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC4ECheckBox.Enabled = False
         MC4ECheckBox.Location = New System.Drawing.Point(370, 74)
         MC4ECheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -311,7 +311,7 @@ Partial Class Form21
         'MC3ECheckBox
         '
         MC3ECheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC3ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC3E", True))
+        MC3ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC3E", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC3ECheckBox.Enabled = False
         MC3ECheckBox.Location = New System.Drawing.Point(370, 51)
         MC3ECheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -323,7 +323,7 @@ Partial Class Form21
         'MC2ECheckBox
         '
         MC2ECheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC2ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC2E", True))
+        MC2ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC2E", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC2ECheckBox.Enabled = False
         MC2ECheckBox.Location = New System.Drawing.Point(370, 28)
         MC2ECheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -335,7 +335,7 @@ Partial Class Form21
         'MC1ECheckBox
         '
         MC1ECheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC1ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC1E", True))
+        MC1ECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC1E", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC1ECheckBox.Enabled = False
         MC1ECheckBox.Location = New System.Drawing.Point(370, 5)
         MC1ECheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -347,7 +347,7 @@ Partial Class Form21
         'MC1DCheckBox
         '
         MC1DCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC1DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC1D", True))
+        MC1DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC1D", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC1DCheckBox.Enabled = False
         MC1DCheckBox.Location = New System.Drawing.Point(320, 5)
         MC1DCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -359,7 +359,7 @@ Partial Class Form21
         'MC2DCheckBox
         '
         MC2DCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC2DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC2D", True))
+        MC2DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC2D", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC2DCheckBox.Enabled = False
         MC2DCheckBox.Location = New System.Drawing.Point(320, 28)
         MC2DCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -371,7 +371,7 @@ Partial Class Form21
         'MC3DCheckBox
         '
         MC3DCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC3DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC3D", True))
+        MC3DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC3D", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC3DCheckBox.Enabled = False
         MC3DCheckBox.Location = New System.Drawing.Point(320, 51)
         MC3DCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -383,7 +383,7 @@ Partial Class Form21
         'MC4DCheckBox
         '
         MC4DCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC4DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC4D", True))
+        MC4DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC4D", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC4DCheckBox.Enabled = False
         MC4DCheckBox.Location = New System.Drawing.Point(320, 74)
         MC4DCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -395,7 +395,7 @@ Partial Class Form21
         'MC5DCheckBox
         '
         MC5DCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC5DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC5D", True))
+        MC5DCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC5D", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC5DCheckBox.Enabled = False
         MC5DCheckBox.Location = New System.Drawing.Point(320, 97)
         MC5DCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -407,7 +407,7 @@ Partial Class Form21
         'MC1CCheckBox
         '
         MC1CCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC1CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC1C", True))
+        MC1CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC1C", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC1CCheckBox.Enabled = False
         MC1CCheckBox.Location = New System.Drawing.Point(271, 5)
         MC1CCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -419,7 +419,7 @@ Partial Class Form21
         'MC1BCheckBox
         '
         MC1BCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC1BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC1B", True))
+        MC1BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC1B", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC1BCheckBox.Enabled = False
         MC1BCheckBox.Location = New System.Drawing.Point(221, 5)
         MC1BCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -431,7 +431,7 @@ Partial Class Form21
         'MC2CCheckBox
         '
         MC2CCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC2CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC2C", True))
+        MC2CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC2C", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC2CCheckBox.Enabled = False
         MC2CCheckBox.Location = New System.Drawing.Point(271, 28)
         MC2CCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -443,7 +443,7 @@ Partial Class Form21
         'MC1ACheckBox
         '
         MC1ACheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC1ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC1A", True))
+        MC1ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC1A", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC1ACheckBox.Enabled = False
         MC1ACheckBox.Location = New System.Drawing.Point(172, 5)
         MC1ACheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -455,7 +455,7 @@ Partial Class Form21
         'MC3CCheckBox
         '
         MC3CCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC3CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC3C", True))
+        MC3CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC3C", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC3CCheckBox.Enabled = False
         MC3CCheckBox.Location = New System.Drawing.Point(271, 51)
         MC3CCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -478,7 +478,7 @@ Partial Class Form21
         'MC4CCheckBox
         '
         MC4CCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC4CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC4C", True))
+        MC4CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC4C", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC4CCheckBox.Enabled = False
         MC4CCheckBox.Location = New System.Drawing.Point(271, 74)
         MC4CCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -490,7 +490,7 @@ Partial Class Form21
         'MC2BCheckBox
         '
         MC2BCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC2BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC2B", True))
+        MC2BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC2B", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC2BCheckBox.Enabled = False
         MC2BCheckBox.Location = New System.Drawing.Point(221, 28)
         MC2BCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -502,7 +502,7 @@ Partial Class Form21
         'MC5CCheckBox
         '
         MC5CCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC5CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC5C", True))
+        MC5CCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC5C", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC5CCheckBox.Enabled = False
         MC5CCheckBox.Location = New System.Drawing.Point(271, 97)
         MC5CCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -514,7 +514,7 @@ Partial Class Form21
         'MC2ACheckBox
         '
         MC2ACheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC2ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC2A", True))
+        MC2ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC2A", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC2ACheckBox.Enabled = False
         MC2ACheckBox.Location = New System.Drawing.Point(172, 28)
         MC2ACheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -526,7 +526,7 @@ Partial Class Form21
         'MC3ACheckBox
         '
         MC3ACheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC3ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC3A", True))
+        MC3ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC3A", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC3ACheckBox.Enabled = False
         MC3ACheckBox.Location = New System.Drawing.Point(172, 51)
         MC3ACheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -538,7 +538,7 @@ Partial Class Form21
         'MC3BCheckBox
         '
         MC3BCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC3BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC3B", True))
+        MC3BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC3B", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC3BCheckBox.Enabled = False
         MC3BCheckBox.Location = New System.Drawing.Point(221, 51)
         MC3BCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -550,7 +550,7 @@ Partial Class Form21
         'MC4ACheckBox
         '
         MC4ACheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC4ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC4A", True))
+        MC4ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC4A", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC4ACheckBox.Enabled = False
         MC4ACheckBox.Location = New System.Drawing.Point(172, 74)
         MC4ACheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -562,7 +562,7 @@ Partial Class Form21
         'MC5ACheckBox
         '
         MC5ACheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC5ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC5A", True))
+        MC5ACheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC5A", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC5ACheckBox.Enabled = False
         MC5ACheckBox.Location = New System.Drawing.Point(172, 97)
         MC5ACheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -629,7 +629,7 @@ Partial Class Form21
         'MC4BCheckBox
         '
         MC4BCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC4BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC4B", True))
+        MC4BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC4B", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC4BCheckBox.Enabled = False
         MC4BCheckBox.Location = New System.Drawing.Point(221, 74)
         MC4BCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -663,7 +663,7 @@ Partial Class Form21
         'MC5BCheckBox
         '
         MC5BCheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        MC5BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC5B", True))
+        MC5BCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Right_Scanning_AnswersBindingSource, "MC5B", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         MC5BCheckBox.Enabled = False
         MC5BCheckBox.Location = New System.Drawing.Point(221, 97)
         MC5BCheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)

@@ -302,7 +302,7 @@ Partial Class Form21
         'MATCA1CheckBox
         '
         Me.MATCA1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCA1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA1", True))
+        Me.MATCA1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCA1CheckBox.Enabled = False
         Me.MATCA1CheckBox.Location = New System.Drawing.Point(132, 5)
         Me.MATCA1CheckBox.Margin = New System.Windows.Forms.Padding(2, 1, 0, 0)
@@ -314,7 +314,7 @@ Partial Class Form21
         'MATCB1CheckBox
         '
         Me.MATCB1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCB1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB1", True))
+        Me.MATCB1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCB1CheckBox.Enabled = False
         Me.MATCB1CheckBox.Location = New System.Drawing.Point(132, 28)
         Me.MATCB1CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -326,7 +326,7 @@ Partial Class Form21
         'MATCC1CheckBox
         '
         Me.MATCC1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCC1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC1", True))
+        Me.MATCC1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCC1CheckBox.Enabled = False
         Me.MATCC1CheckBox.Location = New System.Drawing.Point(132, 51)
         Me.MATCC1CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -338,7 +338,7 @@ Partial Class Form21
         'MATCD1CheckBox
         '
         Me.MATCD1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCD1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD1", True))
+        Me.MATCD1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCD1CheckBox.Enabled = False
         Me.MATCD1CheckBox.Location = New System.Drawing.Point(132, 74)
         Me.MATCD1CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -350,7 +350,7 @@ Partial Class Form21
         'MATCE1CheckBox
         '
         Me.MATCE1CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCE1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE1", True))
+        Me.MATCE1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCE1CheckBox.Enabled = False
         Me.MATCE1CheckBox.Location = New System.Drawing.Point(132, 97)
         Me.MATCE1CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -417,7 +417,7 @@ Partial Class Form21
         'MATCA2CheckBox
         '
         Me.MATCA2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCA2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA2", True))
+        Me.MATCA2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCA2CheckBox.Enabled = False
         Me.MATCA2CheckBox.Location = New System.Drawing.Point(182, 5)
         Me.MATCA2CheckBox.Margin = New System.Windows.Forms.Padding(2, 1, 0, 0)
@@ -429,7 +429,7 @@ Partial Class Form21
         'MATCB2CheckBox
         '
         Me.MATCB2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCB2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB2", True))
+        Me.MATCB2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCB2CheckBox.Enabled = False
         Me.MATCB2CheckBox.Location = New System.Drawing.Point(182, 28)
         Me.MATCB2CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -441,7 +441,7 @@ Partial Class Form21
         'MATCC2CheckBox
         '
         Me.MATCC2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCC2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC2", True))
+        Me.MATCC2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCC2CheckBox.Enabled = False
         Me.MATCC2CheckBox.Location = New System.Drawing.Point(182, 51)
         Me.MATCC2CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -453,7 +453,7 @@ Partial Class Form21
         'MATCD2CheckBox
         '
         Me.MATCD2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCD2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD2", True))
+        Me.MATCD2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCD2CheckBox.Enabled = False
         Me.MATCD2CheckBox.Location = New System.Drawing.Point(182, 74)
         Me.MATCD2CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -465,7 +465,7 @@ Partial Class Form21
         'MATCE2CheckBox
         '
         Me.MATCE2CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCE2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE2", True))
+        Me.MATCE2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCE2CheckBox.Enabled = False
         Me.MATCE2CheckBox.Location = New System.Drawing.Point(182, 97)
         Me.MATCE2CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -532,7 +532,7 @@ Partial Class Form21
         'MATCA3CheckBox
         '
         Me.MATCA3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCA3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA3", True))
+        Me.MATCA3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCA3CheckBox.Enabled = False
         Me.MATCA3CheckBox.Location = New System.Drawing.Point(231, 5)
         Me.MATCA3CheckBox.Margin = New System.Windows.Forms.Padding(2, 1, 0, 0)
@@ -544,7 +544,7 @@ Partial Class Form21
         'MATCB3CheckBox
         '
         Me.MATCB3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCB3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB3", True))
+        Me.MATCB3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCB3CheckBox.Enabled = False
         Me.MATCB3CheckBox.Location = New System.Drawing.Point(231, 28)
         Me.MATCB3CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -556,7 +556,7 @@ Partial Class Form21
         'MATCC3CheckBox
         '
         Me.MATCC3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCC3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC3", True))
+        Me.MATCC3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCC3CheckBox.Enabled = False
         Me.MATCC3CheckBox.Location = New System.Drawing.Point(231, 51)
         Me.MATCC3CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -568,7 +568,7 @@ Partial Class Form21
         'MATCD3CheckBox
         '
         Me.MATCD3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCD3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD3", True))
+        Me.MATCD3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCD3CheckBox.Enabled = False
         Me.MATCD3CheckBox.Location = New System.Drawing.Point(231, 74)
         Me.MATCD3CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -580,7 +580,7 @@ Partial Class Form21
         'MATCE3CheckBox
         '
         Me.MATCE3CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCE3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE3", True))
+        Me.MATCE3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCE3CheckBox.Enabled = False
         Me.MATCE3CheckBox.Location = New System.Drawing.Point(231, 97)
         Me.MATCE3CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -647,7 +647,7 @@ Partial Class Form21
         'MATCB4CheckBox
         '
         Me.MATCB4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCB4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB4", True))
+        Me.MATCB4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCB4CheckBox.Enabled = False
         Me.MATCB4CheckBox.Location = New System.Drawing.Point(280, 28)
         Me.MATCB4CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -659,7 +659,7 @@ Partial Class Form21
         'MATCC4CheckBox
         '
         Me.MATCC4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCC4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC4", True))
+        Me.MATCC4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCC4CheckBox.Enabled = False
         Me.MATCC4CheckBox.Location = New System.Drawing.Point(280, 51)
         Me.MATCC4CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -671,7 +671,7 @@ Partial Class Form21
         'MATCD4CheckBox
         '
         Me.MATCD4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCD4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD4", True))
+        Me.MATCD4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCD4CheckBox.Enabled = False
         Me.MATCD4CheckBox.Location = New System.Drawing.Point(280, 74)
         Me.MATCD4CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -683,7 +683,7 @@ Partial Class Form21
         'MATCE4CheckBox
         '
         Me.MATCE4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCE4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE4", True))
+        Me.MATCE4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCE4CheckBox.Enabled = False
         Me.MATCE4CheckBox.Location = New System.Drawing.Point(280, 97)
         Me.MATCE4CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -728,7 +728,7 @@ Partial Class Form21
         'MATCE5CheckBox
         '
         Me.MATCE5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCE5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE5", True))
+        Me.MATCE5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCE5CheckBox.Enabled = False
         Me.MATCE5CheckBox.Location = New System.Drawing.Point(330, 97)
         Me.MATCE5CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 3)
@@ -740,7 +740,7 @@ Partial Class Form21
         'MATCD5CheckBox
         '
         Me.MATCD5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCD5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD5", True))
+        Me.MATCD5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCD5CheckBox.Enabled = False
         Me.MATCD5CheckBox.Location = New System.Drawing.Point(330, 74)
         Me.MATCD5CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -752,7 +752,7 @@ Partial Class Form21
         'MATCC5CheckBox
         '
         Me.MATCC5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCC5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC5", True))
+        Me.MATCC5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCC5CheckBox.Enabled = False
         Me.MATCC5CheckBox.Location = New System.Drawing.Point(330, 51)
         Me.MATCC5CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -764,7 +764,7 @@ Partial Class Form21
         'MATCB5CheckBox
         '
         Me.MATCB5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCB5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB5", True))
+        Me.MATCB5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCB5CheckBox.Enabled = False
         Me.MATCB5CheckBox.Location = New System.Drawing.Point(330, 28)
         Me.MATCB5CheckBox.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
@@ -777,7 +777,7 @@ Partial Class Form21
         '
         Me.MATCA5CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.MATCA5CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.MATCA5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA5", True))
+        Me.MATCA5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCA5CheckBox.Enabled = False
         Me.MATCA5CheckBox.Location = New System.Drawing.Point(330, 5)
         Me.MATCA5CheckBox.Margin = New System.Windows.Forms.Padding(2, 1, 0, 0)
@@ -811,7 +811,7 @@ Partial Class Form21
         'MATCA4CheckBox
         '
         Me.MATCA4CheckBox.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.MATCA4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA4", True))
+        Me.MATCA4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MATCA4CheckBox.Enabled = False
         Me.MATCA4CheckBox.Location = New System.Drawing.Point(280, 5)
         Me.MATCA4CheckBox.Margin = New System.Windows.Forms.Padding(2, 1, 0, 0)

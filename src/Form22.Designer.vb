@@ -570,7 +570,7 @@ Partial Class Form22
         '
         'FW2ARadioButton
         '
-        Me.FW2ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2A", True))
+        Me.FW2ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2A", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW2ARadioButton.Location = New System.Drawing.Point(8, 1)
         Me.FW2ARadioButton.Name = "FW2ARadioButton"
         Me.FW2ARadioButton.Size = New System.Drawing.Size(23, 21)
@@ -580,7 +580,7 @@ Partial Class Form22
         '
         'FW2ERadioButton
         '
-        Me.FW2ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2E", True))
+        Me.FW2ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2E", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW2ERadioButton.Location = New System.Drawing.Point(123, 1)
         Me.FW2ERadioButton.Name = "FW2ERadioButton"
         Me.FW2ERadioButton.Size = New System.Drawing.Size(23, 21)
@@ -590,7 +590,7 @@ Partial Class Form22
         '
         'FW2BRadioButton
         '
-        Me.FW2BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2B", True))
+        Me.FW2BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2B", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW2BRadioButton.Location = New System.Drawing.Point(37, 1)
         Me.FW2BRadioButton.Name = "FW2BRadioButton"
         Me.FW2BRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -600,7 +600,7 @@ Partial Class Form22
         '
         'FW2DRadioButton
         '
-        Me.FW2DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2D", True))
+        Me.FW2DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2D", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW2DRadioButton.Location = New System.Drawing.Point(95, 1)
         Me.FW2DRadioButton.Name = "FW2DRadioButton"
         Me.FW2DRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -610,7 +610,7 @@ Partial Class Form22
         '
         'FW2CRadioButton
         '
-        Me.FW2CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2C", True))
+        Me.FW2CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW2C", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW2CRadioButton.Location = New System.Drawing.Point(66, 1)
         Me.FW2CRadioButton.Name = "FW2CRadioButton"
         Me.FW2CRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -633,7 +633,7 @@ Partial Class Form22
         '
         'FW4ARadioButton
         '
-        Me.FW4ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4A", True))
+        Me.FW4ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4A", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW4ARadioButton.Location = New System.Drawing.Point(8, 1)
         Me.FW4ARadioButton.Name = "FW4ARadioButton"
         Me.FW4ARadioButton.Size = New System.Drawing.Size(23, 21)
@@ -643,7 +643,7 @@ Partial Class Form22
         '
         'FW4ERadioButton
         '
-        Me.FW4ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4E", True))
+        Me.FW4ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4E", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW4ERadioButton.Location = New System.Drawing.Point(123, 1)
         Me.FW4ERadioButton.Name = "FW4ERadioButton"
         Me.FW4ERadioButton.Size = New System.Drawing.Size(23, 21)
@@ -653,7 +653,7 @@ Partial Class Form22
         '
         'FW4BRadioButton
         '
-        Me.FW4BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4B", True))
+        Me.FW4BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4B", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW4BRadioButton.Location = New System.Drawing.Point(37, 1)
         Me.FW4BRadioButton.Name = "FW4BRadioButton"
         Me.FW4BRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -663,7 +663,7 @@ Partial Class Form22
         '
         'FW4DRadioButton
         '
-        Me.FW4DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4D", True))
+        Me.FW4DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4D", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW4DRadioButton.Location = New System.Drawing.Point(95, 1)
         Me.FW4DRadioButton.Name = "FW4DRadioButton"
         Me.FW4DRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -673,7 +673,7 @@ Partial Class Form22
         '
         'FW4CRadioButton
         '
-        Me.FW4CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4C", True))
+        Me.FW4CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW4C", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW4CRadioButton.Location = New System.Drawing.Point(66, 1)
         Me.FW4CRadioButton.Name = "FW4CRadioButton"
         Me.FW4CRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -696,7 +696,7 @@ Partial Class Form22
         '
         'FW5ARadioButton
         '
-        Me.FW5ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5A", True))
+        Me.FW5ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5A", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW5ARadioButton.Location = New System.Drawing.Point(8, 2)
         Me.FW5ARadioButton.Name = "FW5ARadioButton"
         Me.FW5ARadioButton.Size = New System.Drawing.Size(23, 21)
@@ -706,7 +706,7 @@ Partial Class Form22
         '
         'FW5ERadioButton
         '
-        Me.FW5ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5E", True))
+        Me.FW5ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5E", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW5ERadioButton.Location = New System.Drawing.Point(123, 2)
         Me.FW5ERadioButton.Name = "FW5ERadioButton"
         Me.FW5ERadioButton.Size = New System.Drawing.Size(23, 21)
@@ -716,7 +716,7 @@ Partial Class Form22
         '
         'FW5BRadioButton
         '
-        Me.FW5BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5B", True))
+        Me.FW5BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5B", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW5BRadioButton.Location = New System.Drawing.Point(37, 2)
         Me.FW5BRadioButton.Name = "FW5BRadioButton"
         Me.FW5BRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -726,7 +726,7 @@ Partial Class Form22
         '
         'FW5DRadioButton
         '
-        Me.FW5DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5D", True))
+        Me.FW5DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5D", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW5DRadioButton.Location = New System.Drawing.Point(95, 2)
         Me.FW5DRadioButton.Name = "FW5DRadioButton"
         Me.FW5DRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -736,7 +736,7 @@ Partial Class Form22
         '
         'FW5CRadioButton
         '
-        Me.FW5CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5C", True))
+        Me.FW5CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW5C", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW5CRadioButton.Location = New System.Drawing.Point(66, 2)
         Me.FW5CRadioButton.Name = "FW5CRadioButton"
         Me.FW5CRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -759,7 +759,7 @@ Partial Class Form22
         '
         'FW3ARadioButton
         '
-        Me.FW3ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3A", True))
+        Me.FW3ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3A", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW3ARadioButton.Location = New System.Drawing.Point(8, 2)
         Me.FW3ARadioButton.Name = "FW3ARadioButton"
         Me.FW3ARadioButton.Size = New System.Drawing.Size(23, 21)
@@ -769,7 +769,7 @@ Partial Class Form22
         '
         'FW3ERadioButton
         '
-        Me.FW3ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3E", True))
+        Me.FW3ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3E", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW3ERadioButton.Location = New System.Drawing.Point(123, 1)
         Me.FW3ERadioButton.Name = "FW3ERadioButton"
         Me.FW3ERadioButton.Size = New System.Drawing.Size(23, 21)
@@ -779,7 +779,7 @@ Partial Class Form22
         '
         'FW3BRadioButton
         '
-        Me.FW3BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3B", True))
+        Me.FW3BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3B", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW3BRadioButton.Location = New System.Drawing.Point(37, 1)
         Me.FW3BRadioButton.Name = "FW3BRadioButton"
         Me.FW3BRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -789,7 +789,7 @@ Partial Class Form22
         '
         'FW3DRadioButton
         '
-        Me.FW3DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3D", True))
+        Me.FW3DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3D", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW3DRadioButton.Location = New System.Drawing.Point(95, 1)
         Me.FW3DRadioButton.Name = "FW3DRadioButton"
         Me.FW3DRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -799,7 +799,7 @@ Partial Class Form22
         '
         'FW3CRadioButton
         '
-        Me.FW3CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3C", True))
+        Me.FW3CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW3C", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW3CRadioButton.Location = New System.Drawing.Point(66, 1)
         Me.FW3CRadioButton.Name = "FW3CRadioButton"
         Me.FW3CRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -822,7 +822,7 @@ Partial Class Form22
         '
         'FW1ARadioButton
         '
-        Me.FW1ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1A", True))
+        Me.FW1ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1A", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW1ARadioButton.Location = New System.Drawing.Point(8, 2)
         Me.FW1ARadioButton.Name = "FW1ARadioButton"
         Me.FW1ARadioButton.Size = New System.Drawing.Size(23, 21)
@@ -832,7 +832,7 @@ Partial Class Form22
         '
         'FW1ERadioButton
         '
-        Me.FW1ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1E", True))
+        Me.FW1ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1E", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW1ERadioButton.Location = New System.Drawing.Point(123, 2)
         Me.FW1ERadioButton.Name = "FW1ERadioButton"
         Me.FW1ERadioButton.Size = New System.Drawing.Size(23, 21)
@@ -842,7 +842,7 @@ Partial Class Form22
         '
         'FW1BRadioButton
         '
-        Me.FW1BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1B", True))
+        Me.FW1BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1B", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW1BRadioButton.Location = New System.Drawing.Point(37, 2)
         Me.FW1BRadioButton.Name = "FW1BRadioButton"
         Me.FW1BRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -852,7 +852,7 @@ Partial Class Form22
         '
         'FW1DRadioButton
         '
-        Me.FW1DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1D", True))
+        Me.FW1DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1D", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW1DRadioButton.Location = New System.Drawing.Point(95, 2)
         Me.FW1DRadioButton.Name = "FW1DRadioButton"
         Me.FW1DRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -862,7 +862,7 @@ Partial Class Form22
         '
         'FW1CRadioButton
         '
-        Me.FW1CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1C", True))
+        Me.FW1CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "FW1C", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FW1CRadioButton.Location = New System.Drawing.Point(66, 2)
         Me.FW1CRadioButton.Name = "FW1CRadioButton"
         Me.FW1CRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1026,7 +1026,7 @@ Partial Class Form22
         '
         'MC2ARadioButton
         '
-        Me.MC2ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC2A", True))
+        Me.MC2ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC2A", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC2ARadioButton.Location = New System.Drawing.Point(7, 1)
         Me.MC2ARadioButton.Name = "MC2ARadioButton"
         Me.MC2ARadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1036,7 +1036,7 @@ Partial Class Form22
         '
         'MC2ERadioButton
         '
-        Me.MC2ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC2E", True))
+        Me.MC2ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC2E", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC2ERadioButton.Location = New System.Drawing.Point(123, 1)
         Me.MC2ERadioButton.Name = "MC2ERadioButton"
         Me.MC2ERadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1046,7 +1046,7 @@ Partial Class Form22
         '
         'MC2BRadioButton
         '
-        Me.MC2BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC2B", True))
+        Me.MC2BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC2B", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC2BRadioButton.Location = New System.Drawing.Point(36, 1)
         Me.MC2BRadioButton.Name = "MC2BRadioButton"
         Me.MC2BRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1056,7 +1056,7 @@ Partial Class Form22
         '
         'MC2DRadioButton
         '
-        Me.MC2DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC2D", True))
+        Me.MC2DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC2D", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC2DRadioButton.Location = New System.Drawing.Point(94, 1)
         Me.MC2DRadioButton.Name = "MC2DRadioButton"
         Me.MC2DRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1066,7 +1066,7 @@ Partial Class Form22
         '
         'MC2CRadioButton
         '
-        Me.MC2CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC2C", True))
+        Me.MC2CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC2C", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC2CRadioButton.Location = New System.Drawing.Point(65, 1)
         Me.MC2CRadioButton.Name = "MC2CRadioButton"
         Me.MC2CRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1089,7 +1089,7 @@ Partial Class Form22
         '
         'MC4ARadioButton
         '
-        Me.MC4ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC4A", True))
+        Me.MC4ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC4A", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC4ARadioButton.Location = New System.Drawing.Point(7, 1)
         Me.MC4ARadioButton.Name = "MC4ARadioButton"
         Me.MC4ARadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1099,7 +1099,7 @@ Partial Class Form22
         '
         'MC4ERadioButton
         '
-        Me.MC4ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC4E", True))
+        Me.MC4ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC4E", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC4ERadioButton.Location = New System.Drawing.Point(123, 1)
         Me.MC4ERadioButton.Name = "MC4ERadioButton"
         Me.MC4ERadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1109,7 +1109,7 @@ Partial Class Form22
         '
         'MC4BRadioButton
         '
-        Me.MC4BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC4B", True))
+        Me.MC4BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC4B", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC4BRadioButton.Location = New System.Drawing.Point(36, 1)
         Me.MC4BRadioButton.Name = "MC4BRadioButton"
         Me.MC4BRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1119,7 +1119,7 @@ Partial Class Form22
         '
         'MC4DRadioButton
         '
-        Me.MC4DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC4D", True))
+        Me.MC4DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC4D", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC4DRadioButton.Location = New System.Drawing.Point(94, 1)
         Me.MC4DRadioButton.Name = "MC4DRadioButton"
         Me.MC4DRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1129,7 +1129,7 @@ Partial Class Form22
         '
         'MC4CRadioButton
         '
-        Me.MC4CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC4C", True))
+        Me.MC4CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC4C", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC4CRadioButton.Location = New System.Drawing.Point(65, 1)
         Me.MC4CRadioButton.Name = "MC4CRadioButton"
         Me.MC4CRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1152,7 +1152,7 @@ Partial Class Form22
         '
         'MC5ARadioButton
         '
-        Me.MC5ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC5A", True))
+        Me.MC5ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC5A", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC5ARadioButton.Location = New System.Drawing.Point(7, 1)
         Me.MC5ARadioButton.Name = "MC5ARadioButton"
         Me.MC5ARadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1162,7 +1162,7 @@ Partial Class Form22
         '
         'MC5ERadioButton
         '
-        Me.MC5ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC5E", True))
+        Me.MC5ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC5E", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC5ERadioButton.Location = New System.Drawing.Point(123, 1)
         Me.MC5ERadioButton.Name = "MC5ERadioButton"
         Me.MC5ERadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1172,7 +1172,7 @@ Partial Class Form22
         '
         'MC5BRadioButton
         '
-        Me.MC5BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC5B", True))
+        Me.MC5BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC5B", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC5BRadioButton.Location = New System.Drawing.Point(36, 2)
         Me.MC5BRadioButton.Name = "MC5BRadioButton"
         Me.MC5BRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1182,7 +1182,7 @@ Partial Class Form22
         '
         'MC5DRadioButton
         '
-        Me.MC5DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC5D", True))
+        Me.MC5DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC5D", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC5DRadioButton.Location = New System.Drawing.Point(94, 1)
         Me.MC5DRadioButton.Name = "MC5DRadioButton"
         Me.MC5DRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1192,7 +1192,7 @@ Partial Class Form22
         '
         'MC5CRadioButton
         '
-        Me.MC5CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC5C", True))
+        Me.MC5CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC5C", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC5CRadioButton.Location = New System.Drawing.Point(65, 2)
         Me.MC5CRadioButton.Name = "MC5CRadioButton"
         Me.MC5CRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1215,7 +1215,7 @@ Partial Class Form22
         '
         'MC3ARadioButton
         '
-        Me.MC3ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC3A", True))
+        Me.MC3ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC3A", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC3ARadioButton.Location = New System.Drawing.Point(7, 2)
         Me.MC3ARadioButton.Name = "MC3ARadioButton"
         Me.MC3ARadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1225,7 +1225,7 @@ Partial Class Form22
         '
         'MC3ERadioButton
         '
-        Me.MC3ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC3E", True))
+        Me.MC3ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC3E", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC3ERadioButton.Location = New System.Drawing.Point(123, 2)
         Me.MC3ERadioButton.Name = "MC3ERadioButton"
         Me.MC3ERadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1235,7 +1235,7 @@ Partial Class Form22
         '
         'MC3BRadioButton
         '
-        Me.MC3BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC3B", True))
+        Me.MC3BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC3B", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC3BRadioButton.Location = New System.Drawing.Point(36, 2)
         Me.MC3BRadioButton.Name = "MC3BRadioButton"
         Me.MC3BRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1245,7 +1245,7 @@ Partial Class Form22
         '
         'MC3DRadioButton
         '
-        Me.MC3DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC3D", True))
+        Me.MC3DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC3D", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC3DRadioButton.Location = New System.Drawing.Point(94, 2)
         Me.MC3DRadioButton.Name = "MC3DRadioButton"
         Me.MC3DRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1255,7 +1255,7 @@ Partial Class Form22
         '
         'MC3CRadioButton
         '
-        Me.MC3CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC3C", True))
+        Me.MC3CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC3C", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC3CRadioButton.Location = New System.Drawing.Point(65, 2)
         Me.MC3CRadioButton.Name = "MC3CRadioButton"
         Me.MC3CRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1278,7 +1278,7 @@ Partial Class Form22
         '
         'MC1ARadioButton
         '
-        Me.MC1ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC1A", True))
+        Me.MC1ARadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC1A", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC1ARadioButton.Location = New System.Drawing.Point(7, 2)
         Me.MC1ARadioButton.Name = "MC1ARadioButton"
         Me.MC1ARadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1288,7 +1288,7 @@ Partial Class Form22
         '
         'MC1ERadioButton
         '
-        Me.MC1ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC1E", True))
+        Me.MC1ERadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC1E", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC1ERadioButton.Location = New System.Drawing.Point(123, 2)
         Me.MC1ERadioButton.Name = "MC1ERadioButton"
         Me.MC1ERadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1298,7 +1298,7 @@ Partial Class Form22
         '
         'MC1BRadioButton
         '
-        Me.MC1BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC1B", True))
+        Me.MC1BRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC1B", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC1BRadioButton.Location = New System.Drawing.Point(36, 2)
         Me.MC1BRadioButton.Name = "MC1BRadioButton"
         Me.MC1BRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1308,7 +1308,7 @@ Partial Class Form22
         '
         'MC1DRadioButton
         '
-        Me.MC1DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC1D", True))
+        Me.MC1DRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC1D", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC1DRadioButton.Location = New System.Drawing.Point(94, 2)
         Me.MC1DRadioButton.Name = "MC1DRadioButton"
         Me.MC1DRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1318,7 +1318,7 @@ Partial Class Form22
         '
         'MC1CRadioButton
         '
-        Me.MC1CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC1C", True))
+        Me.MC1CRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MC1C", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MC1CRadioButton.Location = New System.Drawing.Point(65, 2)
         Me.MC1CRadioButton.Name = "MC1CRadioButton"
         Me.MC1CRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1483,7 +1483,7 @@ Partial Class Form22
         '
         'MATCB1RadioButton
         '
-        Me.MATCB1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB1", True))
+        Me.MATCB1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCB1RadioButton.Location = New System.Drawing.Point(7, 2)
         Me.MATCB1RadioButton.Name = "MATCB1RadioButton"
         Me.MATCB1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1493,7 +1493,7 @@ Partial Class Form22
         '
         'MATCB5RadioButton
         '
-        Me.MATCB5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB5", True))
+        Me.MATCB5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCB5RadioButton.Location = New System.Drawing.Point(123, 2)
         Me.MATCB5RadioButton.Name = "MATCB5RadioButton"
         Me.MATCB5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1503,7 +1503,7 @@ Partial Class Form22
         '
         'MATCB2RadioButton
         '
-        Me.MATCB2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB2", True))
+        Me.MATCB2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCB2RadioButton.Location = New System.Drawing.Point(36, 2)
         Me.MATCB2RadioButton.Name = "MATCB2RadioButton"
         Me.MATCB2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1513,7 +1513,7 @@ Partial Class Form22
         '
         'MATCB4RadioButton
         '
-        Me.MATCB4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB4", True))
+        Me.MATCB4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCB4RadioButton.Location = New System.Drawing.Point(94, 2)
         Me.MATCB4RadioButton.Name = "MATCB4RadioButton"
         Me.MATCB4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1523,7 +1523,7 @@ Partial Class Form22
         '
         'MATCB3RadioButton
         '
-        Me.MATCB3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB3", True))
+        Me.MATCB3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCB3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCB3RadioButton.Location = New System.Drawing.Point(65, 2)
         Me.MATCB3RadioButton.Name = "MATCB3RadioButton"
         Me.MATCB3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1546,7 +1546,7 @@ Partial Class Form22
         '
         'MATCD1RadioButton
         '
-        Me.MATCD1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD1", True))
+        Me.MATCD1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCD1RadioButton.Location = New System.Drawing.Point(7, 2)
         Me.MATCD1RadioButton.Name = "MATCD1RadioButton"
         Me.MATCD1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1556,7 +1556,7 @@ Partial Class Form22
         '
         'MATCD5RadioButton
         '
-        Me.MATCD5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD5", True))
+        Me.MATCD5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCD5RadioButton.Location = New System.Drawing.Point(123, 2)
         Me.MATCD5RadioButton.Name = "MATCD5RadioButton"
         Me.MATCD5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1566,7 +1566,7 @@ Partial Class Form22
         '
         'MATCD2RadioButton
         '
-        Me.MATCD2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD2", True))
+        Me.MATCD2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCD2RadioButton.Location = New System.Drawing.Point(36, 1)
         Me.MATCD2RadioButton.Name = "MATCD2RadioButton"
         Me.MATCD2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1576,7 +1576,7 @@ Partial Class Form22
         '
         'MATCD4RadioButton
         '
-        Me.MATCD4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD4", True))
+        Me.MATCD4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCD4RadioButton.Location = New System.Drawing.Point(94, 1)
         Me.MATCD4RadioButton.Name = "MATCD4RadioButton"
         Me.MATCD4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1586,7 +1586,7 @@ Partial Class Form22
         '
         'MATCD3RadioButton
         '
-        Me.MATCD3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD3", True))
+        Me.MATCD3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCD3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCD3RadioButton.Location = New System.Drawing.Point(65, 1)
         Me.MATCD3RadioButton.Name = "MATCD3RadioButton"
         Me.MATCD3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1609,7 +1609,7 @@ Partial Class Form22
         '
         'MATCE1RadioButton
         '
-        Me.MATCE1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE1", True))
+        Me.MATCE1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCE1RadioButton.Location = New System.Drawing.Point(7, 2)
         Me.MATCE1RadioButton.Name = "MATCE1RadioButton"
         Me.MATCE1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1619,7 +1619,7 @@ Partial Class Form22
         '
         'MATCE5RadioButton
         '
-        Me.MATCE5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE5", True))
+        Me.MATCE5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCE5RadioButton.Location = New System.Drawing.Point(123, 2)
         Me.MATCE5RadioButton.Name = "MATCE5RadioButton"
         Me.MATCE5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1629,7 +1629,7 @@ Partial Class Form22
         '
         'MATCE2RadioButton
         '
-        Me.MATCE2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE2", True))
+        Me.MATCE2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCE2RadioButton.Location = New System.Drawing.Point(35, 2)
         Me.MATCE2RadioButton.Name = "MATCE2RadioButton"
         Me.MATCE2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1639,7 +1639,7 @@ Partial Class Form22
         '
         'MATCE4RadioButton
         '
-        Me.MATCE4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE4", True))
+        Me.MATCE4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCE4RadioButton.Location = New System.Drawing.Point(94, 2)
         Me.MATCE4RadioButton.Name = "MATCE4RadioButton"
         Me.MATCE4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1649,7 +1649,7 @@ Partial Class Form22
         '
         'MATCE3RadioButton
         '
-        Me.MATCE3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE3", True))
+        Me.MATCE3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCE3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCE3RadioButton.Location = New System.Drawing.Point(65, 2)
         Me.MATCE3RadioButton.Name = "MATCE3RadioButton"
         Me.MATCE3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1672,7 +1672,7 @@ Partial Class Form22
         '
         'MATCC1RadioButton
         '
-        Me.MATCC1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC1", True))
+        Me.MATCC1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCC1RadioButton.Location = New System.Drawing.Point(7, 2)
         Me.MATCC1RadioButton.Name = "MATCC1RadioButton"
         Me.MATCC1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1682,7 +1682,7 @@ Partial Class Form22
         '
         'MATCC5RadioButton
         '
-        Me.MATCC5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC5", True))
+        Me.MATCC5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCC5RadioButton.Location = New System.Drawing.Point(123, 2)
         Me.MATCC5RadioButton.Name = "MATCC5RadioButton"
         Me.MATCC5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1692,7 +1692,7 @@ Partial Class Form22
         '
         'MATCC2RadioButton
         '
-        Me.MATCC2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC2", True))
+        Me.MATCC2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCC2RadioButton.Location = New System.Drawing.Point(35, 2)
         Me.MATCC2RadioButton.Name = "MATCC2RadioButton"
         Me.MATCC2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1702,7 +1702,7 @@ Partial Class Form22
         '
         'MATCC4RadioButton
         '
-        Me.MATCC4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC4", True))
+        Me.MATCC4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCC4RadioButton.Location = New System.Drawing.Point(94, 2)
         Me.MATCC4RadioButton.Name = "MATCC4RadioButton"
         Me.MATCC4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1712,7 +1712,7 @@ Partial Class Form22
         '
         'MATCC3RadioButton
         '
-        Me.MATCC3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC3", True))
+        Me.MATCC3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCC3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCC3RadioButton.Location = New System.Drawing.Point(65, 2)
         Me.MATCC3RadioButton.Name = "MATCC3RadioButton"
         Me.MATCC3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1735,7 +1735,7 @@ Partial Class Form22
         '
         'MATCA1RadioButton
         '
-        Me.MATCA1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA1", True))
+        Me.MATCA1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCA1RadioButton.Location = New System.Drawing.Point(7, 2)
         Me.MATCA1RadioButton.Name = "MATCA1RadioButton"
         Me.MATCA1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1745,7 +1745,7 @@ Partial Class Form22
         '
         'MATCA5RadioButton
         '
-        Me.MATCA5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA5", True))
+        Me.MATCA5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCA5RadioButton.Location = New System.Drawing.Point(123, 2)
         Me.MATCA5RadioButton.Name = "MATCA5RadioButton"
         Me.MATCA5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1755,7 +1755,7 @@ Partial Class Form22
         '
         'MATCA2RadioButton
         '
-        Me.MATCA2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA2", True))
+        Me.MATCA2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCA2RadioButton.Location = New System.Drawing.Point(36, 2)
         Me.MATCA2RadioButton.Name = "MATCA2RadioButton"
         Me.MATCA2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1765,7 +1765,7 @@ Partial Class Form22
         '
         'MATCA4RadioButton
         '
-        Me.MATCA4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA4", True))
+        Me.MATCA4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCA4RadioButton.Location = New System.Drawing.Point(94, 2)
         Me.MATCA4RadioButton.Name = "MATCA4RadioButton"
         Me.MATCA4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1775,7 +1775,7 @@ Partial Class Form22
         '
         'MATCA3RadioButton
         '
-        Me.MATCA3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA3", True))
+        Me.MATCA3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "MATCA3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.MATCA3RadioButton.Location = New System.Drawing.Point(65, 2)
         Me.MATCA3RadioButton.Name = "MATCA3RadioButton"
         Me.MATCA3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1938,7 +1938,7 @@ Partial Class Form22
         '
         'RBD1RadioButton
         '
-        Me.RBD1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD1", True))
+        Me.RBD1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBD1RadioButton.Location = New System.Drawing.Point(8, 2)
         Me.RBD1RadioButton.Name = "RBD1RadioButton"
         Me.RBD1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1948,7 +1948,7 @@ Partial Class Form22
         '
         'RBD5RadioButton
         '
-        Me.RBD5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD5", True))
+        Me.RBD5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBD5RadioButton.Location = New System.Drawing.Point(123, 2)
         Me.RBD5RadioButton.Name = "RBD5RadioButton"
         Me.RBD5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1958,7 +1958,7 @@ Partial Class Form22
         '
         'RBD2RadioButton
         '
-        Me.RBD2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD2", True))
+        Me.RBD2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBD2RadioButton.Location = New System.Drawing.Point(37, 2)
         Me.RBD2RadioButton.Name = "RBD2RadioButton"
         Me.RBD2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1968,7 +1968,7 @@ Partial Class Form22
         '
         'RBD4RadioButton
         '
-        Me.RBD4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD4", True))
+        Me.RBD4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBD4RadioButton.Location = New System.Drawing.Point(95, 2)
         Me.RBD4RadioButton.Name = "RBD4RadioButton"
         Me.RBD4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -1978,7 +1978,7 @@ Partial Class Form22
         '
         'RBD3RadioButton
         '
-        Me.RBD3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD3", True))
+        Me.RBD3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBD3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBD3RadioButton.Location = New System.Drawing.Point(66, 2)
         Me.RBD3RadioButton.Name = "RBD3RadioButton"
         Me.RBD3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2001,7 +2001,7 @@ Partial Class Form22
         '
         'RBE1RadioButton
         '
-        Me.RBE1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE1", True))
+        Me.RBE1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBE1RadioButton.Location = New System.Drawing.Point(8, 1)
         Me.RBE1RadioButton.Name = "RBE1RadioButton"
         Me.RBE1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2011,7 +2011,7 @@ Partial Class Form22
         '
         'RBE5RadioButton
         '
-        Me.RBE5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE5", True))
+        Me.RBE5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBE5RadioButton.Location = New System.Drawing.Point(123, 1)
         Me.RBE5RadioButton.Name = "RBE5RadioButton"
         Me.RBE5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2021,7 +2021,7 @@ Partial Class Form22
         '
         'RBE2RadioButton
         '
-        Me.RBE2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE2", True))
+        Me.RBE2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBE2RadioButton.Location = New System.Drawing.Point(37, 1)
         Me.RBE2RadioButton.Name = "RBE2RadioButton"
         Me.RBE2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2031,7 +2031,7 @@ Partial Class Form22
         '
         'RBE4RadioButton
         '
-        Me.RBE4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE4", True))
+        Me.RBE4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBE4RadioButton.Location = New System.Drawing.Point(95, 1)
         Me.RBE4RadioButton.Name = "RBE4RadioButton"
         Me.RBE4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2041,7 +2041,7 @@ Partial Class Form22
         '
         'RBE3RadioButton
         '
-        Me.RBE3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE3", True))
+        Me.RBE3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBE3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBE3RadioButton.Location = New System.Drawing.Point(66, 1)
         Me.RBE3RadioButton.Name = "RBE3RadioButton"
         Me.RBE3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2064,7 +2064,7 @@ Partial Class Form22
         '
         'RBC1RadioButton
         '
-        Me.RBC1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC1", True))
+        Me.RBC1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBC1RadioButton.Location = New System.Drawing.Point(8, 1)
         Me.RBC1RadioButton.Name = "RBC1RadioButton"
         Me.RBC1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2074,7 +2074,7 @@ Partial Class Form22
         '
         'RBC5RadioButton
         '
-        Me.RBC5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC5", True))
+        Me.RBC5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBC5RadioButton.Location = New System.Drawing.Point(123, 1)
         Me.RBC5RadioButton.Name = "RBC5RadioButton"
         Me.RBC5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2084,7 +2084,7 @@ Partial Class Form22
         '
         'RBC2RadioButton
         '
-        Me.RBC2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC2", True))
+        Me.RBC2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBC2RadioButton.Location = New System.Drawing.Point(37, 1)
         Me.RBC2RadioButton.Name = "RBC2RadioButton"
         Me.RBC2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2094,7 +2094,7 @@ Partial Class Form22
         '
         'RBC4RadioButton
         '
-        Me.RBC4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC4", True))
+        Me.RBC4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBC4RadioButton.Location = New System.Drawing.Point(95, 1)
         Me.RBC4RadioButton.Name = "RBC4RadioButton"
         Me.RBC4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2104,7 +2104,7 @@ Partial Class Form22
         '
         'RBC3RadioButton
         '
-        Me.RBC3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC3", True))
+        Me.RBC3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBC3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBC3RadioButton.Location = New System.Drawing.Point(66, 1)
         Me.RBC3RadioButton.Name = "RBC3RadioButton"
         Me.RBC3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2127,7 +2127,7 @@ Partial Class Form22
         '
         'RBB1RadioButton
         '
-        Me.RBB1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB1", True))
+        Me.RBB1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBB1RadioButton.Location = New System.Drawing.Point(8, 1)
         Me.RBB1RadioButton.Name = "RBB1RadioButton"
         Me.RBB1RadioButton.Size = New System.Drawing.Size(23, 20)
@@ -2137,7 +2137,7 @@ Partial Class Form22
         '
         'RBB5RadioButton
         '
-        Me.RBB5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB5", True))
+        Me.RBB5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBB5RadioButton.Location = New System.Drawing.Point(123, 1)
         Me.RBB5RadioButton.Name = "RBB5RadioButton"
         Me.RBB5RadioButton.Size = New System.Drawing.Size(23, 20)
@@ -2147,7 +2147,7 @@ Partial Class Form22
         '
         'RBB2RadioButton
         '
-        Me.RBB2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB2", True))
+        Me.RBB2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBB2RadioButton.Location = New System.Drawing.Point(37, 1)
         Me.RBB2RadioButton.Name = "RBB2RadioButton"
         Me.RBB2RadioButton.Size = New System.Drawing.Size(23, 20)
@@ -2157,7 +2157,7 @@ Partial Class Form22
         '
         'RBB4RadioButton
         '
-        Me.RBB4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB4", True))
+        Me.RBB4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBB4RadioButton.Location = New System.Drawing.Point(95, 1)
         Me.RBB4RadioButton.Name = "RBB4RadioButton"
         Me.RBB4RadioButton.Size = New System.Drawing.Size(23, 20)
@@ -2167,7 +2167,7 @@ Partial Class Form22
         '
         'RBB3RadioButton
         '
-        Me.RBB3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB3", True))
+        Me.RBB3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBB3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBB3RadioButton.Location = New System.Drawing.Point(66, 1)
         Me.RBB3RadioButton.Name = "RBB3RadioButton"
         Me.RBB3RadioButton.Size = New System.Drawing.Size(23, 20)
@@ -2190,7 +2190,7 @@ Partial Class Form22
         '
         'RBA1RadioButton
         '
-        Me.RBA1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA1", True))
+        Me.RBA1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBA1RadioButton.Location = New System.Drawing.Point(8, 1)
         Me.RBA1RadioButton.Name = "RBA1RadioButton"
         Me.RBA1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2200,7 +2200,7 @@ Partial Class Form22
         '
         'RBA5RadioButton
         '
-        Me.RBA5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA5", True))
+        Me.RBA5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBA5RadioButton.Location = New System.Drawing.Point(124, 1)
         Me.RBA5RadioButton.Name = "RBA5RadioButton"
         Me.RBA5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2210,7 +2210,7 @@ Partial Class Form22
         '
         'RBA2RadioButton
         '
-        Me.RBA2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA2", True))
+        Me.RBA2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBA2RadioButton.Location = New System.Drawing.Point(37, 2)
         Me.RBA2RadioButton.Name = "RBA2RadioButton"
         Me.RBA2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2220,7 +2220,7 @@ Partial Class Form22
         '
         'RBA4RadioButton
         '
-        Me.RBA4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA4", True))
+        Me.RBA4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBA4RadioButton.Location = New System.Drawing.Point(95, 1)
         Me.RBA4RadioButton.Name = "RBA4RadioButton"
         Me.RBA4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2230,7 +2230,7 @@ Partial Class Form22
         '
         'RBA3RadioButton
         '
-        Me.RBA3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA3", True))
+        Me.RBA3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "RBA3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.RBA3RadioButton.Location = New System.Drawing.Point(66, 1)
         Me.RBA3RadioButton.Name = "RBA3RadioButton"
         Me.RBA3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2380,7 +2380,7 @@ Partial Class Form22
         '
         'PQ2C1RadioButton
         '
-        Me.PQ2C1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C1", True))
+        Me.PQ2C1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2C1RadioButton.Location = New System.Drawing.Point(8, 1)
         Me.PQ2C1RadioButton.Name = "PQ2C1RadioButton"
         Me.PQ2C1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2390,7 +2390,7 @@ Partial Class Form22
         '
         'PQ2C5RadioButton
         '
-        Me.PQ2C5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C5", True))
+        Me.PQ2C5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2C5RadioButton.Location = New System.Drawing.Point(124, 1)
         Me.PQ2C5RadioButton.Name = "PQ2C5RadioButton"
         Me.PQ2C5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2400,7 +2400,7 @@ Partial Class Form22
         '
         'PQ2C2RadioButton
         '
-        Me.PQ2C2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C2", True))
+        Me.PQ2C2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2C2RadioButton.Location = New System.Drawing.Point(37, 1)
         Me.PQ2C2RadioButton.Name = "PQ2C2RadioButton"
         Me.PQ2C2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2410,7 +2410,7 @@ Partial Class Form22
         '
         'PQ2C4RadioButton
         '
-        Me.PQ2C4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C4", True))
+        Me.PQ2C4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2C4RadioButton.Location = New System.Drawing.Point(95, 1)
         Me.PQ2C4RadioButton.Name = "PQ2C4RadioButton"
         Me.PQ2C4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2420,7 +2420,7 @@ Partial Class Form22
         '
         'PQ2C3RadioButton
         '
-        Me.PQ2C3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C3", True))
+        Me.PQ2C3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2C3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2C3RadioButton.Location = New System.Drawing.Point(66, 1)
         Me.PQ2C3RadioButton.Name = "PQ2C3RadioButton"
         Me.PQ2C3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2443,7 +2443,7 @@ Partial Class Form22
         '
         'PQ2D1RadioButton
         '
-        Me.PQ2D1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D1", True))
+        Me.PQ2D1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2D1RadioButton.Location = New System.Drawing.Point(8, 1)
         Me.PQ2D1RadioButton.Name = "PQ2D1RadioButton"
         Me.PQ2D1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2453,7 +2453,7 @@ Partial Class Form22
         '
         'PQ2D5RadioButton
         '
-        Me.PQ2D5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D5", True))
+        Me.PQ2D5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2D5RadioButton.Location = New System.Drawing.Point(124, 1)
         Me.PQ2D5RadioButton.Name = "PQ2D5RadioButton"
         Me.PQ2D5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2463,7 +2463,7 @@ Partial Class Form22
         '
         'PQ2D2RadioButton
         '
-        Me.PQ2D2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D2", True))
+        Me.PQ2D2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2D2RadioButton.Location = New System.Drawing.Point(37, 1)
         Me.PQ2D2RadioButton.Name = "PQ2D2RadioButton"
         Me.PQ2D2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2473,7 +2473,7 @@ Partial Class Form22
         '
         'PQ2D4RadioButton
         '
-        Me.PQ2D4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D4", True))
+        Me.PQ2D4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2D4RadioButton.Location = New System.Drawing.Point(95, 1)
         Me.PQ2D4RadioButton.Name = "PQ2D4RadioButton"
         Me.PQ2D4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2483,7 +2483,7 @@ Partial Class Form22
         '
         'PQ2D3RadioButton
         '
-        Me.PQ2D3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D3", True))
+        Me.PQ2D3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2D3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2D3RadioButton.Location = New System.Drawing.Point(66, 1)
         Me.PQ2D3RadioButton.Name = "PQ2D3RadioButton"
         Me.PQ2D3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2506,7 +2506,7 @@ Partial Class Form22
         '
         'PQ2E1RadioButton
         '
-        Me.PQ2E1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E1", True))
+        Me.PQ2E1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2E1RadioButton.Location = New System.Drawing.Point(8, 1)
         Me.PQ2E1RadioButton.Name = "PQ2E1RadioButton"
         Me.PQ2E1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2516,7 +2516,7 @@ Partial Class Form22
         '
         'PQ2E5RadioButton
         '
-        Me.PQ2E5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E5", True))
+        Me.PQ2E5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2E5RadioButton.Location = New System.Drawing.Point(125, 1)
         Me.PQ2E5RadioButton.Name = "PQ2E5RadioButton"
         Me.PQ2E5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2526,7 +2526,7 @@ Partial Class Form22
         '
         'PQ2E2RadioButton
         '
-        Me.PQ2E2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E2", True))
+        Me.PQ2E2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2E2RadioButton.Location = New System.Drawing.Point(37, 1)
         Me.PQ2E2RadioButton.Name = "PQ2E2RadioButton"
         Me.PQ2E2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2536,7 +2536,7 @@ Partial Class Form22
         '
         'PQ2E4RadioButton
         '
-        Me.PQ2E4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E4", True))
+        Me.PQ2E4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2E4RadioButton.Location = New System.Drawing.Point(95, 1)
         Me.PQ2E4RadioButton.Name = "PQ2E4RadioButton"
         Me.PQ2E4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2546,7 +2546,7 @@ Partial Class Form22
         '
         'PQ2E3RadioButton
         '
-        Me.PQ2E3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E3", True))
+        Me.PQ2E3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2E3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2E3RadioButton.Location = New System.Drawing.Point(66, 1)
         Me.PQ2E3RadioButton.Name = "PQ2E3RadioButton"
         Me.PQ2E3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2569,7 +2569,7 @@ Partial Class Form22
         '
         'PQ2B1RadioButton
         '
-        Me.PQ2B1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B1", True))
+        Me.PQ2B1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2B1RadioButton.Location = New System.Drawing.Point(8, 1)
         Me.PQ2B1RadioButton.Name = "PQ2B1RadioButton"
         Me.PQ2B1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2579,7 +2579,7 @@ Partial Class Form22
         '
         'PQ2B5RadioButton
         '
-        Me.PQ2B5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B5", True))
+        Me.PQ2B5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2B5RadioButton.Location = New System.Drawing.Point(124, 1)
         Me.PQ2B5RadioButton.Name = "PQ2B5RadioButton"
         Me.PQ2B5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2589,7 +2589,7 @@ Partial Class Form22
         '
         'PQ2B2RadioButton
         '
-        Me.PQ2B2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B2", True))
+        Me.PQ2B2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2B2RadioButton.Location = New System.Drawing.Point(37, 1)
         Me.PQ2B2RadioButton.Name = "PQ2B2RadioButton"
         Me.PQ2B2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2599,7 +2599,7 @@ Partial Class Form22
         '
         'PQ2B4RadioButton
         '
-        Me.PQ2B4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B4", True))
+        Me.PQ2B4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2B4RadioButton.Location = New System.Drawing.Point(95, 1)
         Me.PQ2B4RadioButton.Name = "PQ2B4RadioButton"
         Me.PQ2B4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2609,7 +2609,7 @@ Partial Class Form22
         '
         'PQ2B3RadioButton
         '
-        Me.PQ2B3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B3", True))
+        Me.PQ2B3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2B3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2B3RadioButton.Location = New System.Drawing.Point(66, 1)
         Me.PQ2B3RadioButton.Name = "PQ2B3RadioButton"
         Me.PQ2B3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2632,7 +2632,7 @@ Partial Class Form22
         '
         'PQ2A1RadioButton
         '
-        Me.PQ2A1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A1", True))
+        Me.PQ2A1RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2A1RadioButton.Location = New System.Drawing.Point(10, 1)
         Me.PQ2A1RadioButton.Name = "PQ2A1RadioButton"
         Me.PQ2A1RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2642,7 +2642,7 @@ Partial Class Form22
         '
         'PQ2A2RadioButton
         '
-        Me.PQ2A2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A2", True))
+        Me.PQ2A2RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2A2RadioButton.Location = New System.Drawing.Point(39, 1)
         Me.PQ2A2RadioButton.Name = "PQ2A2RadioButton"
         Me.PQ2A2RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2652,7 +2652,7 @@ Partial Class Form22
         '
         'PQ2A5RadioButton
         '
-        Me.PQ2A5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A5", True))
+        Me.PQ2A5RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2A5RadioButton.Location = New System.Drawing.Point(126, 1)
         Me.PQ2A5RadioButton.Name = "PQ2A5RadioButton"
         Me.PQ2A5RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2662,7 +2662,7 @@ Partial Class Form22
         '
         'PQ2A3RadioButton
         '
-        Me.PQ2A3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A3", True))
+        Me.PQ2A3RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2A3RadioButton.Location = New System.Drawing.Point(68, 1)
         Me.PQ2A3RadioButton.Name = "PQ2A3RadioButton"
         Me.PQ2A3RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2672,7 +2672,7 @@ Partial Class Form22
         '
         'PQ2A4RadioButton
         '
-        Me.PQ2A4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A4", True))
+        Me.PQ2A4RadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "PQ2A4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.PQ2A4RadioButton.Location = New System.Drawing.Point(97, 1)
         Me.PQ2A4RadioButton.Name = "PQ2A4RadioButton"
         Me.PQ2A4RadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2816,7 +2816,7 @@ Partial Class Form22
         '
         'TF2TRadioButton
         '
-        Me.TF2TRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF2T", True))
+        Me.TF2TRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF2T", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TF2TRadioButton.Location = New System.Drawing.Point(10, 2)
         Me.TF2TRadioButton.Name = "TF2TRadioButton"
         Me.TF2TRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2826,7 +2826,7 @@ Partial Class Form22
         '
         'TF2FRadioButton
         '
-        Me.TF2FRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF2F", True))
+        Me.TF2FRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF2F", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TF2FRadioButton.Location = New System.Drawing.Point(53, 2)
         Me.TF2FRadioButton.Name = "TF2FRadioButton"
         Me.TF2FRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2846,7 +2846,7 @@ Partial Class Form22
         '
         'TF4TRadioButton
         '
-        Me.TF4TRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF4T", True))
+        Me.TF4TRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF4T", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TF4TRadioButton.Location = New System.Drawing.Point(10, 2)
         Me.TF4TRadioButton.Name = "TF4TRadioButton"
         Me.TF4TRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2856,7 +2856,7 @@ Partial Class Form22
         '
         'TF4FRadioButton
         '
-        Me.TF4FRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF4F", True))
+        Me.TF4FRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF4F", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TF4FRadioButton.Location = New System.Drawing.Point(53, 1)
         Me.TF4FRadioButton.Name = "TF4FRadioButton"
         Me.TF4FRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2876,7 +2876,7 @@ Partial Class Form22
         '
         'TF3TRadioButton
         '
-        Me.TF3TRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF3T", True))
+        Me.TF3TRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF3T", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TF3TRadioButton.Location = New System.Drawing.Point(10, 1)
         Me.TF3TRadioButton.Name = "TF3TRadioButton"
         Me.TF3TRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2886,7 +2886,7 @@ Partial Class Form22
         '
         'TF3FRadioButton
         '
-        Me.TF3FRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF3F", True))
+        Me.TF3FRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF3F", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TF3FRadioButton.Location = New System.Drawing.Point(53, 2)
         Me.TF3FRadioButton.Name = "TF3FRadioButton"
         Me.TF3FRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2906,7 +2906,7 @@ Partial Class Form22
         '
         'TF5TRadioButton
         '
-        Me.TF5TRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF5T", True))
+        Me.TF5TRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF5T", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TF5TRadioButton.Location = New System.Drawing.Point(10, 1)
         Me.TF5TRadioButton.Name = "TF5TRadioButton"
         Me.TF5TRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2916,7 +2916,7 @@ Partial Class Form22
         '
         'TF5FRadioButton
         '
-        Me.TF5FRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF5F", True))
+        Me.TF5FRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF5F", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TF5FRadioButton.Location = New System.Drawing.Point(53, 1)
         Me.TF5FRadioButton.Name = "TF5FRadioButton"
         Me.TF5FRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2936,7 +2936,7 @@ Partial Class Form22
         '
         'TF1TRadioButton
         '
-        Me.TF1TRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF1T", True))
+        Me.TF1TRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF1T", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TF1TRadioButton.Location = New System.Drawing.Point(10, 2)
         Me.TF1TRadioButton.Name = "TF1TRadioButton"
         Me.TF1TRadioButton.Size = New System.Drawing.Size(23, 21)
@@ -2946,7 +2946,7 @@ Partial Class Form22
         '
         'TF1FRadioButton
         '
-        Me.TF1FRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF1F", True))
+        Me.TF1FRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Right_Scanning_AnswersBindingSource, "TF1F", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.TF1FRadioButton.Location = New System.Drawing.Point(53, 2)
         Me.TF1FRadioButton.Name = "TF1FRadioButton"
         Me.TF1FRadioButton.Size = New System.Drawing.Size(23, 21)

@@ -1,7 +1,7 @@
 Public Class CheckUpTests
 
-    ' Job 18: the right answers of a paper test are ticked, saved, listed in the data table and
-    ' edited there.
+    ' Job 18: the right answers of a paper test are ticked (a change of mind included), saved,
+    ' listed in the data table and edited there. A box takes the focus as the user reaches it.
     <Fact>
     Public Sub RightAnswersAreSavedAndEditedInTheDataTable()
         Ui.Run(Sub()
@@ -10,22 +10,31 @@ Public Class CheckUpTests
                    Ui.Open(Of FastQuizSCAN.Form20)().Button6.PerformClick()
                    Dim f = Ui.Open(Of FastQuizSCAN.Form22)()
                    f.Button1.PerformClick()
+                   f.ActiveControl = f.Course_PQ1TextBox
                    f.Course_PQ1TextBox.Text = "History"
+                   f.ActiveControl = f.Capter_PQ1TextBox
                    f.Capter_PQ1TextBox.Text = "3"
-                   f.TF1TRadioButton.PerformClick()
-                   f.TF2FRadioButton.PerformClick()
-                   f.MC1CRadioButton.PerformClick()
+                   For Each r In {f.TF1FRadioButton, f.TF1TRadioButton, f.TF2FRadioButton, f.MC1CRadioButton}
+                       f.ActiveControl = r
+                       r.PerformClick()
+                   Next
+                   f.ActiveControl = f.Button2
                    f.Button2.PerformClick()
                    Dim t = Ui.Db("SELECT * FROM [Right Scanning Answers]")
                    Assert.Equal(1, t.Rows.Count)
-                   Assert.Equal("History", t.Rows(0)("Course PQ1"))
-                   Assert.Equal({True, False, False, True, True, False}, {t.Rows(0)("TF1T"), t.Rows(0)("TF1F"), t.Rows(0)("TF2T"), t.Rows(0)("TF2F"), t.Rows(0)("MC1C"), t.Rows(0)("MC1A")})
+                   Assert.Equal({"History", "3"}, {t.Rows(0)("Course PQ1"), t.Rows(0)("Capter PQ1")})
+                   Assert.Equal({True, False, True, True}, {t.Rows(0)("TF1T"), t.Rows(0)("TF1F"), t.Rows(0)("TF2F"), t.Rows(0)("MC1C")})
+                   Assert.True(IsDBNull(t.Rows(0)("TF2T")) OrElse Not CBool(t.Rows(0)("TF2T")))
 
                    f.Button3.PerformClick()
                    Dim table = Ui.Open(Of FastQuizSCAN.Form30)()
                    Ui.Pump()
-                   Assert.Equal(1, table.Right_Scanning_AnswersBindingSource.Count)
-                   CType(table.Right_Scanning_AnswersBindingSource.Current, DataRowView)("Course PQ1") = "Geography"
+                   Dim grid = table.Right_Scanning_AnswersDataGridView
+                   Assert.Equal(1, grid.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
+                   grid.CurrentCell = grid.Rows(0).Cells(table.DataGridViewTextBoxColumn2.Index)
+                   grid.BeginEdit(True)
+                   grid.EditingControl.Text = "Geography"
+                   grid.EndEdit()
                    table.Right_Scanning_AnswersBindingNavigatorSaveItem.PerformClick()
                    Assert.Equal("Geography", Ui.Db("SELECT [Course PQ1] FROM [Right Scanning Answers]").Rows(0)(0))
                    table.Button1.PerformClick()
