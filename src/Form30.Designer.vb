@@ -329,6 +329,7 @@ Partial Class Form30
         '
         'Right_Scanning_AnswersDataGridView
         '
+        Me.Right_Scanning_AnswersDataGridView.AllowUserToAddRows = False
         Me.Right_Scanning_AnswersDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)

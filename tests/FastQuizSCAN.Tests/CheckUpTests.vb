@@ -30,7 +30,7 @@ Public Class CheckUpTests
                    Dim table = Ui.Open(Of FastQuizSCAN.Form30)()
                    Ui.Pump()
                    Dim grid = table.Right_Scanning_AnswersDataGridView
-                   Assert.Equal(1, grid.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
+                   Assert.Equal(1, grid.Rows.Count)
                    grid.CurrentCell = grid.Rows(0).Cells(table.DataGridViewTextBoxColumn2.Index)
                    grid.BeginEdit(True)
                    grid.EditingControl.Text = "Geography"
@@ -75,9 +75,9 @@ Public Class CheckUpTests
                    Dim r = t.Rows(0)
                    Assert.Equal({"7", "Papadaki", "Maria", "History", "3"}, {CStr(r("Κωδικός μαθητή")), r("Επώνυμο"), r("Όνομα"), r("Ενότητα"), r("Ομάδα")})
                    Assert.Equal(DateTime.Today, CDate(r("Ημερομηνία")).Date)
-                   Assert.Equal({80L, 60L}, {r("Σωστό-Λάθος"), r("Επιλογή σωστού")})
+                   Assert.Equal({80L, 60L}, {CLng(r("Σωστό-Λάθος")), CLng(r("Επιλογή σωστού"))})
                    Assert.True(IsDBNull(r("Αντιστοίχηση")) AndAlso IsDBNull(r("Φωτοκουίζ 1")))
-                   Assert.Equal({70.0, 14.0}, {r("Total Score %"), r("Total Score 20")})
+                   Assert.Equal({70.0, 14.0}, {CDbl(r("Total Score %")), CDbl(r("Total Score 20"))})
                    Assert.Equal("70", f.Total_Score__Label1.Text)
                End Sub)
     End Sub
@@ -93,7 +93,7 @@ Public Class CheckUpTests
                        f.Button1.PerformClick()
                    End Using
                    Dim t = Ui.Db("SELECT [Σωστό-Λάθος] FROM [Εισαγωγή εξέτασης] ORDER BY [Κωδικός εξέτασης]")
-                   Assert.Equal({100L, 80L}, t.Rows.Cast(Of DataRow)().Select(Function(x) x(0)).ToArray())
+                   Assert.Equal({100L, 80L}, t.Rows.Cast(Of DataRow)().Select(Function(x) CLng(x(0))).ToArray())
                End Sub)
     End Sub
 
