@@ -307,8 +307,7 @@ Partial Public Class Form21
 
         ' The new exam row, a child of the student found, takes the scores of the kinds the test
         ' holds; the bound labels show them.
-        Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
-        Dim exam As DataRowView = CType(Me.Εισαγωγή_εξέτασηςBindingSource.Current, DataRowView)
+        Dim exam As DataRowView = CType(Me.Εισαγωγή_εξέτασηςBindingSource.AddNew(), DataRowView)
         exam("Ημερομηνία") = ΗμερομηνίαDateTimePicker.Value
         exam("Επώνυμο") = ΕπώνυμοLabel1.Text
         exam("Όνομα") = ΌνομαLabel1.Text
