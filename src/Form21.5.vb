@@ -321,6 +321,7 @@ Partial Public Class Form21
         If numex6 = 1 Then exam("Σωστό-Λάθος") = sumtrf
         exam("Total Score %") = totsum
         exam("Total Score 20") = totsum20
+        exam.EndEdit()
         Εισαγωγή_εξέτασηςBindingNavigatorSaveItem_Click(sender, e)
         Button3.Enabled = True
     End Sub
