@@ -85,6 +85,8 @@ Partial Public Class Form21
         sumtrnbA = trnb0A & trnb1A & trnb2A & trnb3A & trnb4A & trnb5A & trnb6A & trnb7A & trnb8A & trnb9A
         stunb = sumfrnb & sumsenb & sumtrnb
         exenb = sumfrnbA & sumsenbA & sumtrnbA
+        Label1.Text = stunb
+        Label2.Text = exenb
 
         ' The answer bubbles, in the order the form lays them out.
         col60 = Marked(pic60)

@@ -4,9 +4,9 @@ Partial Class Form21
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart7()
         Me.TableLayoutPanel6.Controls.Add(Me.TableLayoutPanel26, 0, 1)
-        Me.TableLayoutPanel6.Controls.Add(Me.TableLayoutPanel22, 0, 2)
+        Me.TableLayoutPanel6.Controls.Add(Me.TableLayoutPanel22, 1, 2)
         Me.TableLayoutPanel6.Controls.Add(Me.TableLayoutPanel21, 0, 2)
-        Me.TableLayoutPanel6.Controls.Add(Me.TableLayoutPanel20, 0, 2)
+        Me.TableLayoutPanel6.Controls.Add(Me.TableLayoutPanel20, 2, 2)
         Me.TableLayoutPanel6.Controls.Add(Me.TableLayoutPanel19, 0, 0)
         Me.TableLayoutPanel6.Controls.Add(Me.TableLayoutPanel23, 1, 0)
         Me.TableLayoutPanel6.Controls.Add(Me.TableLayoutPanel24, 2, 0)
