@@ -104,6 +104,10 @@ Public Class CheckUpTests
                    Using Sheet(f, Numbers(f))
                        f.Button1.PerformClick()
                    End Using
+                   ' The dialog starts on the Desktop; where that is missing, Mono's dialog opens the last
+                   ' folder used and, if that holds pictures, deadlocks making their thumbnails when the
+                   ' answer comes at once.
+                   Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
                    Ui.FileAnswers.Enqueue(Path.Combine(Ui.Folder, "sheet.png"))
                    f.Button3.PerformClick()
                    Using png = Image.FromFile(Path.Combine(Ui.Folder, "sheet.png"))
