@@ -54,7 +54,7 @@ Partial Public Class Form12
     ''' choice so the student starts fresh. A failed load is only reported, and the reset below
     ''' still runs.
     ''' </summary>
-    Private Sub Επιλογή_ενότητας_ομάδαςToolStripButton_Click_1(sender As Object, e As EventArgs)
+    Private Sub Επιλογή_ενότητας_ομάδαςToolStripButton_Click_1(sender As Object, e As EventArgs) Handles Επιλογή_ενότητας_ομάδαςToolStripButton.Click
         Try
             Me.Ασκήσεις_επιλογής_του_σωστούTableAdapter.Επιλογή_ενότητας_ομάδας(Me._MyDatabase_2DataSet.Ασκήσεις_επιλογής_του_σωστού, ΕνότηταToolStripTextBox.Text, ΟμάδαToolStripTextBox.Text)
         Catch ex As Exception
@@ -146,7 +146,7 @@ Partial Public Class Form12
     ''' Starts a new exam record. It commits the current state, adds a blank row for the next
     ''' student, hides the answer key and clears all answers.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         ' Validate runs first so that an edit still in a text box reaches its binding before the
         ' new row is added.
@@ -224,7 +224,7 @@ Partial Public Class Form12
         Me.AutoScrollPosition = New System.Drawing.Point(0, 0)
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         ' The checks run in this order and stop at the first failure. Nothing is scored or saved
         ' until the student's details are filled in and all five questions have an answer.
@@ -394,14 +394,14 @@ RadioButton23.Checked Or RadioButton24.Checked Or RadioButton25.Checked) Then
     End Sub
 
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' Label3 keeps the starting time and Label2 the running display. Both take the new value
         ' so that a reset returns to it.
         xrm = InputBox("Change Time:", "Introduction New Time", Label2.Text)
         Label3.Text = xrm
         Label2.Text = xrm
     End Sub
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
         ' xrm is Nothing until a time has been entered, and VB compares Nothing as equal to "", so
         ' the first start asks for a time. After the prompt the timer is not started and the
@@ -455,7 +455,7 @@ RadioButton23.Checked Or RadioButton24.Checked Or RadioButton25.Checked) Then
 
     End Sub
 
-    Private Sub Form12_Close(sender As Object, e As EventArgs)
+    Private Sub Form12_Close(sender As Object, e As EventArgs) Handles MyBase.FormClosed
         Timer1.Enabled = False
     End Sub
 

@@ -73,10 +73,9 @@ Partial Public Class Form12
     Friend WithEvents RadioButton21 As System.Windows.Forms.RadioButton
 
     ''' <summary>
-    ''' With no Handles clause, this runs only if it is attached to the form's Load event with
-    ''' AddHandler. Renaming it breaks no designer wiring.
+    ''' Runs on the form's Load event: fills both tables, hides the answer key and sets the timer.
     ''' </summary>
-    Private Sub Form12_Load(sender As Object, e As EventArgs)
+    Private Sub Form12_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
         Ασκήσεις_επιλογής_του_σωστούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_επιλογής_του_σωστού)
 
