@@ -721,7 +721,7 @@ Partial Class Form12
         'Έλεγχος_1αCheckBox
         '
         Me.Έλεγχος_1αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1α", True))
+        Me.Έλεγχος_1αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1α", True))
         Me.Έλεγχος_1αCheckBox.Location = New System.Drawing.Point(509, 379)
         Me.Έλεγχος_1αCheckBox.Name = "Έλεγχος_1αCheckBox"
         Me.Έλεγχος_1αCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -731,7 +731,7 @@ Partial Class Form12
         'Έλεγχος_1βCheckBox
         '
         Me.Έλεγχος_1βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1β", True))
+        Me.Έλεγχος_1βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1β", True))
         Me.Έλεγχος_1βCheckBox.Location = New System.Drawing.Point(509, 435)
         Me.Έλεγχος_1βCheckBox.Name = "Έλεγχος_1βCheckBox"
         Me.Έλεγχος_1βCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -741,7 +741,7 @@ Partial Class Form12
         'Έλεγχος_1γCheckBox
         '
         Me.Έλεγχος_1γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1γ", True))
+        Me.Έλεγχος_1γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1γ", True))
         Me.Έλεγχος_1γCheckBox.Location = New System.Drawing.Point(509, 491)
         Me.Έλεγχος_1γCheckBox.Name = "Έλεγχος_1γCheckBox"
         Me.Έλεγχος_1γCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -751,7 +751,7 @@ Partial Class Form12
         'Έλεγχος_1δCheckBox
         '
         Me.Έλεγχος_1δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1δ", True))
+        Me.Έλεγχος_1δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1δ", True))
         Me.Έλεγχος_1δCheckBox.Location = New System.Drawing.Point(509, 547)
         Me.Έλεγχος_1δCheckBox.Name = "Έλεγχος_1δCheckBox"
         Me.Έλεγχος_1δCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -761,7 +761,7 @@ Partial Class Form12
         'Έλεγχος_2αCheckBox
         '
         Me.Έλεγχος_2αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2α", True))
+        Me.Έλεγχος_2αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2α", True))
         Me.Έλεγχος_2αCheckBox.Location = New System.Drawing.Point(512, 781)
         Me.Έλεγχος_2αCheckBox.Name = "Έλεγχος_2αCheckBox"
         Me.Έλεγχος_2αCheckBox.Size = New System.Drawing.Size(107, 24)
@@ -771,7 +771,7 @@ Partial Class Form12
         'Έλεγχος_2βCheckBox
         '
         Me.Έλεγχος_2βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2β", True))
+        Me.Έλεγχος_2βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2β", True))
         Me.Έλεγχος_2βCheckBox.Location = New System.Drawing.Point(512, 837)
         Me.Έλεγχος_2βCheckBox.Name = "Έλεγχος_2βCheckBox"
         Me.Έλεγχος_2βCheckBox.Size = New System.Drawing.Size(107, 24)
@@ -781,7 +781,7 @@ Partial Class Form12
         'Έλεγχος_2γCheckBox
         '
         Me.Έλεγχος_2γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2γ", True))
+        Me.Έλεγχος_2γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2γ", True))
         Me.Έλεγχος_2γCheckBox.Location = New System.Drawing.Point(512, 893)
         Me.Έλεγχος_2γCheckBox.Name = "Έλεγχος_2γCheckBox"
         Me.Έλεγχος_2γCheckBox.Size = New System.Drawing.Size(107, 24)
@@ -791,7 +791,7 @@ Partial Class Form12
         'Έλεγχος_2δCheckBox
         '
         Me.Έλεγχος_2δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2δ", True))
+        Me.Έλεγχος_2δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2δ", True))
         Me.Έλεγχος_2δCheckBox.Location = New System.Drawing.Point(512, 949)
         Me.Έλεγχος_2δCheckBox.Name = "Έλεγχος_2δCheckBox"
         Me.Έλεγχος_2δCheckBox.Size = New System.Drawing.Size(107, 24)
@@ -801,7 +801,7 @@ Partial Class Form12
         'Έλεγχος_3αCheckBox
         '
         Me.Έλεγχος_3αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3α", True))
+        Me.Έλεγχος_3αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3α", True))
         Me.Έλεγχος_3αCheckBox.Location = New System.Drawing.Point(507, 1174)
         Me.Έλεγχος_3αCheckBox.Name = "Έλεγχος_3αCheckBox"
         Me.Έλεγχος_3αCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -811,7 +811,7 @@ Partial Class Form12
         'Έλεγχος_3βCheckBox
         '
         Me.Έλεγχος_3βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3β", True))
+        Me.Έλεγχος_3βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3β", True))
         Me.Έλεγχος_3βCheckBox.Location = New System.Drawing.Point(507, 1230)
         Me.Έλεγχος_3βCheckBox.Name = "Έλεγχος_3βCheckBox"
         Me.Έλεγχος_3βCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -821,7 +821,7 @@ Partial Class Form12
         'Έλεγχος_3γCheckBox
         '
         Me.Έλεγχος_3γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3γ", True))
+        Me.Έλεγχος_3γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3γ", True))
         Me.Έλεγχος_3γCheckBox.Location = New System.Drawing.Point(507, 1286)
         Me.Έλεγχος_3γCheckBox.Name = "Έλεγχος_3γCheckBox"
         Me.Έλεγχος_3γCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -831,7 +831,7 @@ Partial Class Form12
         'Έλεγχος_3δCheckBox
         '
         Me.Έλεγχος_3δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3δ", True))
+        Me.Έλεγχος_3δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3δ", True))
         Me.Έλεγχος_3δCheckBox.Location = New System.Drawing.Point(507, 1342)
         Me.Έλεγχος_3δCheckBox.Name = "Έλεγχος_3δCheckBox"
         Me.Έλεγχος_3δCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -841,7 +841,7 @@ Partial Class Form12
         'Έλεγχος_4αCheckBox
         '
         Me.Έλεγχος_4αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4α", True))
+        Me.Έλεγχος_4αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4α", True))
         Me.Έλεγχος_4αCheckBox.Location = New System.Drawing.Point(512, 1577)
         Me.Έλεγχος_4αCheckBox.Name = "Έλεγχος_4αCheckBox"
         Me.Έλεγχος_4αCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -851,7 +851,7 @@ Partial Class Form12
         'Έλεγχος_4βCheckBox
         '
         Me.Έλεγχος_4βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4β", True))
+        Me.Έλεγχος_4βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4β", True))
         Me.Έλεγχος_4βCheckBox.Location = New System.Drawing.Point(512, 1633)
         Me.Έλεγχος_4βCheckBox.Name = "Έλεγχος_4βCheckBox"
         Me.Έλεγχος_4βCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -861,7 +861,7 @@ Partial Class Form12
         'Έλεγχος_4γCheckBox
         '
         Me.Έλεγχος_4γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4γ", True))
+        Me.Έλεγχος_4γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4γ", True))
         Me.Έλεγχος_4γCheckBox.Location = New System.Drawing.Point(512, 1689)
         Me.Έλεγχος_4γCheckBox.Name = "Έλεγχος_4γCheckBox"
         Me.Έλεγχος_4γCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -871,7 +871,7 @@ Partial Class Form12
         'Έλεγχος_4δCheckBox
         '
         Me.Έλεγχος_4δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4δ", True))
+        Me.Έλεγχος_4δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4δ", True))
         Me.Έλεγχος_4δCheckBox.Location = New System.Drawing.Point(512, 1745)
         Me.Έλεγχος_4δCheckBox.Name = "Έλεγχος_4δCheckBox"
         Me.Έλεγχος_4δCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1458,7 +1458,7 @@ Partial Class Form12
         Me.Επιλογή_σωστούLabel2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Επιλογή_σωστούLabel2.BackColor = System.Drawing.SystemColors.Control
         Me.Επιλογή_σωστούLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Επιλογή_σωστούLabel2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Επιλογή σωστού", True))
+        Me.Επιλογή_σωστούLabel2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Επιλογή σωστού", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Επιλογή_σωστούLabel2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Επιλογή_σωστούLabel2.ForeColor = System.Drawing.Color.Red
         Me.Επιλογή_σωστούLabel2.Location = New System.Drawing.Point(1082, 214)
@@ -1736,7 +1736,7 @@ Partial Class Form12
         Me.ΕνότηταLabel3.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ΕνότηταLabel3.BackColor = System.Drawing.Color.Transparent
         Me.ΕνότηταLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ΕνότηταLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ενότητα", True))
+        Me.ΕνότηταLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ενότητα", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ΕνότηταLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΕνότηταLabel3.ForeColor = System.Drawing.Color.Maroon
         Me.ΕνότηταLabel3.Location = New System.Drawing.Point(1071, 145)
@@ -1762,7 +1762,7 @@ Partial Class Form12
         Me.ΟμάδαLabel3.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ΟμάδαLabel3.BackColor = System.Drawing.Color.Transparent
         Me.ΟμάδαLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ΟμάδαLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ομάδα", True))
+        Me.ΟμάδαLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ομάδα", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ΟμάδαLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΟμάδαLabel3.ForeColor = System.Drawing.Color.Maroon
         Me.ΟμάδαLabel3.Location = New System.Drawing.Point(1071, 176)
@@ -1784,7 +1784,7 @@ Partial Class Form12
         'Έλεγχος_1εCheckBox
         '
         Me.Έλεγχος_1εCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1ε", True))
+        Me.Έλεγχος_1εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1ε", True))
         Me.Έλεγχος_1εCheckBox.Location = New System.Drawing.Point(509, 603)
         Me.Έλεγχος_1εCheckBox.Name = "Έλεγχος_1εCheckBox"
         Me.Έλεγχος_1εCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1805,7 +1805,7 @@ Partial Class Form12
         'Έλεγχος_2εCheckBox
         '
         Me.Έλεγχος_2εCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2ε", True))
+        Me.Έλεγχος_2εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2ε", True))
         Me.Έλεγχος_2εCheckBox.Location = New System.Drawing.Point(512, 1009)
         Me.Έλεγχος_2εCheckBox.Name = "Έλεγχος_2εCheckBox"
         Me.Έλεγχος_2εCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1826,7 +1826,7 @@ Partial Class Form12
         'Έλεγχος_3εCheckBox
         '
         Me.Έλεγχος_3εCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3ε", True))
+        Me.Έλεγχος_3εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3ε", True))
         Me.Έλεγχος_3εCheckBox.Location = New System.Drawing.Point(507, 1396)
         Me.Έλεγχος_3εCheckBox.Name = "Έλεγχος_3εCheckBox"
         Me.Έλεγχος_3εCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1847,7 +1847,7 @@ Partial Class Form12
         'Έλεγχος_4εCheckBox
         '
         Me.Έλεγχος_4εCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4ε", True))
+        Me.Έλεγχος_4εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4ε", True))
         Me.Έλεγχος_4εCheckBox.Location = New System.Drawing.Point(512, 1798)
         Me.Έλεγχος_4εCheckBox.Name = "Έλεγχος_4εCheckBox"
         Me.Έλεγχος_4εCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1925,7 +1925,7 @@ Partial Class Form12
         'Έλεγχος_5αCheckBox
         '
         Me.Έλεγχος_5αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_5αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5α", True))
+        Me.Έλεγχος_5αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5α", True))
         Me.Έλεγχος_5αCheckBox.Location = New System.Drawing.Point(512, 1955)
         Me.Έλεγχος_5αCheckBox.Name = "Έλεγχος_5αCheckBox"
         Me.Έλεγχος_5αCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1935,7 +1935,7 @@ Partial Class Form12
         'Έλεγχος_5β_CheckBox
         '
         Me.Έλεγχος_5β_CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_5β_CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5β ", True))
+        Me.Έλεγχος_5β_CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5β ", True))
         Me.Έλεγχος_5β_CheckBox.Location = New System.Drawing.Point(512, 2008)
         Me.Έλεγχος_5β_CheckBox.Name = "Έλεγχος_5β_CheckBox"
         Me.Έλεγχος_5β_CheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1945,7 +1945,7 @@ Partial Class Form12
         'Έλεγχος_5γCheckBox
         '
         Me.Έλεγχος_5γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_5γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5γ", True))
+        Me.Έλεγχος_5γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5γ", True))
         Me.Έλεγχος_5γCheckBox.Location = New System.Drawing.Point(512, 2065)
         Me.Έλεγχος_5γCheckBox.Name = "Έλεγχος_5γCheckBox"
         Me.Έλεγχος_5γCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1955,7 +1955,7 @@ Partial Class Form12
         'Έλεγχος_5δCheckBox
         '
         Me.Έλεγχος_5δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_5δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5δ", True))
+        Me.Έλεγχος_5δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5δ", True))
         Me.Έλεγχος_5δCheckBox.Location = New System.Drawing.Point(512, 2118)
         Me.Έλεγχος_5δCheckBox.Name = "Έλεγχος_5δCheckBox"
         Me.Έλεγχος_5δCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1965,7 +1965,7 @@ Partial Class Form12
         'Έλεγχος_5εCheckBox
         '
         Me.Έλεγχος_5εCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_5εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5ε", True))
+        Me.Έλεγχος_5εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5ε", True))
         Me.Έλεγχος_5εCheckBox.Location = New System.Drawing.Point(512, 2171)
         Me.Έλεγχος_5εCheckBox.Name = "Έλεγχος_5εCheckBox"
         Me.Έλεγχος_5εCheckBox.Size = New System.Drawing.Size(104, 24)

@@ -988,7 +988,7 @@ Partial Class Form14
         'Συμπλήρωση_κενούLabel1
         '
         Me.Συμπλήρωση_κενούLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Συμπλήρωση_κενούLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Συμπλήρωση κενού", True))
+        Me.Συμπλήρωση_κενούLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Συμπλήρωση κενού", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Συμπλήρωση_κενούLabel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Συμπλήρωση_κενούLabel1.Location = New System.Drawing.Point(1099, 139)
         Me.Συμπλήρωση_κενούLabel1.Name = "Συμπλήρωση_κενούLabel1"
@@ -1163,7 +1163,7 @@ Partial Class Form14
         Me.ΕνότηταLabel3.BackColor = System.Drawing.Color.Transparent
         Me.ΕνότηταLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.ΕνότηταLabel3, 2)
-        Me.ΕνότηταLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ενότητα", True))
+        Me.ΕνότηταLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ενότητα", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ΕνότηταLabel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ΕνότηταLabel3.Location = New System.Drawing.Point(1099, 55)
         Me.ΕνότηταLabel3.Name = "ΕνότηταLabel3"
@@ -1185,7 +1185,7 @@ Partial Class Form14
         Me.ΟμάδαLabel3.BackColor = System.Drawing.Color.Transparent
         Me.ΟμάδαLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.ΟμάδαLabel3, 2)
-        Me.ΟμάδαLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ομάδα", True))
+        Me.ΟμάδαLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ομάδα", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ΟμάδαLabel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ΟμάδαLabel3.Location = New System.Drawing.Point(1099, 83)
         Me.ΟμάδαLabel3.Name = "ΟμάδαLabel3"

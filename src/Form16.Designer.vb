@@ -1051,7 +1051,7 @@ Partial Class Form16
         'Φωτοκουίζ_1Label1
         '
         Me.Φωτοκουίζ_1Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Φωτοκουίζ_1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Φωτοκουίζ 1", True))
+        Me.Φωτοκουίζ_1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Φωτοκουίζ 1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Φωτοκουίζ_1Label1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτοκουίζ_1Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Φωτοκουίζ_1Label1.ForeColor = System.Drawing.Color.Red
@@ -1076,7 +1076,7 @@ Partial Class Form16
         'ΕνότηταLabel3
         '
         Me.ΕνότηταLabel3.BackColor = System.Drawing.Color.Transparent
-        Me.ΕνότηταLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ενότητα", True))
+        Me.ΕνότηταLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ενότητα", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ΕνότηταLabel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ΕνότηταLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΕνότηταLabel3.ForeColor = System.Drawing.Color.Yellow
@@ -1101,7 +1101,7 @@ Partial Class Form16
         'ΟμάδαLabel3
         '
         Me.ΟμάδαLabel3.BackColor = System.Drawing.Color.Transparent
-        Me.ΟμάδαLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ομάδα", True))
+        Me.ΟμάδαLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ομάδα", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ΟμάδαLabel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ΟμάδαLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΟμάδαLabel3.ForeColor = System.Drawing.Color.Yellow

@@ -931,7 +931,7 @@ Partial Class Form18
         '
         Me.Φωτοκουίζ_2Label1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Φωτοκουίζ_2Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Φωτοκουίζ_2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Φωτοκουίζ 2", True))
+        Me.Φωτοκουίζ_2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Φωτοκουίζ 2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Φωτοκουίζ_2Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Φωτοκουίζ_2Label1.ForeColor = System.Drawing.Color.Red
         Me.Φωτοκουίζ_2Label1.Location = New System.Drawing.Point(1142, 198)
@@ -1104,7 +1104,7 @@ Partial Class Form18
         '
         Me.ΕνότηταLabel3.BackColor = System.Drawing.Color.Transparent
         Me.ΕνότηταLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ΕνότηταLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ενότητα", True))
+        Me.ΕνότηταLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ενότητα", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ΕνότηταLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΕνότηταLabel3.ForeColor = System.Drawing.Color.DarkRed
         Me.ΕνότηταLabel3.Location = New System.Drawing.Point(355, 456)
@@ -1128,7 +1128,7 @@ Partial Class Form18
         '
         Me.ΟμάδαLabel3.BackColor = System.Drawing.Color.Transparent
         Me.ΟμάδαLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ΟμάδαLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ομάδα", True))
+        Me.ΟμάδαLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ομάδα", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ΟμάδαLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΟμάδαLabel3.ForeColor = System.Drawing.Color.DarkRed
         Me.ΟμάδαLabel3.Location = New System.Drawing.Point(355, 487)

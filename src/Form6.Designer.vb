@@ -905,7 +905,7 @@ Partial Class Form6
         '
         Me.Απάντηση_1CheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Απάντηση_1CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 1", True))
+        Me.Απάντηση_1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 1", True))
         Me.Απάντηση_1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Απάντηση_1CheckBox.ForeColor = System.Drawing.Color.Red
         Me.Απάντηση_1CheckBox.Location = New System.Drawing.Point(1106, 324)
@@ -931,7 +931,7 @@ Partial Class Form6
         '
         Me.Απάντηση_2CheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Απάντηση_2CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 2", True))
+        Me.Απάντηση_2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 2", True))
         Me.Απάντηση_2CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Απάντηση_2CheckBox.ForeColor = System.Drawing.Color.Red
         Me.Απάντηση_2CheckBox.Location = New System.Drawing.Point(1106, 415)
@@ -957,7 +957,7 @@ Partial Class Form6
         '
         Me.Απάντηση_3CheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Απάντηση_3CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 3", True))
+        Me.Απάντηση_3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 3", True))
         Me.Απάντηση_3CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Απάντηση_3CheckBox.ForeColor = System.Drawing.Color.Red
         Me.Απάντηση_3CheckBox.Location = New System.Drawing.Point(1108, 504)
@@ -983,7 +983,7 @@ Partial Class Form6
         '
         Me.Απάντηση_4CheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Απάντηση_4CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 4", True))
+        Me.Απάντηση_4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 4", True))
         Me.Απάντηση_4CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Απάντηση_4CheckBox.ForeColor = System.Drawing.Color.Red
         Me.Απάντηση_4CheckBox.Location = New System.Drawing.Point(1108, 591)
@@ -1044,7 +1044,7 @@ Partial Class Form6
         '
         Me.Σωστό_ΛάθοςLabel2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Σωστό_ΛάθοςLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Σωστό_ΛάθοςLabel2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Σωστό-Λάθος", True))
+        Me.Σωστό_ΛάθοςLabel2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Σωστό-Λάθος", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Σωστό_ΛάθοςLabel2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Σωστό_ΛάθοςLabel2.ForeColor = System.Drawing.Color.Red
         Me.Σωστό_ΛάθοςLabel2.Location = New System.Drawing.Point(1038, 220)
@@ -1142,7 +1142,7 @@ Partial Class Form6
         Me.ΕνότηταLabel3.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ΕνότηταLabel3.BackColor = System.Drawing.Color.Transparent
         Me.ΕνότηταLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ΕνότηταLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ενότητα", True))
+        Me.ΕνότηταLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ενότητα", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ΕνότηταLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΕνότηταLabel3.ForeColor = System.Drawing.Color.Gold
         Me.ΕνότηταLabel3.Location = New System.Drawing.Point(1035, 148)
@@ -1168,7 +1168,7 @@ Partial Class Form6
         Me.ΟμάδαLabel3.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ΟμάδαLabel3.BackColor = System.Drawing.Color.Transparent
         Me.ΟμάδαLabel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ΟμάδαLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ομάδα", True))
+        Me.ΟμάδαLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_εξέτασηςBindingSource, "Ομάδα", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ΟμάδαLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΟμάδαLabel3.ForeColor = System.Drawing.Color.Gold
         Me.ΟμάδαLabel3.Location = New System.Drawing.Point(1035, 182)
@@ -1237,7 +1237,7 @@ Partial Class Form6
         '
         Me.Απάντηση_5CheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Απάντηση_5CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 5", True))
+        Me.Απάντηση_5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 5", True))
         Me.Απάντηση_5CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Απάντηση_5CheckBox.ForeColor = System.Drawing.Color.Red
         Me.Απάντηση_5CheckBox.Location = New System.Drawing.Point(1108, 683)
