@@ -1,0 +1,126 @@
+Public Class StudentsTests
+
+    Private Const StudentsExport = "C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx"
+    Private Const GeneralExport = "C:\Export Excel Filles\Fast Quiz\General Scoring Table\General Scoring Table.xlsx"
+    Private Const AnalyticalExport = "C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table\Analytical Scoring Table.xlsx"
+
+    Private Shared Sub NewStudent(ByVal f As FastQuizSCAN.Form7, ByVal id As String, ByVal surname As String, ByVal name As String, ByVal klass As String)
+        f.Button2.PerformClick()
+        f.Κωδικός_μαθητήTextBox.Text = id
+        f.ΕπώνυμοTextBox.Text = surname
+        f.ΌνομαTextBox.Text = name
+        f.ΤάξηTextBox.Text = klass
+    End Sub
+
+    Private Shared Function Shown(ByVal grid As DataGridView) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList()
+    End Function
+
+    ' Job 5: insert a student with a photo and save, search by surname, name and class, save an
+    ' edit, export the table to Excel.
+    <Fact>
+    Public Sub Students_InsertSaveSearchEditExport()
+        Ui.Run(Sub()
+                   Dim menu = Ui.StartProgram()
+                   menu.Button1.PerformClick()
+                   Dim f = Ui.Open(Of FastQuizSCAN.Form7)()
+
+                   NewStudent(f, "1", "Papadopoulos", "Nikos", "A1")
+                   Dim photo = Path.Combine(Ui.Folder, "nikos.png")
+                   Using b As New Bitmap(8, 8)
+                       b.Save(photo, Imaging.ImageFormat.Png)
+                   End Using
+                   Ui.FileAnswers.Enqueue(photo)
+                   f.Button1.PerformClick()
+                   Ui.Pump(300)
+                   Assert.NotNull(f.PhotoPictureBox.Image)
+                   f.Button3.PerformClick()
+                   NewStudent(f, "2", "Papadopoulos", "Maria", "A1")
+                   f.Button3.PerformClick()
+                   Dim saved = Ui.Db("SELECT * FROM [Εισαγωγή Μαθητών] ORDER BY [Κωδικός μαθητή]")
+                   Assert.Equal({"Nikos", "Maria"}, saved.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Όνομα"))))
+                   Assert.IsType(Of Byte())(saved.Rows(0)("Φωτο"))
+
+                   f.ΕπώνυμοToolStripTextBox.Text = "Papadopoulos"
+                   f.ΌνομαToolStripTextBox.Text = "Maria"
+                   f.ΤάξηToolStripTextBox.Text = "A1"
+                   f.FillByStudentToolStripButton.PerformClick()
+                   Assert.Equal({"2"}, Shown(f.Εισαγωγή_ΜαθητώνDataGridView))
+
+                   f.PhoneTextBox.Text = "2101234567"
+                   f.Button5.PerformClick()
+                   Assert.Equal("2101234567", Ui.Db("SELECT Phone FROM [Εισαγωγή Μαθητών] WHERE [Κωδικός μαθητή] = @p0", 2).Rows(0)(0))
+
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   f.Button4.PerformClick()
+                   Dim lines = File.ReadAllLines(Path.Combine(Ui.Folder, StudentsExport))
+                   Assert.Equal(3, lines.Length)
+                   Assert.StartsWith("ID Student" & vbTab & "Surname" & vbTab & "Name", lines(0))
+                   Assert.StartsWith("2" & vbTab & "Papadopoulos" & vbTab & "Maria", lines(2))
+                   Assert.Contains("2101234567", lines(2))
+               End Sub)
+    End Sub
+
+    ' Save New Student with the ID empty: the message, nothing stored, the new student still
+    ' pending (only Save New Student enabled) until an ID is typed and it is saved.
+    <Fact>
+    Public Sub SaveNewStudentWithoutIdStoresNothingUntilAnIdIsTyped()
+        Ui.Run(Sub()
+                   Dim menu = Ui.StartProgram()
+                   menu.Button1.PerformClick()
+                   Dim f = Ui.Open(Of FastQuizSCAN.Form7)()
+                   NewStudent(f, "", "Papadopoulos", "Nikos", "A1")
+                   f.Button3.PerformClick()
+                   Assert.Equal({"Please enter ID Student!"}, Ui.Messages)
+                   Assert.Equal(0, Ui.Db("SELECT * FROM [Εισαγωγή Μαθητών]").Rows.Count)
+                   Assert.True(f.Button3.Enabled)
+                   Assert.False(f.Button4.Enabled)
+                   Assert.False(f.Button5.Enabled)
+
+                   f.Κωδικός_μαθητήTextBox.Text = "7"
+                   f.Button3.PerformClick()
+                   Assert.Equal("Nikos", Ui.Db("SELECT Όνομα FROM [Εισαγωγή Μαθητών] WHERE [Κωδικός μαθητή] = @p0", 7).Rows(0)(0))
+                   Assert.True(f.Button4.Enabled)
+               End Sub)
+    End Sub
+
+    ' Job 6: select a student, see only that student's exams, export both tables, exit.
+    <Fact>
+    Public Sub Performance_SelectStudentSeeExamsExportBoth()
+        Ui.Run(Sub()
+                   Dim menu = Ui.StartProgram()
+                   For Each s In {New Object() {1, "Papadopoulos", "Nikos"}, New Object() {2, "Georgiou", "Maria"}}
+                       Ui.Db("INSERT INTO [Εισαγωγή Μαθητών] ([Κωδικός μαθητή], Επώνυμο, Όνομα, Τάξη) VALUES (@p0, @p1, @p2, 'A1')", s)
+                   Next
+                   For Each x In {New Object() {1, "Papadopoulos", "Nikos", "History", 80}, New Object() {2, "Georgiou", "Maria", "History", 60}, New Object() {1, "Papadopoulos", "Nikos", "Physics", 90}}
+                       Ui.Db("INSERT INTO [Εισαγωγή εξέτασης] ([Κωδικός μαθητή], Επώνυμο, Όνομα, Ενότητα, [Total Score %]) VALUES (@p0, @p1, @p2, @p3, @p4)", x)
+                   Next
+                   menu.Button2.PerformClick()
+                   Dim f = Ui.Open(Of FastQuizSCAN.Form9)()
+
+                   f.ΕπώνυμοToolStripTextBox.Text = "Papadopoulos"
+                   f.ΌνομαToolStripTextBox.Text = "Nikos"
+                   f.SelStudToolStripButton.PerformClick()
+                   Assert.Equal({"1"}, Shown(f.Εισαγωγή_ΜαθητώνDataGridView))
+                   Assert.Equal("Nikos", f.ΌνομαLabel1.Text)
+                   Assert.Equal(2, Shown(f.Εισαγωγή_εξέτασηςDataGridView).Count)
+
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   f.Button1.PerformClick()
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   f.Button2.PerformClick()
+                   Dim general = File.ReadAllLines(Path.Combine(Ui.Folder, GeneralExport))
+                   Assert.Equal(2, general.Length)
+                   Assert.StartsWith("1" & vbTab & "Papadopoulos" & vbTab & "Nikos", general(1))
+                   Dim analytical = File.ReadAllLines(Path.Combine(Ui.Folder, AnalyticalExport))
+                   Assert.Equal(3, analytical.Length)
+                   Assert.StartsWith("ID Exercise" & vbTab & "ID Student", analytical(0))
+                   Assert.Contains("History", analytical(1))
+                   Assert.Contains("Physics", analytical(2))
+
+                   f.Button3.PerformClick()
+                   Assert.Null(Ui.Open(Of FastQuizSCAN.Form9)())
+               End Sub)
+    End Sub
+
+End Class
