@@ -52,6 +52,49 @@ Public Class Form11
 
     End Sub
 
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Me.Cursor = Cursors.WaitCursor
+        Dim appWord As Microsoft.Office.Interop.Word.Application = CType(CreateObject("Word.Application"), Microsoft.Office.Interop.Word.Application)
+        Dim newDoc As Microsoft.Office.Interop.Word.Document = appWord.Documents.Add
+        Dim newPara As Microsoft.Office.Interop.Word.Paragraph
+        Dim thisDoc As String
+        newPara = newDoc.Content.Paragraphs.Add
+
+        newPara.Range.Font.ColorIndex = Microsoft.Office.Interop.Word.WdColorIndex.wdBlack
+        newPara.Range.Font.Bold = True
+        newPara.Range.Font.Size = 15
+        newPara.Range.Text = "                                       " & _
+          "MATCHING EXERCISE " & vbNewLine
+
+        newPara.Range.Font.Size = 10
+        newPara.Range.Font.Bold = True
+        newPara.Range.Text = "NAME:" & vbNewLine & "SURNAME:" & vbNewLine & "DATE:" & vbNewLine & ΕνότηταLabel.Text & " " & ΕνότηταTextBox.Text & "                         " & ΟμάδαLabel.Text & " " & ΟμάδαTextBox.Text & vbNewLine & vbNewLine
+        newPara.Range.Font.Bold = False
+        newPara.Range.Text = Label1.Text & vbNewLine & Πρόταση_ΑLabel.Text & "  " & Πρόταση_ΑTextBox.Text & vbNewLine & Πρόταση_ΒLabel.Text & "  " & Πρόταση_ΒTextBox.Text & vbNewLine & Πρόταση_ΓLabel.Text & "  " & Πρόταση_ΓTextBox.Text & vbNewLine & Πρόταση_ΔLabel.Text & "  " & Πρόταση_ΔTextBox.Text & vbNewLine & Πρόταση_ΕLabel.Text & "  " & Πρόταση_ΕTextBox.Text & vbNewLine & vbNewLine & _
+          Label3.Text & vbNewLine & Πρόταση_1Label.Text & "  " & Πρόταση_1TextBox.Text & vbNewLine & Πρόταση_2Label.Text & "  " & Πρόταση_2TextBox.Text & vbNewLine & Πρόταση_3Label.Text & "  " & Πρόταση_3TextBox.Text & vbNewLine & Πρόταση_4Label.Text & "  " & Πρόταση_4TextBox.Text & vbNewLine & Πρόταση_5Label.Text & "  " & Πρόταση_5TextBox.Text & vbNewLine
+        newPara.Range.InsertParagraphAfter()
+
+        'save as:
+        appWord.Visible = True
+        Me.Cursor = Cursors.Default
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            thisDoc = SaveFileDialog1.FileName
+        End If
+
+        If (Not thisDoc = "") Then
+            Try
+                newDoc.SaveAs(thisDoc)
+            Catch ex As Exception
+                MsgBox("Failed to save document" & vbNewLine &
+                       ex.Message)
+            End Try
+        End If
+
+        newDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+        appWord.Application.Quit()
+    End Sub
+
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Form28.Show()
     End Sub
