@@ -30,7 +30,7 @@ Public Module Ui
                      End Try
                      done.Set()
                  End Sub)
-        done.WaitOne()
+        If Not done.WaitOne(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The form is still busy: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Text)))
         If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
 
