@@ -10,6 +10,7 @@ Public Module Ui
 
     Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private ReadOnly Handled As New HashSet(Of Form)
+    Private ReadOnly Errors As New List(Of Exception)
     Private UiThread As Threading.Thread
 
     Public Sub Run(ByVal action As Action)
@@ -23,11 +24,13 @@ Public Module Ui
         Dim err As Exception = Nothing
         Dim done As New Threading.ManualResetEvent(False)
         Work.Add(Sub()
+                     Errors.Clear()
                      Try
                          action()
                      Catch ex As Exception
                          err = ex
                      End Try
+                     If err Is Nothing AndAlso Errors.Count > 0 Then err = Errors(0)
                      done.Set()
                  End Sub)
         If Not done.WaitOne(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The form is still busy: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Text)))
@@ -37,6 +40,8 @@ Public Module Ui
     Private Sub Pumping()
         Dim watcher As New Timer With {.Interval = 100}
         AddHandler watcher.Tick, AddressOf Answer
+        ' An exception in an event handler fails the test instead of opening the exception dialog.
+        AddHandler Application.ThreadException, Sub(sender, e) Errors.Add(e.Exception)
         watcher.Start()
         For Each a In Work.GetConsumingEnumerable()
             a()
