@@ -92,8 +92,8 @@ Public Class Form15
             .Text = "                                       FILLING WORD EXERCISE " _
             & Environment.NewLine
             .Font.Size = 10
-            ' Leave this line as it is unless the Word output is checked again.
-            .Font.Bold = CInt(.Text = "NAME:" + Environment.NewLine + "SURNAME:" + Environment.NewLine + "DATE:" + Environment.NewLine + ΕνότηταLabel.Text + " " + ΕνότηταTextBox.Text + "                         " + ΟμάδαLabel.Text + " " + ΟμάδαTextBox.Text & Environment.NewLine & Environment.NewLine)
+            .Font.Bold = True
+            .Text = "NAME:" + Environment.NewLine + "SURNAME:" + Environment.NewLine + "DATE:" + Environment.NewLine + ΕνότηταLabel.Text + " " + ΕνότηταTextBox.Text + "                         " + ΟμάδαLabel.Text + " " + ΟμάδαTextBox.Text & Environment.NewLine & Environment.NewLine
 
         End With
 
