@@ -1009,7 +1009,7 @@ Partial Class Form13
         'Έλεγχος_1αCheckBox
         '
         Me.Έλεγχος_1αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1α", True))
+        Me.Έλεγχος_1αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1α", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_1αCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_1αCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_1αCheckBox.Location = New System.Drawing.Point(147, 323)
@@ -1032,7 +1032,7 @@ Partial Class Form13
         'Έλεγχος_1βCheckBox
         '
         Me.Έλεγχος_1βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1β", True))
+        Me.Έλεγχος_1βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1β", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_1βCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_1βCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_1βCheckBox.Location = New System.Drawing.Point(147, 379)
@@ -1055,7 +1055,7 @@ Partial Class Form13
         'Έλεγχος_1γCheckBox
         '
         Me.Έλεγχος_1γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1γ", True))
+        Me.Έλεγχος_1γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1γ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_1γCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_1γCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_1γCheckBox.Location = New System.Drawing.Point(147, 435)
@@ -1078,7 +1078,7 @@ Partial Class Form13
         'Έλεγχος_1δCheckBox
         '
         Me.Έλεγχος_1δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1δ", True))
+        Me.Έλεγχος_1δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1δ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_1δCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_1δCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_1δCheckBox.Location = New System.Drawing.Point(147, 491)
@@ -1113,7 +1113,7 @@ Partial Class Form13
         'Έλεγχος_2αCheckBox
         '
         Me.Έλεγχος_2αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2α", True))
+        Me.Έλεγχος_2αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2α", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_2αCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_2αCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_2αCheckBox.Location = New System.Drawing.Point(147, 704)
@@ -1136,7 +1136,7 @@ Partial Class Form13
         'Έλεγχος_2βCheckBox
         '
         Me.Έλεγχος_2βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2β", True))
+        Me.Έλεγχος_2βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2β", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_2βCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_2βCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_2βCheckBox.Location = New System.Drawing.Point(147, 757)
@@ -1159,7 +1159,7 @@ Partial Class Form13
         'Έλεγχος_2γCheckBox
         '
         Me.Έλεγχος_2γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2γ", True))
+        Me.Έλεγχος_2γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2γ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_2γCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_2γCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_2γCheckBox.Location = New System.Drawing.Point(147, 813)
@@ -1182,7 +1182,7 @@ Partial Class Form13
         'Έλεγχος_2δCheckBox
         '
         Me.Έλεγχος_2δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2δ", True))
+        Me.Έλεγχος_2δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2δ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_2δCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_2δCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_2δCheckBox.Location = New System.Drawing.Point(147, 869)
@@ -1217,7 +1217,7 @@ Partial Class Form13
         'Έλεγχος_3αCheckBox
         '
         Me.Έλεγχος_3αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3α", True))
+        Me.Έλεγχος_3αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3α", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_3αCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_3αCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_3αCheckBox.Location = New System.Drawing.Point(141, 1070)
@@ -1240,7 +1240,7 @@ Partial Class Form13
         'Έλεγχος_3βCheckBox
         '
         Me.Έλεγχος_3βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3β", True))
+        Me.Έλεγχος_3βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3β", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_3βCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_3βCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_3βCheckBox.Location = New System.Drawing.Point(141, 1126)
@@ -1263,7 +1263,7 @@ Partial Class Form13
         'Έλεγχος_3γCheckBox
         '
         Me.Έλεγχος_3γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3γ", True))
+        Me.Έλεγχος_3γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3γ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_3γCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_3γCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_3γCheckBox.Location = New System.Drawing.Point(141, 1183)
@@ -1286,7 +1286,7 @@ Partial Class Form13
         'Έλεγχος_3δCheckBox
         '
         Me.Έλεγχος_3δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3δ", True))
+        Me.Έλεγχος_3δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3δ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_3δCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_3δCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_3δCheckBox.Location = New System.Drawing.Point(141, 1238)
@@ -1321,7 +1321,7 @@ Partial Class Form13
         'Έλεγχος_4αCheckBox
         '
         Me.Έλεγχος_4αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4α", True))
+        Me.Έλεγχος_4αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4α", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_4αCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_4αCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_4αCheckBox.Location = New System.Drawing.Point(141, 1442)
@@ -1344,7 +1344,7 @@ Partial Class Form13
         'Έλεγχος_4βCheckBox
         '
         Me.Έλεγχος_4βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4β", True))
+        Me.Έλεγχος_4βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4β", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_4βCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_4βCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_4βCheckBox.Location = New System.Drawing.Point(141, 1499)
@@ -1367,7 +1367,7 @@ Partial Class Form13
         'Έλεγχος_4γCheckBox
         '
         Me.Έλεγχος_4γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4γ", True))
+        Me.Έλεγχος_4γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4γ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_4γCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_4γCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_4γCheckBox.Location = New System.Drawing.Point(141, 1555)
@@ -1390,7 +1390,7 @@ Partial Class Form13
         'Έλεγχος_4δCheckBox
         '
         Me.Έλεγχος_4δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4δ", True))
+        Me.Έλεγχος_4δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4δ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_4δCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_4δCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_4δCheckBox.Location = New System.Drawing.Point(141, 1612)
@@ -1463,7 +1463,7 @@ Partial Class Form13
         'Έλεγχος_1εCheckBox
         '
         Me.Έλεγχος_1εCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1ε", True))
+        Me.Έλεγχος_1εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1ε", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_1εCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_1εCheckBox.Location = New System.Drawing.Point(147, 552)
         Me.Έλεγχος_1εCheckBox.Name = "Έλεγχος_1εCheckBox"
@@ -1484,7 +1484,7 @@ Partial Class Form13
         'Έλεγχος_2εCheckBox
         '
         Me.Έλεγχος_2εCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2ε", True))
+        Me.Έλεγχος_2εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2ε", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_2εCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_2εCheckBox.Location = New System.Drawing.Point(147, 926)
         Me.Έλεγχος_2εCheckBox.Name = "Έλεγχος_2εCheckBox"
@@ -1506,7 +1506,7 @@ Partial Class Form13
         'Έλεγχος_3εCheckBox
         '
         Me.Έλεγχος_3εCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3ε", True))
+        Me.Έλεγχος_3εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3ε", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_3εCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_3εCheckBox.Location = New System.Drawing.Point(141, 1296)
         Me.Έλεγχος_3εCheckBox.Name = "Έλεγχος_3εCheckBox"
@@ -1528,7 +1528,7 @@ Partial Class Form13
         'Έλεγχος_4εCheckBox
         '
         Me.Έλεγχος_4εCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4ε", True))
+        Me.Έλεγχος_4εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4ε", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_4εCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_4εCheckBox.Location = New System.Drawing.Point(141, 1670)
         Me.Έλεγχος_4εCheckBox.Name = "Έλεγχος_4εCheckBox"
@@ -1562,7 +1562,7 @@ Partial Class Form13
         'Έλεγχος_5αCheckBox
         '
         Me.Έλεγχος_5αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_5αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5α", True))
+        Me.Έλεγχος_5αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5α", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_5αCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_5αCheckBox.Location = New System.Drawing.Point(141, 1819)
         Me.Έλεγχος_5αCheckBox.Name = "Έλεγχος_5αCheckBox"
@@ -1584,7 +1584,7 @@ Partial Class Form13
         'Έλεγχος_5β_CheckBox
         '
         Me.Έλεγχος_5β_CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_5β_CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5β ", True))
+        Me.Έλεγχος_5β_CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5β ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_5β_CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_5β_CheckBox.Location = New System.Drawing.Point(141, 1879)
         Me.Έλεγχος_5β_CheckBox.Name = "Έλεγχος_5β_CheckBox"
@@ -1606,7 +1606,7 @@ Partial Class Form13
         'Έλεγχος_5γCheckBox
         '
         Me.Έλεγχος_5γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_5γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5γ", True))
+        Me.Έλεγχος_5γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5γ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_5γCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_5γCheckBox.Location = New System.Drawing.Point(141, 1941)
         Me.Έλεγχος_5γCheckBox.Name = "Έλεγχος_5γCheckBox"
@@ -1628,7 +1628,7 @@ Partial Class Form13
         'Έλεγχος_5δCheckBox
         '
         Me.Έλεγχος_5δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_5δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5δ", True))
+        Me.Έλεγχος_5δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5δ", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_5δCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_5δCheckBox.Location = New System.Drawing.Point(141, 2003)
         Me.Έλεγχος_5δCheckBox.Name = "Έλεγχος_5δCheckBox"
@@ -1650,7 +1650,7 @@ Partial Class Form13
         'Έλεγχος_5εCheckBox
         '
         Me.Έλεγχος_5εCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_5εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5ε", True))
+        Me.Έλεγχος_5εCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 5ε", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Έλεγχος_5εCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_5εCheckBox.Location = New System.Drawing.Point(141, 2067)
         Me.Έλεγχος_5εCheckBox.Name = "Έλεγχος_5εCheckBox"

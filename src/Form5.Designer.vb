@@ -396,7 +396,7 @@ Partial Class Form5
         'Απάντηση_1CheckBox
         '
         Me.Απάντηση_1CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 1", True))
+        Me.Απάντηση_1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Απάντηση_1CheckBox.Location = New System.Drawing.Point(103, 201)
         Me.Απάντηση_1CheckBox.Name = "Απάντηση_1CheckBox"
         Me.Απάντηση_1CheckBox.Size = New System.Drawing.Size(148, 24)
@@ -419,7 +419,7 @@ Partial Class Form5
         'Απάντηση_2CheckBox
         '
         Me.Απάντηση_2CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 2", True))
+        Me.Απάντηση_2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Απάντηση_2CheckBox.Location = New System.Drawing.Point(103, 298)
         Me.Απάντηση_2CheckBox.Name = "Απάντηση_2CheckBox"
         Me.Απάντηση_2CheckBox.Size = New System.Drawing.Size(148, 24)
@@ -442,7 +442,7 @@ Partial Class Form5
         'Απάντηση_3CheckBox
         '
         Me.Απάντηση_3CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 3", True))
+        Me.Απάντηση_3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Απάντηση_3CheckBox.Location = New System.Drawing.Point(103, 395)
         Me.Απάντηση_3CheckBox.Name = "Απάντηση_3CheckBox"
         Me.Απάντηση_3CheckBox.Size = New System.Drawing.Size(148, 24)
@@ -465,7 +465,7 @@ Partial Class Form5
         'Απάντηση_4CheckBox
         '
         Me.Απάντηση_4CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 4", True))
+        Me.Απάντηση_4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Απάντηση_4CheckBox.Location = New System.Drawing.Point(103, 492)
         Me.Απάντηση_4CheckBox.Name = "Απάντηση_4CheckBox"
         Me.Απάντηση_4CheckBox.Size = New System.Drawing.Size(148, 24)
@@ -568,7 +568,7 @@ Partial Class Form5
         'Απάντηση_5CheckBox
         '
         Me.Απάντηση_5CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 5", True))
+        Me.Απάντηση_5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Απάντηση_5CheckBox.Location = New System.Drawing.Point(103, 589)
         Me.Απάντηση_5CheckBox.Name = "Απάντηση_5CheckBox"
         Me.Απάντηση_5CheckBox.Size = New System.Drawing.Size(131, 22)
