@@ -237,6 +237,7 @@ Partial Class Form25
         '
         'Ασκήσεις_συμπλήρωσης_κενούDataGridView
         '
+        Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView.AllowUserToAddRows = False
         Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

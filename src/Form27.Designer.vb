@@ -205,6 +205,7 @@ Partial Class Form27
         '
         'Ασκήσεις_Σωστού_ΛάθουςDataGridView
         '
+        Me.Ασκήσεις_Σωστού_ΛάθουςDataGridView.AllowUserToAddRows = False
         Me.Ασκήσεις_Σωστού_ΛάθουςDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

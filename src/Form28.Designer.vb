@@ -210,6 +210,7 @@ Partial Class Form28
         '
         'Ασκήσεις_αντιστοίχησηςDataGridView
         '
+        Me.Ασκήσεις_αντιστοίχησηςDataGridView.AllowUserToAddRows = False
         Me.Ασκήσεις_αντιστοίχησηςDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

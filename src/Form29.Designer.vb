@@ -682,6 +682,7 @@ Partial Class Form29
         '
         'Ασκήσεις_επιλογής_του_σωστούDataGridView
         '
+        Me.Ασκήσεις_επιλογής_του_σωστούDataGridView.AllowUserToAddRows = False
         Me.Ασκήσεις_επιλογής_του_σωστούDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
