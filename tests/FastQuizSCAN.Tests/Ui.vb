@@ -53,7 +53,8 @@ Public Module Ui
                     Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                     Dim wanted = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
                     Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                    Dim b = buttons.FirstOrDefault(Function(x) x.DialogResult = wanted)
+                    ' Mono's message box buttons carry their answer only in their text.
+                    Dim b = buttons.FirstOrDefault(Function(x) x.DialogResult = wanted OrElse x.Text = wanted.ToString())
                     If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
                     If b Is Nothing Then b = buttons.First()
                     b.PerformClick()
