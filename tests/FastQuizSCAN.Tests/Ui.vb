@@ -58,9 +58,9 @@ Public Module Ui
                     Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                     Dim wanted = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
                     Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                    ' Mono's message box buttons carry their answer only in their text.
-                    Dim b = buttons.FirstOrDefault(Function(x) x.DialogResult = wanted OrElse x.Text = wanted.ToString())
-                    If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
+                    ' Mono's message box buttons carry their answer only in their text; a box with no
+                    ' OK button gets its first one (Yes).
+                    Dim b = buttons.FirstOrDefault(Function(x) x.Text = wanted.ToString())
                     If b Is Nothing Then b = buttons.First()
                     b.PerformClick()
                 Case "DialogForm"
