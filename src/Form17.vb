@@ -124,6 +124,55 @@ Partial Public Class Form17
         Imloc5Label1.Text = Φωτο5PictureBox.ImageLocation
     End Sub
 
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Me.Cursor = Cursors.WaitCursor
+        Dim appWord As Microsoft.Office.Interop.Word.Application = CType(CreateObject("Word.Application"), Microsoft.Office.Interop.Word.Application)
+        Dim newDoc As Microsoft.Office.Interop.Word.Document = appWord.Documents.Add
+        Dim newPara As Microsoft.Office.Interop.Word.Paragraph = newDoc.Content.Paragraphs.Add
+        Dim thisDoc As String = ""
+
+        newPara.Range.Font.ColorIndex = Microsoft.Office.Interop.Word.WdColorIndex.wdBlack
+        newPara.Range.Font.Bold = 1
+        newPara.Range.Font.Size = 15
+        newPara.Range.Text = "                                       PHOTOQUIZ 1 EXERCISE " & vbNewLine
+
+        newPara.Range.Font.Size = 10
+        newPara.Range.Font.Bold = 1
+        newPara.Range.Text = "NAME:" & vbNewLine & "SURNAME:" & vbNewLine & "DATE:" & vbNewLine & ΕνότηταLabel.Text & " " & ΕνότηταTextBox.Text & "                         " & ΟμάδαLabel.Text & " " & ΟμάδαTextBox.Text & vbNewLine & vbNewLine
+        newPara.Range.Font.Bold = 0
+        ' Each photo is named by its file and gets a line for its title; the answers follow as
+        ' they stand on screen.
+        newPara.Range.Text = Φωτο1Label.Text & " " & Imloc1Label1.Text & "  ____________________" & vbNewLine & _
+                             Φωτο2Label.Text & " " & Imloc2Label1.Text & "  ____________________" & vbNewLine & _
+                             Φωτο3Label.Text & " " & Imloc3Label1.Text & "  ____________________" & vbNewLine & _
+                             Φωτο4Label.Text & " " & Imloc4Label1.Text & "  ____________________" & vbNewLine & _
+                             Φωτο5Label.Text & " " & Imloc5Label1.Text & "  ____________________" & vbNewLine & vbNewLine & _
+                             Απάντηση1Label.Text & " " & Απάντηση1TextBox.Text & vbNewLine & _
+                             Απάντηση2Label.Text & " " & Απάντηση2TextBox.Text & vbNewLine & _
+                             Απάντηση3Label.Text & " " & Απάντηση3TextBox.Text & vbNewLine & _
+                             Απάντηση4Label.Text & " " & Απάντηση4TextBox.Text & vbNewLine & _
+                             Απάντηση5Label.Text & " " & Απάντηση5TextBox.Text & vbNewLine
+        newPara.Range.InsertParagraphAfter()
+
+        appWord.Visible = True
+        Me.Cursor = Cursors.Default
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            thisDoc = SaveFileDialog1.FileName
+        End If
+
+        If thisDoc <> "" Then
+            Try
+                newDoc.SaveAs(thisDoc)
+            Catch ex As Exception
+                MsgBox("Failed to save document" & vbNewLine & ex.Message)
+            End Try
+        End If
+
+        newDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+        appWord.Application.Quit()
+    End Sub
+
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         ' Button7 is enabled only between Button6 adding a new exercise and Button7 saving it, so

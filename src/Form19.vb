@@ -583,6 +583,50 @@ Public Class Form19
         Form26.Show()
     End Sub
 
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
+
+        Me.Cursor = Cursors.WaitCursor
+        Dim appWord As Microsoft.Office.Interop.Word.Application = CType(CreateObject("Word.Application"), Microsoft.Office.Interop.Word.Application)
+        Dim newDoc As Microsoft.Office.Interop.Word.Document = appWord.Documents.Add
+        Dim newPara As Microsoft.Office.Interop.Word.Paragraph = newDoc.Content.Paragraphs.Add
+        Dim thisDoc As String = ""
+
+        newPara.Range.Font.ColorIndex = Microsoft.Office.Interop.Word.WdColorIndex.wdBlack
+        newPara.Range.Font.Bold = True
+        newPara.Range.Font.Size = 15
+        newPara.Range.Text = "                                       PHOTOQUIZ 2 EXERCISE " & vbNewLine
+
+        newPara.Range.Font.Size = 10
+        newPara.Range.Font.Bold = True
+        newPara.Range.Text = "NAME:" & vbNewLine & "SURNAME:" & vbNewLine & "DATE:" & vbNewLine & ΕνότηταLabel.Text & " " & ΕνότηταTextBox.Text & "                         " & ΟμάδαLabel.Text & " " & ΟμάδαTextBox.Text & vbNewLine & vbNewLine
+        newPara.Range.Font.Bold = False
+        ' The image carries the letters; each proposal gets a line for the matching letter.
+        newPara.Range.Text = Όνομα_εικόναςTextBox.Text & vbNewLine & vbNewLine & _
+                             Απάντηση1Label.Text & " " & Απάντηση1TextBox.Text & "  ____" & vbNewLine & _
+                             Απάντηση2Label.Text & " " & Απάντηση2TextBox.Text & "  ____" & vbNewLine & _
+                             Απάντηση3Label.Text & " " & Απάντηση3TextBox.Text & "  ____" & vbNewLine & _
+                             Απάντηση4Label.Text & " " & Απάντηση4TextBox.Text & "  ____" & vbNewLine & _
+                             Απάντηση5Label.Text & " " & Απάντηση5TextBox.Text & "  ____" & vbNewLine
+        newPara.Range.InsertParagraphAfter()
+
+        appWord.Visible = True
+        Me.Cursor = Cursors.Default
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            thisDoc = SaveFileDialog1.FileName
+        End If
+
+        If thisDoc <> "" Then
+            Try
+                newDoc.SaveAs(thisDoc)
+            Catch ex As Exception
+                MsgBox("Failed to save document" & vbNewLine & ex.Message)
+            End Try
+        End If
+
+        newDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+        appWord.Application.Quit()
+    End Sub
+
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
 
         ' Button2 is enabled only between Insert and Save. This blocks closing with an unsaved new

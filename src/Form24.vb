@@ -1,0 +1,19 @@
+Public Class Form24
+
+    Private Sub Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+
+    End Sub
+
+    Private Sub Form24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form17.Show()
+        Me.Close()
+    End Sub
+End Class
