@@ -829,7 +829,7 @@ Partial Class Form17
         Me.Φωτο1PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο1PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.Φωτο1PictureBox, 2)
-        Me.Φωτο1PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο1", True))
+        Me.Φωτο1PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο1", True)
         Me.Φωτο1PictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτο1PictureBox.Location = New System.Drawing.Point(3, 38)
         Me.Φωτο1PictureBox.Name = "Φωτο1PictureBox"
@@ -843,7 +843,7 @@ Partial Class Form17
         Me.Φωτο5PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο5PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.Φωτο5PictureBox, 2)
-        Me.Φωτο5PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο5", True))
+        Me.Φωτο5PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο5", True)
         Me.Φωτο5PictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτο5PictureBox.Location = New System.Drawing.Point(462, 338)
         Me.Φωτο5PictureBox.Name = "Φωτο5PictureBox"
@@ -857,7 +857,7 @@ Partial Class Form17
         Me.Φωτο2PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο2PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.Φωτο2PictureBox, 2)
-        Me.Φωτο2PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο2", True))
+        Me.Φωτο2PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο2", True)
         Me.Φωτο2PictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτο2PictureBox.Location = New System.Drawing.Point(462, 38)
         Me.Φωτο2PictureBox.Name = "Φωτο2PictureBox"
@@ -871,7 +871,7 @@ Partial Class Form17
         Me.Φωτο3PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο3PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.Φωτο3PictureBox, 2)
-        Me.Φωτο3PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο3", True))
+        Me.Φωτο3PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο3", True)
         Me.Φωτο3PictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτο3PictureBox.Location = New System.Drawing.Point(921, 38)
         Me.Φωτο3PictureBox.Name = "Φωτο3PictureBox"
@@ -885,7 +885,7 @@ Partial Class Form17
         Me.Φωτο4PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο4PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.Φωτο4PictureBox, 2)
-        Me.Φωτο4PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο4", True))
+        Me.Φωτο4PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο4", True)
         Me.Φωτο4PictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτο4PictureBox.Location = New System.Drawing.Point(3, 338)
         Me.Φωτο4PictureBox.Name = "Φωτο4PictureBox"
@@ -928,7 +928,7 @@ Partial Class Form17
         '
         'Imloc5Label1
         '
-        Me.Imloc5Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Imloc5", True))
+        Me.Imloc5Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Imloc5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Imloc5Label1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Imloc5Label1.ForeColor = System.Drawing.Color.MistyRose
         Me.Imloc5Label1.Location = New System.Drawing.Point(3, 8)
@@ -938,7 +938,7 @@ Partial Class Form17
         '
         'Imloc4Label1
         '
-        Me.Imloc4Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Imloc4", True))
+        Me.Imloc4Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Imloc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Imloc4Label1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Imloc4Label1.ForeColor = System.Drawing.Color.MistyRose
         Me.Imloc4Label1.Location = New System.Drawing.Point(3, 6)
@@ -948,7 +948,7 @@ Partial Class Form17
         '
         'Imloc3Label1
         '
-        Me.Imloc3Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Imloc3", True))
+        Me.Imloc3Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Imloc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Imloc3Label1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Imloc3Label1.ForeColor = System.Drawing.Color.MistyRose
         Me.Imloc3Label1.Location = New System.Drawing.Point(3, 4)
@@ -958,7 +958,7 @@ Partial Class Form17
         '
         'Imloc2Label1
         '
-        Me.Imloc2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Imloc2", True))
+        Me.Imloc2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Imloc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Imloc2Label1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Imloc2Label1.ForeColor = System.Drawing.Color.MistyRose
         Me.Imloc2Label1.Location = New System.Drawing.Point(3, 2)
@@ -968,7 +968,7 @@ Partial Class Form17
         '
         'Imloc1Label1
         '
-        Me.Imloc1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Imloc1", True))
+        Me.Imloc1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Imloc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Imloc1Label1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Imloc1Label1.ForeColor = System.Drawing.Color.MistyRose
         Me.Imloc1Label1.Location = New System.Drawing.Point(3, 0)

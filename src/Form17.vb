@@ -28,6 +28,8 @@ Partial Public Class Form17
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Me.Validate()
         Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; the new exercise is the last row.
+        Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.MoveLast()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 
         ' Exit stays disabled until Button7 saves the new exercise.
@@ -97,6 +99,9 @@ Partial Public Class Form17
         ' The path goes into the label bound to the Imloc1 column, so the row keeps where the
         ' photo came from.
         Imloc1Label1.Text = Φωτο1PictureBox.ImageLocation
+        ' The picture goes into the row at once: a picture box tells no change, and Mono's
+        ' EndEdit pulls no bound value.
+        Φωτο1PictureBox.DataBindings("Image").WriteValue()
     End Sub
 
 
@@ -104,24 +109,28 @@ Partial Public Class Form17
         Φωτο2PictureBox.ImageLocation = OpenFileDialog2.FileName
 
         Imloc2Label1.Text = Φωτο2PictureBox.ImageLocation
+        Φωτο2PictureBox.DataBindings("Image").WriteValue()
     End Sub
 
     Private Sub OpenFileDialog3_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog3.FileOk
         Φωτο3PictureBox.ImageLocation = OpenFileDialog3.FileName
 
         Imloc3Label1.Text = Φωτο3PictureBox.ImageLocation
+        Φωτο3PictureBox.DataBindings("Image").WriteValue()
     End Sub
 
     Private Sub OpenFileDialog4_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog4.FileOk
         Φωτο4PictureBox.ImageLocation = OpenFileDialog4.FileName
 
         Imloc4Label1.Text = Φωτο4PictureBox.ImageLocation
+        Φωτο4PictureBox.DataBindings("Image").WriteValue()
     End Sub
 
     Private Sub OpenFileDialog5_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog5.FileOk
         Φωτο5PictureBox.ImageLocation = OpenFileDialog5.FileName
 
         Imloc5Label1.Text = Φωτο5PictureBox.ImageLocation
+        Φωτο5PictureBox.DataBindings("Image").WriteValue()
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -713,7 +713,7 @@ Partial Class Form19
         'PosY5Label1
         '
         Me.PosY5Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosY5Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY5", True))
+        Me.PosY5Label1.DataBindings.Add("Text", Me.Φωτοκουίζ_2BindingSource, "PosY5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PosY5Label1.Location = New System.Drawing.Point(401, 303)
         Me.PosY5Label1.Name = "PosY5Label1"
         Me.PosY5Label1.Size = New System.Drawing.Size(44, 15)
@@ -722,7 +722,7 @@ Partial Class Form19
         'PosX5Label1
         '
         Me.PosX5Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosX5Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX5", True))
+        Me.PosX5Label1.DataBindings.Add("Text", Me.Φωτοκουίζ_2BindingSource, "PosX5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PosX5Label1.Location = New System.Drawing.Point(301, 302)
         Me.PosX5Label1.Name = "PosX5Label1"
         Me.PosX5Label1.Size = New System.Drawing.Size(44, 15)
@@ -731,7 +731,7 @@ Partial Class Form19
         'PosY4Label1
         '
         Me.PosY4Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosY4Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY4", True))
+        Me.PosY4Label1.DataBindings.Add("Text", Me.Φωτοκουίζ_2BindingSource, "PosY4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PosY4Label1.Location = New System.Drawing.Point(401, 280)
         Me.PosY4Label1.Name = "PosY4Label1"
         Me.PosY4Label1.Size = New System.Drawing.Size(44, 15)
@@ -740,7 +740,7 @@ Partial Class Form19
         'PosX4Label1
         '
         Me.PosX4Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosX4Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX4", True))
+        Me.PosX4Label1.DataBindings.Add("Text", Me.Φωτοκουίζ_2BindingSource, "PosX4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PosX4Label1.Location = New System.Drawing.Point(301, 280)
         Me.PosX4Label1.Name = "PosX4Label1"
         Me.PosX4Label1.Size = New System.Drawing.Size(44, 15)
@@ -749,7 +749,7 @@ Partial Class Form19
         'PosY3Label1
         '
         Me.PosY3Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosY3Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY3", True))
+        Me.PosY3Label1.DataBindings.Add("Text", Me.Φωτοκουίζ_2BindingSource, "PosY3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PosY3Label1.Location = New System.Drawing.Point(401, 258)
         Me.PosY3Label1.Name = "PosY3Label1"
         Me.PosY3Label1.Size = New System.Drawing.Size(44, 15)
@@ -758,7 +758,7 @@ Partial Class Form19
         'PosX3Label1
         '
         Me.PosX3Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosX3Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX3", True))
+        Me.PosX3Label1.DataBindings.Add("Text", Me.Φωτοκουίζ_2BindingSource, "PosX3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PosX3Label1.Location = New System.Drawing.Point(301, 258)
         Me.PosX3Label1.Name = "PosX3Label1"
         Me.PosX3Label1.Size = New System.Drawing.Size(44, 15)
@@ -767,7 +767,7 @@ Partial Class Form19
         'PosY2Label1
         '
         Me.PosY2Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosY2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY2", True))
+        Me.PosY2Label1.DataBindings.Add("Text", Me.Φωτοκουίζ_2BindingSource, "PosY2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PosY2Label1.Location = New System.Drawing.Point(401, 235)
         Me.PosY2Label1.Name = "PosY2Label1"
         Me.PosY2Label1.Size = New System.Drawing.Size(44, 15)
@@ -776,7 +776,7 @@ Partial Class Form19
         'PosX2Label1
         '
         Me.PosX2Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosX2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX2", True))
+        Me.PosX2Label1.DataBindings.Add("Text", Me.Φωτοκουίζ_2BindingSource, "PosX2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PosX2Label1.Location = New System.Drawing.Point(301, 235)
         Me.PosX2Label1.Name = "PosX2Label1"
         Me.PosX2Label1.Size = New System.Drawing.Size(44, 15)
@@ -785,7 +785,7 @@ Partial Class Form19
         'PosY1Label1
         '
         Me.PosY1Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosY1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY1", True))
+        Me.PosY1Label1.DataBindings.Add("Text", Me.Φωτοκουίζ_2BindingSource, "PosY1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PosY1Label1.Location = New System.Drawing.Point(401, 214)
         Me.PosY1Label1.Name = "PosY1Label1"
         Me.PosY1Label1.Size = New System.Drawing.Size(44, 15)
@@ -794,7 +794,7 @@ Partial Class Form19
         'PosX1Label1
         '
         Me.PosX1Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosX1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX1", True))
+        Me.PosX1Label1.DataBindings.Add("Text", Me.Φωτοκουίζ_2BindingSource, "PosX1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PosX1Label1.Location = New System.Drawing.Point(301, 214)
         Me.PosX1Label1.Name = "PosX1Label1"
         Me.PosX1Label1.Size = New System.Drawing.Size(44, 15)
@@ -880,7 +880,7 @@ Partial Class Form19
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ΕικόναPictureBox.BackColor = System.Drawing.SystemColors.ControlLight
         Me.ΕικόναPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ΕικόναPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Φωτοκουίζ_2BindingSource, "Εικόνα", True))
+        Me.ΕικόναPictureBox.DataBindings.Add("Image", Me.Φωτοκουίζ_2BindingSource, "Εικόνα", True)
         Me.ΕικόναPictureBox.Location = New System.Drawing.Point(15, 160)
         Me.ΕικόναPictureBox.Name = "ΕικόναPictureBox"
         Me.ΕικόναPictureBox.Size = New System.Drawing.Size(959, 522)

@@ -143,6 +143,8 @@ Public Class Form19
         ' Validate pushes any pending textbox edit into the current row before a new row is added.
         Me.Validate()
         Me.Φωτοκουίζ_2BindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; the new exercise is the last row.
+        Me.Φωτοκουίζ_2BindingSource.MoveLast()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 
 
@@ -256,6 +258,9 @@ Public Class Form19
 
     Private Sub OpenFileDialog1_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         ΕικόναPictureBox.ImageLocation = OpenFileDialog1.FileName
+        ' The picture goes into the row at once: a picture box tells no change, and Mono's
+        ' EndEdit pulls no bound value.
+        ΕικόναPictureBox.DataBindings("Image").WriteValue()
     End Sub
 
     ''' <summary>
@@ -575,6 +580,15 @@ Public Class Form19
         Κενό3Label1.Text = Κενό3TextBox.Text
         Κενό4Label1.Text = Κενό4TextBox.Text
         Κενό5Label1.Text = Κενό5TextBox.Text
+    End Sub
+
+    ''' <summary>
+    ''' Mono raises no MouseUp on a navigator button that its own click has just disabled (at the
+    ''' first or last exercise), but the navigator's MouseUp comes all the same. An exercise whose
+    ''' markers are not placed yet has no positions to show.
+    ''' </summary>
+    Private Sub Φωτοκουίζ_2BindingNavigator_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Φωτοκουίζ_2BindingNavigator.MouseUp
+        If Not String.IsNullOrEmpty(PosX1Label1.Text) Then BindingNavigatorMoveFirstItem1_MouseUp(sender, e)
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click

@@ -10,6 +10,7 @@ Public Module Ui
 
     Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private ReadOnly Handled As New HashSet(Of Form)
+    Private ReadOnly Opened As New Dictionary(Of Form, DateTime)
     Private UiThread As Threading.Thread
 
     Public Sub Run(ByVal action As Action)
@@ -47,7 +48,14 @@ Public Module Ui
     ' loop of a dialog that an answer opens (an overwrite prompt, say).
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Modal OrElse Not Handled.Add(f) Then Continue For
+            If Not f.Modal OrElse Handled.Contains(f) Then Continue For
+            ' Mono's file dialog draws thumbnails of the pictures in its folder on a thread that
+            ' waits for this one; closed before they are drawn, both hang. So it is answered once
+            ' it has been open for half a second.
+            If Not Opened.ContainsKey(f) Then Opened(f) = DateTime.Now
+            If f.GetType().Name = "DialogForm" AndAlso DateTime.Now < Opened(f).AddMilliseconds(500) Then Continue For
+            Handled.Add(f)
+            AddHandler f.VisibleChanged, AddressOf Forget
             Select Case f.GetType().Name
                 Case "MessageBoxForm"
                     Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
@@ -68,6 +76,16 @@ Public Module Ui
         Next
     End Sub
 
+    ' Mono shows a file dialog's one form again each time it is opened: once hidden, it waits for
+    ' its next answer.
+    Private Sub Forget(ByVal sender As Object, ByVal e As EventArgs)
+        Dim f = CType(sender, Form)
+        If f.Visible Then Return
+        RemoveHandler f.VisibleChanged, AddressOf Forget
+        Handled.Remove(f)
+        Opened.Remove(f)
+    End Sub
+
     Private Sub Click(ByVal f As Form, ByVal ParamArray texts() As String)
         f.Controls.OfType(Of Button)().First(Function(b) texts.Contains(b.Text.Replace("&", ""))).PerformClick()
     End Sub
@@ -82,6 +100,7 @@ Public Module Ui
         Answers.Clear()
         FileAnswers.Clear()
         Handled.Clear()
+        Opened.Clear()
         FastQuizSCAN.My.MySettings.Default.Reset()
         Folder = Path.Combine(Path.GetTempPath(), "fqs-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)
