@@ -715,7 +715,7 @@ Partial Class Form7
         '
         Me.PhotoPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.PhotoPictureBox, 2)
-        Me.PhotoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Εισαγωγή_ΜαθητώνBindingSource, "Φωτο", True))
+        Me.PhotoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Εισαγωγή_ΜαθητώνBindingSource, "Φωτο", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1)))
         Me.PhotoPictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PhotoPictureBox.Location = New System.Drawing.Point(3, 253)
         Me.PhotoPictureBox.Name = "PhotoPictureBox"
@@ -809,6 +809,7 @@ Partial Class Form7
         '
         'Εισαγωγή_ΜαθητώνDataGridView
         '
+        Me.Εισαγωγή_ΜαθητώνDataGridView.AllowUserToAddRows = False
         Me.Εισαγωγή_ΜαθητώνDataGridView.AutoGenerateColumns = False
         Me.Εισαγωγή_ΜαθητώνDataGridView.BackgroundColor = System.Drawing.Color.Azure
         Me.Εισαγωγή_ΜαθητώνDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -27,7 +27,10 @@ Public Class Form7
     ''' Runs only when the user confirms a file; cancelling keeps the current photo.
     ''' </summary>
     Private Sub OpenFileDialog1_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        PhotoPictureBox.ImageLocation = OpenFileDialog1.FileName
+        PhotoPictureBox.Load(OpenFileDialog1.FileName)
+        ' The picture goes into the row's Φωτο at once: Mono does not take it from the picture box
+        ' when the row is saved.
+        PhotoPictureBox.DataBindings("Image").WriteValue()
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
@@ -36,6 +39,8 @@ Public Class Form7
         Me.Validate()
         Button1.Enabled = True
         Εισαγωγή_ΜαθητώνBindingSource.AddNew()
+        ' Mono's AddNew leaves the current row where it was; the new student is the last row.
+        Εισαγωγή_ΜαθητώνBindingSource.MoveLast()
         TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Button2.Enabled = False
         ' While a new student is pending, only Button3 can save it; export and Button5 stay

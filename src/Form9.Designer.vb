@@ -301,6 +301,7 @@ Partial Class Form9
         '
         Me.Εισαγωγή_ΜαθητώνDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Εισαγωγή_ΜαθητώνDataGridView.AllowUserToAddRows = False
         Me.Εισαγωγή_ΜαθητώνDataGridView.AutoGenerateColumns = False
         Me.Εισαγωγή_ΜαθητώνDataGridView.BackgroundColor = System.Drawing.Color.Linen
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -543,7 +544,7 @@ Partial Class Form9
             Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.ΦωτοPictureBox.BackColor = System.Drawing.Color.Linen
         Me.ΦωτοPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ΦωτοPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Εισαγωγή_ΜαθητώνBindingSource, "Φωτο", True))
+        Me.ΦωτοPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Εισαγωγή_ΜαθητώνBindingSource, "Φωτο", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1)))
         Me.ΦωτοPictureBox.Location = New System.Drawing.Point(30, 328)
         Me.ΦωτοPictureBox.Name = "ΦωτοPictureBox"
         Me.ΦωτοPictureBox.Size = New System.Drawing.Size(319, 344)
@@ -553,8 +554,8 @@ Partial Class Form9
         '
         'Εισαγωγή_εξέτασηςBindingSource
         '
-        Me.Εισαγωγή_εξέτασηςBindingSource.DataMember = "Εισαγωγή Μαθητών_Εισαγωγή εξέτασης"
         Me.Εισαγωγή_εξέτασηςBindingSource.DataSource = Me.Εισαγωγή_ΜαθητώνBindingSource
+        Me.Εισαγωγή_εξέτασηςBindingSource.DataMember = "Εισαγωγή Μαθητών_Εισαγωγή εξέτασης"
         '
         'Label1
         '
@@ -693,6 +694,7 @@ Partial Class Form9
         Me.Εισαγωγή_εξέτασηςDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Εισαγωγή_εξέτασηςDataGridView.AllowUserToAddRows = False
         Me.Εισαγωγή_εξέτασηςDataGridView.AutoGenerateColumns = False
         Me.Εισαγωγή_εξέτασηςDataGridView.BackgroundColor = System.Drawing.Color.Linen
         DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -7,6 +7,10 @@ Public Class Form9
         ' the current student's exams.
         Me.Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
         Me.Εισαγωγή_ΜαθητώνTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_Μαθητών)
+        ' Under Mono the exam grid binds its columns before the relation gives it a list, so it is
+        ' bound again once the student has exams to show.
+        Me.Εισαγωγή_εξέτασηςDataGridView.DataSource = Nothing
+        Me.Εισαγωγή_εξέτασηςDataGridView.DataSource = Me.Εισαγωγή_εξέτασηςBindingSource
 
     End Sub
     Private Sub SelStudToolStripButton_Click(sender As Object, e As EventArgs) Handles SelStudToolStripButton.Click

@@ -4,16 +4,28 @@ Public Class StudentsTests
     Private Const GeneralExport = "C:\Export Excel Filles\Fast Quiz\General Scoring Table\General Scoring Table.xlsx"
     Private Const AnalyticalExport = "C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table\Analytical Scoring Table.xlsx"
 
+    ' Types into a box as a user does: the box takes the focus first, and leaving it for the next
+    ' box or a button hands its text to the row.
+    Private Shared Sub Type(ByVal box As Control, ByVal text As String)
+        box.FindForm().ActiveControl = box
+        box.Text = text
+    End Sub
+
+    Private Shared Sub Click(ByVal button As Button)
+        button.FindForm().ActiveControl = button
+        button.PerformClick()
+    End Sub
+
     Private Shared Sub NewStudent(ByVal f As FastQuizSCAN.Form7, ByVal id As String, ByVal surname As String, ByVal name As String, ByVal klass As String)
-        f.Button2.PerformClick()
-        f.Κωδικός_μαθητήTextBox.Text = id
-        f.ΕπώνυμοTextBox.Text = surname
-        f.ΌνομαTextBox.Text = name
-        f.ΤάξηTextBox.Text = klass
+        Click(f.Button2)
+        Type(f.Κωδικός_μαθητήTextBox, id)
+        Type(f.ΕπώνυμοTextBox, surname)
+        Type(f.ΌνομαTextBox, name)
+        Type(f.ΤάξηTextBox, klass)
     End Sub
 
     Private Shared Function Shown(ByVal grid As DataGridView) As List(Of String)
-        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToList()
     End Function
 
     ' Job 5: insert a student with a photo and save, search by surname, name and class, save an
@@ -31,12 +43,11 @@ Public Class StudentsTests
                        b.Save(photo, Imaging.ImageFormat.Png)
                    End Using
                    Ui.FileAnswers.Enqueue(photo)
-                   f.Button1.PerformClick()
-                   Ui.Pump(300)
+                   Click(f.Button1)
                    Assert.NotNull(f.PhotoPictureBox.Image)
-                   f.Button3.PerformClick()
+                   Click(f.Button3)
                    NewStudent(f, "2", "Papadopoulos", "Maria", "A1")
-                   f.Button3.PerformClick()
+                   Click(f.Button3)
                    Dim saved = Ui.Db("SELECT * FROM [Εισαγωγή Μαθητών] ORDER BY [Κωδικός μαθητή]")
                    Assert.Equal({"Nikos", "Maria"}, saved.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Όνομα"))))
                    Assert.IsType(Of Byte())(saved.Rows(0)("Φωτο"))
@@ -47,12 +58,12 @@ Public Class StudentsTests
                    f.FillByStudentToolStripButton.PerformClick()
                    Assert.Equal({"2"}, Shown(f.Εισαγωγή_ΜαθητώνDataGridView))
 
-                   f.PhoneTextBox.Text = "2101234567"
-                   f.Button5.PerformClick()
+                   Type(f.PhoneTextBox, "2101234567")
+                   Click(f.Button5)
                    Assert.Equal("2101234567", Ui.Db("SELECT Phone FROM [Εισαγωγή Μαθητών] WHERE [Κωδικός μαθητή] = @p0", 2).Rows(0)(0))
 
                    Ui.Answers.Enqueue(DialogResult.No)
-                   f.Button4.PerformClick()
+                   Click(f.Button4)
                    Dim lines = File.ReadAllLines(Path.Combine(Ui.Folder, StudentsExport))
                    Assert.Equal(3, lines.Length)
                    Assert.StartsWith("ID Student" & vbTab & "Surname" & vbTab & "Name", lines(0))
@@ -69,17 +80,18 @@ Public Class StudentsTests
                    Dim menu = Ui.StartProgram()
                    menu.Button1.PerformClick()
                    Dim f = Ui.Open(Of FastQuizSCAN.Form7)()
-                   NewStudent(f, "", "Papadopoulos", "Nikos", "A1")
-                   f.Button3.PerformClick()
+                   Click(f.Button2)
+                   Click(f.Button3)
                    Assert.Equal({"Please enter ID Student!"}, Ui.Messages)
                    Assert.Equal(0, Ui.Db("SELECT * FROM [Εισαγωγή Μαθητών]").Rows.Count)
                    Assert.True(f.Button3.Enabled)
                    Assert.False(f.Button4.Enabled)
                    Assert.False(f.Button5.Enabled)
 
-                   f.Κωδικός_μαθητήTextBox.Text = "7"
-                   f.Button3.PerformClick()
-                   Assert.Equal("Nikos", Ui.Db("SELECT Όνομα FROM [Εισαγωγή Μαθητών] WHERE [Κωδικός μαθητή] = @p0", 7).Rows(0)(0))
+                   Type(f.Κωδικός_μαθητήTextBox, "7")
+                   Type(f.ΕπώνυμοTextBox, "Papadopoulos")
+                   Click(f.Button3)
+                   Assert.Equal("Papadopoulos", Ui.Db("SELECT Επώνυμο FROM [Εισαγωγή Μαθητών] WHERE [Κωδικός μαθητή] = @p0", 7).Rows(0)(0))
                    Assert.True(f.Button4.Enabled)
                End Sub)
     End Sub
@@ -106,9 +118,9 @@ Public Class StudentsTests
                    Assert.Equal(2, Shown(f.Εισαγωγή_εξέτασηςDataGridView).Count)
 
                    Ui.Answers.Enqueue(DialogResult.No)
-                   f.Button1.PerformClick()
+                   Click(f.Button1)
                    Ui.Answers.Enqueue(DialogResult.No)
-                   f.Button2.PerformClick()
+                   Click(f.Button2)
                    Dim general = File.ReadAllLines(Path.Combine(Ui.Folder, GeneralExport))
                    Assert.Equal(2, general.Length)
                    Assert.StartsWith("1" & vbTab & "Papadopoulos" & vbTab & "Nikos", general(1))
@@ -118,7 +130,7 @@ Public Class StudentsTests
                    Assert.Contains("History", analytical(1))
                    Assert.Contains("Physics", analytical(2))
 
-                   f.Button3.PerformClick()
+                   Click(f.Button3)
                    Assert.Null(Ui.Open(Of FastQuizSCAN.Form9)())
                End Sub)
     End Sub

@@ -53,11 +53,15 @@ Public Module Ui
                     Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                     Dim wanted = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
                     Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                    Dim b = buttons.FirstOrDefault(Function(x) x.DialogResult = wanted)
+                    ' Mono's message box buttons carry no DialogResult, only their text.
+                    Dim b = buttons.FirstOrDefault(Function(x) x.DialogResult = wanted OrElse x.Text = wanted.ToString())
                     If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
                     If b Is Nothing Then b = buttons.First()
                     b.PerformClick()
                 Case "DialogForm"
+                    ' Mono's file dialog draws thumbnails of the pictures in its folder on a thread
+                    ' that waits for this one; closed before they are drawn, both hang.
+                    Pump(500)
                     If FileAnswers.Count > 0 Then
                         f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileAnswers.Dequeue()
                         Click(f, "Save", "Open")
