@@ -143,6 +143,8 @@ Public Class Form19
         ' Validate pushes any pending textbox edit into the current row before a new row is added.
         Me.Validate()
         Me.Φωτοκουίζ_2BindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; the new exercise is the last row.
+        Me.Φωτοκουίζ_2BindingSource.MoveLast()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 
 
@@ -256,6 +258,9 @@ Public Class Form19
 
     Private Sub OpenFileDialog1_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         ΕικόναPictureBox.ImageLocation = OpenFileDialog1.FileName
+        ' The picture goes into the row at once: a picture box tells no change, and Mono's
+        ' EndEdit pulls no bound value.
+        ΕικόναPictureBox.DataBindings("Image").WriteValue()
     End Sub
 
     ''' <summary>
@@ -577,10 +582,63 @@ Public Class Form19
         Κενό5Label1.Text = Κενό5TextBox.Text
     End Sub
 
+    ''' <summary>
+    ''' Mono raises no MouseUp on a navigator button that its own click has just disabled (at the
+    ''' first or last exercise), but the navigator's MouseUp comes all the same. An exercise whose
+    ''' markers are not placed yet has no positions to show.
+    ''' </summary>
+    Private Sub Φωτοκουίζ_2BindingNavigator_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Φωτοκουίζ_2BindingNavigator.MouseUp
+        If Not String.IsNullOrEmpty(PosX1Label1.Text) Then BindingNavigatorMoveFirstItem1_MouseUp(sender, e)
+    End Sub
+
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
 
         ' Opens the table view. A second click on an open form only brings it up again.
         Form26.Show()
+    End Sub
+
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
+
+        Me.Cursor = Cursors.WaitCursor
+        Dim appWord As Microsoft.Office.Interop.Word.Application = CType(CreateObject("Word.Application"), Microsoft.Office.Interop.Word.Application)
+        Dim newDoc As Microsoft.Office.Interop.Word.Document = appWord.Documents.Add
+        Dim newPara As Microsoft.Office.Interop.Word.Paragraph = newDoc.Content.Paragraphs.Add
+        Dim thisDoc As String = ""
+
+        newPara.Range.Font.ColorIndex = Microsoft.Office.Interop.Word.WdColorIndex.wdBlack
+        newPara.Range.Font.Bold = True
+        newPara.Range.Font.Size = 15
+        newPara.Range.Text = "                                       PHOTOQUIZ 2 EXERCISE " & vbNewLine
+
+        newPara.Range.Font.Size = 10
+        newPara.Range.Font.Bold = True
+        newPara.Range.Text = "NAME:" & vbNewLine & "SURNAME:" & vbNewLine & "DATE:" & vbNewLine & ΕνότηταLabel.Text & " " & ΕνότηταTextBox.Text & "                         " & ΟμάδαLabel.Text & " " & ΟμάδαTextBox.Text & vbNewLine & vbNewLine
+        newPara.Range.Font.Bold = False
+        ' The image carries the letters; each proposal gets a line for the matching letter.
+        newPara.Range.Text = Όνομα_εικόναςTextBox.Text & vbNewLine & vbNewLine & _
+                             Απάντηση1Label.Text & " " & Απάντηση1TextBox.Text & "  ____" & vbNewLine & _
+                             Απάντηση2Label.Text & " " & Απάντηση2TextBox.Text & "  ____" & vbNewLine & _
+                             Απάντηση3Label.Text & " " & Απάντηση3TextBox.Text & "  ____" & vbNewLine & _
+                             Απάντηση4Label.Text & " " & Απάντηση4TextBox.Text & "  ____" & vbNewLine & _
+                             Απάντηση5Label.Text & " " & Απάντηση5TextBox.Text & "  ____" & vbNewLine
+        newPara.Range.InsertParagraphAfter()
+
+        appWord.Visible = True
+        Me.Cursor = Cursors.Default
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            thisDoc = SaveFileDialog1.FileName
+        End If
+
+        If thisDoc <> "" Then
+            Try
+                newDoc.SaveAs(thisDoc)
+            Catch ex As Exception
+                MsgBox("Failed to save document" & vbNewLine & ex.Message)
+            End Try
+        End If
+
+        newDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+        appWord.Application.Quit()
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click

@@ -10,6 +10,8 @@ Public Module Ui
 
     Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private ReadOnly Handled As New HashSet(Of Form)
+    Private ReadOnly Opened As New Dictionary(Of Form, DateTime)
+    Private ReadOnly Errors As New List(Of Exception)
     Private UiThread As Threading.Thread
 
     Public Sub Run(ByVal action As Action)
@@ -23,20 +25,24 @@ Public Module Ui
         Dim err As Exception = Nothing
         Dim done As New Threading.ManualResetEvent(False)
         Work.Add(Sub()
+                     Errors.Clear()
                      Try
                          action()
                      Catch ex As Exception
                          err = ex
                      End Try
+                     If err Is Nothing AndAlso Errors.Count > 0 Then err = Errors(0)
                      done.Set()
                  End Sub)
-        done.WaitOne()
+        If Not done.WaitOne(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The form is still busy: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Text)))
         If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
 
     Private Sub Pumping()
         Dim watcher As New Timer With {.Interval = 100}
         AddHandler watcher.Tick, AddressOf Answer
+        ' An exception in an event handler fails the test instead of opening the exception dialog.
+        AddHandler Application.ThreadException, Sub(sender, e) Errors.Add(e.Exception)
         watcher.Start()
         For Each a In Work.GetConsumingEnumerable()
             a()
@@ -47,14 +53,22 @@ Public Module Ui
     ' loop of a dialog that an answer opens (an overwrite prompt, say).
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Modal OrElse Not Handled.Add(f) Then Continue For
+            If Not f.Modal OrElse Handled.Contains(f) Then Continue For
+            ' Mono's file dialog draws thumbnails of the pictures in its folder on a thread that
+            ' waits for this one; closed before they are drawn, both hang. So it is answered once
+            ' it has been open for half a second.
+            If Not Opened.ContainsKey(f) Then Opened(f) = DateTime.Now
+            If f.GetType().Name = "DialogForm" AndAlso DateTime.Now < Opened(f).AddMilliseconds(500) Then Continue For
+            Handled.Add(f)
+            AddHandler f.VisibleChanged, AddressOf Forget
             Select Case f.GetType().Name
                 Case "MessageBoxForm"
                     Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                     Dim wanted = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
                     Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                    Dim b = buttons.FirstOrDefault(Function(x) x.DialogResult = wanted)
-                    If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
+                    ' Mono's message box buttons carry their answer only in their text; a box with no
+                    ' OK button gets its first one (Yes).
+                    Dim b = buttons.FirstOrDefault(Function(x) x.Text = wanted.ToString())
                     If b Is Nothing Then b = buttons.First()
                     b.PerformClick()
                 Case "DialogForm"
@@ -66,6 +80,16 @@ Public Module Ui
                     End If
             End Select
         Next
+    End Sub
+
+    ' Mono shows a file dialog's one form again each time it is opened: once hidden, it waits for
+    ' its next answer.
+    Private Sub Forget(ByVal sender As Object, ByVal e As EventArgs)
+        Dim f = CType(sender, Form)
+        If f.Visible Then Return
+        RemoveHandler f.VisibleChanged, AddressOf Forget
+        Handled.Remove(f)
+        Opened.Remove(f)
     End Sub
 
     Private Sub Click(ByVal f As Form, ByVal ParamArray texts() As String)
@@ -82,6 +106,7 @@ Public Module Ui
         Answers.Clear()
         FileAnswers.Clear()
         Handled.Clear()
+        Opened.Clear()
         FastQuizSCAN.My.MySettings.Default.Reset()
         Folder = Path.Combine(Path.GetTempPath(), "fqs-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)

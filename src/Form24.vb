@@ -1,0 +1,23 @@
+Public Class Form24
+
+    Private Sub Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+
+    End Sub
+
+    Private Sub Form24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid takes the first row filled into an empty table for one the user is adding
+        ' and shows no other; its new-row line comes back once the rows are in.
+        Me.Ασκήσεις_Φωτοκουίζ_1DataGridView.AllowUserToAddRows = False
+        Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)
+        Me.Ασκήσεις_Φωτοκουίζ_1DataGridView.AllowUserToAddRows = True
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form17.Show()
+        Me.Close()
+    End Sub
+End Class
