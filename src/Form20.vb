@@ -20,4 +20,12 @@ Public Class Form20
         Form18.Show()
     End Sub
 
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Form22.Show()
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Form21.Show()
+    End Sub
+
 End Class

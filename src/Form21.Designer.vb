@@ -954,7 +954,7 @@ Partial Class Form21
         'Timer1
         '
         Me.Timer1.Enabled = True
-        Me.Timer1.Interval = 1
+        Me.Timer1.Interval = 200
         '
         'PictureBox
         '

@@ -104,10 +104,6 @@ Public Class CheckUpTests
                    Using Sheet(f, Numbers(f))
                        f.Button1.PerformClick()
                    End Using
-                   ' The dialog starts on the Desktop; where that is missing, Mono's dialog opens the last
-                   ' folder used and, if that holds pictures, deadlocks making their thumbnails when the
-                   ' answer comes at once.
-                   Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
                    Ui.FileAnswers.Enqueue(Path.Combine(Ui.Folder, "sheet.png"))
                    f.Button3.PerformClick()
                    Using png = Image.FromFile(Path.Combine(Ui.Folder, "sheet.png"))
@@ -136,8 +132,8 @@ Public Class CheckUpTests
 
     ' The marked sheet behind the form: under Xvfb Mono does not honour TransparencyKey, so it is
     ' shown in a window of its own over the spots Timer1 reads, white, with a black mark on each
-    ' bubble given and a light grey one on the faint bubble. Then Timer1 reads the screen once.
-    Private Function Sheet(ByVal f As FastQuizSCAN.Form21, ByVal marks() As Control, Optional ByVal faint As Control = Nothing) As Form
+    ' bubble given and a light grey one on the faint bubble; Timer1 then reads it.
+    Private Function Sheet(ByVal f As Form, ByVal marks() As Control, Optional ByVal faint As Control = Nothing) As Form
         Dim s As New Form With {.FormBorderStyle = FormBorderStyle.None, .StartPosition = FormStartPosition.Manual, .TopMost = True,
                                 .ShowInTaskbar = False, .BackColor = Color.White, .Bounds = Screen.PrimaryScreen.Bounds}
         AddHandler s.Paint, Sub(sender, e)
@@ -148,16 +144,9 @@ Public Class CheckUpTests
                                 Next
                             End Sub
         s.Show()
-        s.Refresh()
-        Tick(f)
+        Ui.Pump(1000)
         Return s
     End Function
-
-    ' One tick of Timer1. Ui.Pump is not used while the check-up screen is open: its 1 ms timer,
-    ' whose tick copies 195 spots of the screen, keeps Mono's Application.DoEvents from returning.
-    Private Sub Tick(ByVal f As FastQuizSCAN.Form21)
-        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Timer1, {EventArgs.Empty})
-    End Sub
 
     ' Where Timer1 reads a bubble: the form's location, each location up the chain, then +8, +31.
     Private Function Spot(ByVal f As Form, ByVal c As Control) As Point
