@@ -225,6 +225,9 @@ Partial Public Class Form21
         col193 = Marked(pic193)
         col194 = Marked(pic194)
 
+        ' A number that cannot be read leaves no student or exercise of an earlier sheet behind.
+        Me._MyDatabase_2DataSet.Εισαγωγή_Μαθητών.Clear()
+        Me._MyDatabase_2DataSet.Right_Scanning_Answers.Clear()
         Param1ToolStripTextBox.Text = stunb
         FillByIDToolStripButton.PerformClick()
         Param1ToolStripTextBox1.Text = exenb
