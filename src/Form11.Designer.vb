@@ -377,6 +377,7 @@ Partial Class Form11
         Me.BindingNavigatorPositionItem.Enabled = False
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         Me.BindingNavigatorPositionItem.Text = "0"
         Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
         '
@@ -870,6 +871,7 @@ Partial Class Form11
         Me.BindingNavigatorPositionItem1.AutoSize = False
         Me.BindingNavigatorPositionItem1.Name = "BindingNavigatorPositionItem1"
         Me.BindingNavigatorPositionItem1.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem1.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         Me.BindingNavigatorPositionItem1.Text = "0"
         Me.BindingNavigatorPositionItem1.ToolTipText = "Current position"
         '

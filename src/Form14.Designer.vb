@@ -856,6 +856,7 @@ Partial Class Form14
         Me.BindingNavigatorPositionItem.AutoSize = False
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         Me.BindingNavigatorPositionItem.Text = "0"
         Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
         '
@@ -941,6 +942,7 @@ Partial Class Form14
         '
         Me.ΕνότηταToolStripTextBox.Name = "ΕνότηταToolStripTextBox"
         Me.ΕνότηταToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.ΕνότηταToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ΟμάδαToolStripLabel
         '
@@ -954,6 +956,7 @@ Partial Class Form14
         '
         Me.ΟμάδαToolStripTextBox.Name = "ΟμάδαToolStripTextBox"
         Me.ΟμάδαToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.ΟμάδαToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'Επιλογή_ενότητας_ομάδαςToolStripButton
         '

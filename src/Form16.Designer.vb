@@ -513,6 +513,7 @@ Partial Class Form16
         Me.BindingNavigatorPositionItem.AutoSize = False
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         Me.BindingNavigatorPositionItem.Text = "0"
         Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
         '
@@ -835,6 +836,7 @@ Partial Class Form16
         Me.ΕνότηταToolStripTextBox.Font = New System.Drawing.Font("Segoe UI Semibold", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΕνότηταToolStripTextBox.Name = "ΕνότηταToolStripTextBox"
         Me.ΕνότηταToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.ΕνότηταToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ΟμάδαToolStripLabel
         '
@@ -849,6 +851,7 @@ Partial Class Form16
         Me.ΟμάδαToolStripTextBox.Font = New System.Drawing.Font("Segoe UI Semibold", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΟμάδαToolStripTextBox.Name = "ΟμάδαToolStripTextBox"
         Me.ΟμάδαToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.ΟμάδαToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'Επιλογή_ενότητας_ομάδαςToolStripButton
         '

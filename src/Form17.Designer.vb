@@ -421,6 +421,7 @@ Partial Class Form17
         Me.BindingNavigatorPositionItem.AutoSize = False
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(32, 23)
+        Me.BindingNavigatorPositionItem.TextBox.MinimumSize = New System.Drawing.Size(32, 0)
         Me.BindingNavigatorPositionItem.Text = "0"
         Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
         '

@@ -375,6 +375,7 @@ Partial Class Form18
         Me.BindingNavigatorPositionItem.Enabled = False
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         Me.BindingNavigatorPositionItem.Text = "0"
         Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
         '
@@ -623,6 +624,7 @@ Partial Class Form18
         Me.ΕνότηταToolStripTextBox.Font = New System.Drawing.Font("Segoe UI Semibold", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΕνότηταToolStripTextBox.Name = "ΕνότηταToolStripTextBox"
         Me.ΕνότηταToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.ΕνότηταToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ΟμάδαToolStripLabel
         '
@@ -637,6 +639,7 @@ Partial Class Form18
         Me.ΟμάδαToolStripTextBox.Font = New System.Drawing.Font("Segoe UI Semibold", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΟμάδαToolStripTextBox.Name = "ΟμάδαToolStripTextBox"
         Me.ΟμάδαToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.ΟμάδαToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'Επιλογή_ενότητας_ομάδαςToolStripButton
         '
@@ -1190,6 +1193,7 @@ Partial Class Form18
         Me.BindingNavigatorPositionItem1.AutoSize = False
         Me.BindingNavigatorPositionItem1.Name = "BindingNavigatorPositionItem1"
         Me.BindingNavigatorPositionItem1.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem1.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         Me.BindingNavigatorPositionItem1.Text = "0"
         Me.BindingNavigatorPositionItem1.ToolTipText = "Current position"
         '
@@ -1258,6 +1262,7 @@ Partial Class Form18
         Me.ΕνότηταToolStripTextBox1.ForeColor = System.Drawing.Color.Maroon
         Me.ΕνότηταToolStripTextBox1.Name = "ΕνότηταToolStripTextBox1"
         Me.ΕνότηταToolStripTextBox1.Size = New System.Drawing.Size(100, 25)
+        Me.ΕνότηταToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ΟμάδαToolStripLabel1
         '
@@ -1273,6 +1278,7 @@ Partial Class Form18
         Me.ΟμάδαToolStripTextBox1.ForeColor = System.Drawing.Color.Maroon
         Me.ΟμάδαToolStripTextBox1.Name = "ΟμάδαToolStripTextBox1"
         Me.ΟμάδαToolStripTextBox1.Size = New System.Drawing.Size(100, 25)
+        Me.ΟμάδαToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'Select1ToolStripButton
         '

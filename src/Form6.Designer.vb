@@ -377,6 +377,7 @@ Partial Class Form6
         Me.BindingNavigatorPositionItem.Enabled = False
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         Me.BindingNavigatorPositionItem.Text = "0"
         Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
         '
@@ -568,6 +569,7 @@ Partial Class Form6
         '
         Me.ΕνότηταToolStripTextBox.Name = "ΕνότηταToolStripTextBox"
         Me.ΕνότηταToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.ΕνότηταToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ΟμάδαToolStripLabel
         '
@@ -580,6 +582,7 @@ Partial Class Form6
         '
         Me.ΟμάδαToolStripTextBox.Name = "ΟμάδαToolStripTextBox"
         Me.ΟμάδαToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.ΟμάδαToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'Επιλογή_ενότητας_ομάδαςToolStripButton
         '
@@ -815,6 +818,7 @@ Partial Class Form6
         Me.BindingNavigatorPositionItem1.AutoSize = False
         Me.BindingNavigatorPositionItem1.Name = "BindingNavigatorPositionItem1"
         Me.BindingNavigatorPositionItem1.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem1.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         Me.BindingNavigatorPositionItem1.Text = "0"
         Me.BindingNavigatorPositionItem1.ToolTipText = "Current position"
         '
@@ -1015,6 +1019,7 @@ Partial Class Form6
         Me.ΕνότηταToolStripTextBox1.ForeColor = System.Drawing.Color.Maroon
         Me.ΕνότηταToolStripTextBox1.Name = "ΕνότηταToolStripTextBox1"
         Me.ΕνότηταToolStripTextBox1.Size = New System.Drawing.Size(100, 25)
+        Me.ΕνότηταToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ΟμάδαToolStripLabel1
         '
@@ -1030,6 +1035,7 @@ Partial Class Form6
         Me.ΟμάδαToolStripTextBox1.ForeColor = System.Drawing.Color.Maroon
         Me.ΟμάδαToolStripTextBox1.Name = "ΟμάδαToolStripTextBox1"
         Me.ΟμάδαToolStripTextBox1.Size = New System.Drawing.Size(100, 25)
+        Me.ΟμάδαToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'Επιλογή_ενότητας_ομάδαςToolStripButton1
         '

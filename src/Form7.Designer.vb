@@ -627,6 +627,7 @@ Partial Class Form7
         Me.BindingNavigatorPositionItem.AutoSize = False
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         Me.BindingNavigatorPositionItem.Text = "0"
         Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
         '
@@ -1191,6 +1192,7 @@ Partial Class Form7
         Me.ΕπώνυμοToolStripTextBox.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΕπώνυμοToolStripTextBox.Name = "ΕπώνυμοToolStripTextBox"
         Me.ΕπώνυμοToolStripTextBox.Size = New System.Drawing.Size(170, 25)
+        Me.ΕπώνυμοToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(170, 0)
         '
         'ΌνομαToolStripLabel
         '
@@ -1205,6 +1207,7 @@ Partial Class Form7
         Me.ΌνομαToolStripTextBox.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΌνομαToolStripTextBox.Name = "ΌνομαToolStripTextBox"
         Me.ΌνομαToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.ΌνομαToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ΤάξηToolStripLabel
         '
@@ -1219,6 +1222,7 @@ Partial Class Form7
         Me.ΤάξηToolStripTextBox.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΤάξηToolStripTextBox.Name = "ΤάξηToolStripTextBox"
         Me.ΤάξηToolStripTextBox.Size = New System.Drawing.Size(50, 25)
+        Me.ΤάξηToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         '
         'FillByStudentToolStripButton
         '

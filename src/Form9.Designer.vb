@@ -266,6 +266,7 @@ Partial Class Form9
         Me.BindingNavigatorPositionItem.AutoSize = False
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.TextBox.MinimumSize = New System.Drawing.Size(50, 0)
         Me.BindingNavigatorPositionItem.Text = "0"
         Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
         '
@@ -663,6 +664,7 @@ Partial Class Form9
         Me.ΕπώνυμοToolStripTextBox.ForeColor = System.Drawing.Color.DarkRed
         Me.ΕπώνυμοToolStripTextBox.Name = "ΕπώνυμοToolStripTextBox"
         Me.ΕπώνυμοToolStripTextBox.Size = New System.Drawing.Size(170, 28)
+        Me.ΕπώνυμοToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(170, 0)
         '
         'ΌνομαToolStripLabel
         '
@@ -678,6 +680,7 @@ Partial Class Form9
         Me.ΌνομαToolStripTextBox.ForeColor = System.Drawing.Color.DarkRed
         Me.ΌνομαToolStripTextBox.Name = "ΌνομαToolStripTextBox"
         Me.ΌνομαToolStripTextBox.Size = New System.Drawing.Size(100, 28)
+        Me.ΌνομαToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'SelStudToolStripButton
         '

@@ -52,6 +52,8 @@ Public Class StudentsTests
                    Assert.Equal({"Nikos", "Maria"}, saved.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Όνομα"))))
                    Assert.IsType(Of Byte())(saved.Rows(0)("Φωτο"))
 
+                   ' The search boxes keep their width while empty, so that a user can click into them.
+                   Assert.Equal(100, f.ΌνομαToolStripTextBox.Width)
                    f.ΕπώνυμοToolStripTextBox.Text = "Papadopoulos"
                    f.ΌνομαToolStripTextBox.Text = "Maria"
                    f.ΤάξηToolStripTextBox.Text = "A1"
