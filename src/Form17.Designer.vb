@@ -837,6 +837,7 @@ Partial Class Form17
         Me.Φωτο1PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο1PictureBox.TabIndex = 9
         Me.Φωτο1PictureBox.TabStop = False
+        Me.Φωτο1PictureBox.WaitOnLoad = True
         '
         'Φωτο5PictureBox
         '
@@ -851,6 +852,7 @@ Partial Class Form17
         Me.Φωτο5PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο5PictureBox.TabIndex = 66
         Me.Φωτο5PictureBox.TabStop = False
+        Me.Φωτο5PictureBox.WaitOnLoad = True
         '
         'Φωτο2PictureBox
         '
@@ -865,6 +867,7 @@ Partial Class Form17
         Me.Φωτο2PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο2PictureBox.TabIndex = 11
         Me.Φωτο2PictureBox.TabStop = False
+        Me.Φωτο2PictureBox.WaitOnLoad = True
         '
         'Φωτο3PictureBox
         '
@@ -879,6 +882,7 @@ Partial Class Form17
         Me.Φωτο3PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο3PictureBox.TabIndex = 13
         Me.Φωτο3PictureBox.TabStop = False
+        Me.Φωτο3PictureBox.WaitOnLoad = True
         '
         'Φωτο4PictureBox
         '
@@ -893,6 +897,7 @@ Partial Class Form17
         Me.Φωτο4PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο4PictureBox.TabIndex = 15
         Me.Φωτο4PictureBox.TabStop = False
+        Me.Φωτο4PictureBox.WaitOnLoad = True
         '
         'Button9
         '

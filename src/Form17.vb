@@ -99,8 +99,8 @@ Partial Public Class Form17
         ' The path goes into the label bound to the Imloc1 column, so the row keeps where the
         ' photo came from.
         Imloc1Label1.Text = Φωτο1PictureBox.ImageLocation
-        ' The picture goes into the row at once: a picture box tells no change, and Mono's
-        ' EndEdit pulls no bound value.
+        ' The picture, loaded before ImageLocation returns (WaitOnLoad), goes into the row at once:
+        ' a picture box tells no change, and Mono's EndEdit pulls no bound value.
         Φωτο1PictureBox.DataBindings("Image").WriteValue()
     End Sub
 

@@ -887,6 +887,7 @@ Partial Class Form19
         Me.ΕικόναPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.ΕικόναPictureBox.TabIndex = 9
         Me.ΕικόναPictureBox.TabStop = False
+        Me.ΕικόναPictureBox.WaitOnLoad = True
         '
         'Button5
         '

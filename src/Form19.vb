@@ -258,8 +258,8 @@ Public Class Form19
 
     Private Sub OpenFileDialog1_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         ΕικόναPictureBox.ImageLocation = OpenFileDialog1.FileName
-        ' The picture goes into the row at once: a picture box tells no change, and Mono's
-        ' EndEdit pulls no bound value.
+        ' The picture, loaded before ImageLocation returns (WaitOnLoad), goes into the row at once:
+        ' a picture box tells no change, and Mono's EndEdit pulls no bound value.
         ΕικόναPictureBox.DataBindings("Image").WriteValue()
     End Sub
 

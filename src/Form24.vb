@@ -16,6 +16,15 @@ Public Class Form24
 
     End Sub
 
+    ' Mono's grid cannot draw an image cell of an exercise without its picture (it throws); the
+    ' cell is drawn empty.
+    Private Sub Ασκήσεις_Φωτοκουίζ_1DataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles Ασκήσεις_Φωτοκουίζ_1DataGridView.CellFormatting
+        If (e.Value Is Nothing OrElse IsDBNull(e.Value)) AndAlso e.DesiredType Is GetType(Image) Then
+            e.Value = Nothing
+            e.FormattingApplied = True
+        End If
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form17.Show()
         Me.Close()

@@ -14,6 +14,13 @@ Public Class PhotoquizTests
         Return file
     End Function
 
+    ' The size of a picture as the database holds it.
+    Private Shared Function Stored(ByVal bytes As Object) As Size
+        Using ms As New MemoryStream(CType(bytes, Byte())), b As New Bitmap(ms)
+            Return b.Size
+        End Using
+    End Function
+
     ' A mouse click: the button takes the focus (the box left behind validates), then clicks.
     Private Shared Sub Click(ByVal button As Button)
         button.FindForm().ActiveControl = button
@@ -85,7 +92,7 @@ Public Class PhotoquizTests
                                 {"Ενότητα", "Ομάδα", "Όνομα1", "Όνομα2", "Όνομα3", "Όνομα4", "Όνομα5", "Απάντηση1", "Απάντηση2", "Απάντηση3", "Απάντηση4", "Απάντηση5"}.Select(Function(c) CStr(row(c))))
                    Assert.Equal(pictures, {"Imloc1", "Imloc2", "Imloc3", "Imloc4", "Imloc5"}.Select(Function(c) CStr(row(c))))
                    For Each c In {"Φωτο1", "Φωτο2", "Φωτο3", "Φωτο4", "Φωτο5"}
-                       Assert.IsType(Of Byte())(row(c))
+                       Assert.Equal(New Size(16, 12), Stored(row(c)))
                    Next
 
                    Dim doc = Path.Combine(Ui.Folder, "photoquiz1.doc")
@@ -165,6 +172,41 @@ Public Class PhotoquizTests
                End Sub)
     End Sub
 
+    ' The data tables list exercises saved without their pictures, and take a new one in the
+    ' grid's new row.
+    <Fact>
+    Public Sub PhotoquizTables_ShowExercisesWithoutPictures()
+        Ui.Run(Sub()
+                   Dim menu = Ui.StartProgram()
+                   menu.Button7.PerformClick()
+                   Dim f1 = Ui.Open(Of FastQuizSCAN.Form17)()
+                   Click(f1.Button6)
+                   Type(f1.ΕνότηταTextBox, "Biology")
+                   Click(f1.Button7)
+                   Click(f1.Button9)
+                   Ui.Pump(300)
+                   Dim table1 = Ui.Open(Of FastQuizSCAN.Form24)()
+                   Assert.Equal("Biology", table1.Ασκήσεις_Φωτοκουίζ_1DataGridView.Rows(0).Cells(1).Value)
+                   table1.Ασκήσεις_Φωτοκουίζ_1DataGridView.CurrentCell = table1.Ασκήσεις_Φωτοκουίζ_1DataGridView.Rows(1).Cells(1)
+                   Ui.Pump(300)
+
+                   menu.Button8.PerformClick()
+                   Dim f2 = Ui.Open(Of FastQuizSCAN.Form19)()
+                   Click(f2.Button1)
+                   Type(f2.ΕνότηταTextBox, "Houses")
+                   For Each l In Blanks(f2)
+                       Drag(l, -600, 0)
+                   Next
+                   Click(f2.Button2)
+                   Click(f2.Button5)
+                   Ui.Pump(300)
+                   Dim table2 = Ui.Open(Of FastQuizSCAN.Form26)()
+                   Assert.Equal("Houses", table2.Φωτοκουίζ_2DataGridView.Rows(0).Cells(1).Value)
+                   table2.Φωτοκουίζ_2DataGridView.CurrentCell = table2.Φωτοκουίζ_2DataGridView.Rows(1).Cells(1)
+                   Ui.Pump(300)
+               End Sub)
+    End Sub
+
     ' A photoquiz 2 exercise as a user enters it: Insert New Exercise, the boxes, Enter Image, and
     ' the five blank labels dragged onto the picture, each by (dx, dy) plus 30 down for the next.
     Private Shared Sub NewExercise2(ByVal f As FastQuizSCAN.Form19, ByVal course As String, ByVal dx As Integer, ByVal dy As Integer)
@@ -208,7 +250,7 @@ Public Class PhotoquizTests
                    Assert.Equal({"Houses", "1", "C", "A", "E", "B", "D", "Roof", "Door", "Window", "Chimney", "Garden"},
                                 {"Ενότητα", "Ομάδα", "Κενό1", "Κενό2", "Κενό3", "Κενό4", "Κενό5", "Απάντηση1", "Απάντηση2", "Απάντηση3", "Απάντηση4", "Απάντηση5"}.Select(Function(c) CStr(row(c))))
                    Assert.Equal(placed, Enumerable.Range(1, 5).Select(Function(i) New Point(CInt(row("PosX" & i)), CInt(row("PosY" & i)))))
-                   Assert.IsType(Of Byte())(row("Εικόνα"))
+                   Assert.Equal(New Size(16, 12), Stored(row("Εικόνα")))
                    Assert.Equal(placed, Places(f))
                    Assert.Equal({"C", "A", "E", "B", "D"}, Blanks(f).Select(Function(l) l.Text))
 
