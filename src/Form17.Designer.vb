@@ -838,6 +838,7 @@ Partial Class Form17
         Me.Φωτο1PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο1PictureBox.TabIndex = 9
         Me.Φωτο1PictureBox.TabStop = False
+        Me.Φωτο1PictureBox.WaitOnLoad = True
         '
         'Φωτο5PictureBox
         '
@@ -852,6 +853,7 @@ Partial Class Form17
         Me.Φωτο5PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο5PictureBox.TabIndex = 66
         Me.Φωτο5PictureBox.TabStop = False
+        Me.Φωτο5PictureBox.WaitOnLoad = True
         '
         'Φωτο2PictureBox
         '
@@ -866,6 +868,7 @@ Partial Class Form17
         Me.Φωτο2PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο2PictureBox.TabIndex = 11
         Me.Φωτο2PictureBox.TabStop = False
+        Me.Φωτο2PictureBox.WaitOnLoad = True
         '
         'Φωτο3PictureBox
         '
@@ -880,6 +883,7 @@ Partial Class Form17
         Me.Φωτο3PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο3PictureBox.TabIndex = 13
         Me.Φωτο3PictureBox.TabStop = False
+        Me.Φωτο3PictureBox.WaitOnLoad = True
         '
         'Φωτο4PictureBox
         '
@@ -894,6 +898,7 @@ Partial Class Form17
         Me.Φωτο4PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο4PictureBox.TabIndex = 15
         Me.Φωτο4PictureBox.TabStop = False
+        Me.Φωτο4PictureBox.WaitOnLoad = True
         '
         'Button9
         '
