@@ -421,6 +421,7 @@ Partial Class Form17
         Me.BindingNavigatorPositionItem.AutoSize = False
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(32, 23)
+        Me.BindingNavigatorPositionItem.TextBox.MinimumSize = New System.Drawing.Size(32, 0)
         Me.BindingNavigatorPositionItem.Text = "0"
         Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
         '
@@ -837,6 +838,7 @@ Partial Class Form17
         Me.Φωτο1PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο1PictureBox.TabIndex = 9
         Me.Φωτο1PictureBox.TabStop = False
+        Me.Φωτο1PictureBox.WaitOnLoad = True
         '
         'Φωτο5PictureBox
         '
@@ -851,6 +853,7 @@ Partial Class Form17
         Me.Φωτο5PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο5PictureBox.TabIndex = 66
         Me.Φωτο5PictureBox.TabStop = False
+        Me.Φωτο5PictureBox.WaitOnLoad = True
         '
         'Φωτο2PictureBox
         '
@@ -865,6 +868,7 @@ Partial Class Form17
         Me.Φωτο2PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο2PictureBox.TabIndex = 11
         Me.Φωτο2PictureBox.TabStop = False
+        Me.Φωτο2PictureBox.WaitOnLoad = True
         '
         'Φωτο3PictureBox
         '
@@ -879,6 +883,7 @@ Partial Class Form17
         Me.Φωτο3PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο3PictureBox.TabIndex = 13
         Me.Φωτο3PictureBox.TabStop = False
+        Me.Φωτο3PictureBox.WaitOnLoad = True
         '
         'Φωτο4PictureBox
         '
@@ -893,6 +898,7 @@ Partial Class Form17
         Me.Φωτο4PictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Φωτο4PictureBox.TabIndex = 15
         Me.Φωτο4PictureBox.TabStop = False
+        Me.Φωτο4PictureBox.WaitOnLoad = True
         '
         'Button9
         '
