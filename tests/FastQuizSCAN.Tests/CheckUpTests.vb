@@ -114,7 +114,9 @@ Public Class CheckUpTests
     End Sub
 
     ' Student 7 and the right answers of exercise 1 (true-false 1T 2F 3T 4T 5F, multiple choice
-    ' 1A 2B 3C 4D 5E) are stored; the check-up screen is opened from the tests screen.
+    ' 1A 2B 3C 4D 5E) are stored; the check-up screen is opened from the tests screen and put at
+    ' the top left of the screen, where maximized it would stand (Xvfb has no window manager to
+    ' maximize it, and Mono's screen copy throws for a bubble off the screen).
     Private Function OpenCheckUp() As FastQuizSCAN.Form21
         Dim menu = Ui.StartProgram()
         Ui.Db("INSERT INTO [Εισαγωγή Μαθητών] ([Κωδικός μαθητή], Επώνυμο, Όνομα) VALUES (@p0, @p1, @p2)", 7, "Papadaki", "Maria")
@@ -122,7 +124,9 @@ Public Class CheckUpTests
               "VALUES (@p0, @p1, 1, 0, 0, 1, 1, 0, 1, 0, 0, 1, 1, 1, 1, 1, 1)", "History", "3")
         menu.Button9.PerformClick()
         Ui.Open(Of FastQuizSCAN.Form20)().Button7.PerformClick()
-        Return Ui.Open(Of FastQuizSCAN.Form21)()
+        Dim f = Ui.Open(Of FastQuizSCAN.Form21)()
+        f.Location = Point.Empty
+        Return f
     End Function
 
     ' The bubbles of student number 007 and exercise number 001.
@@ -132,19 +136,27 @@ Public Class CheckUpTests
 
     ' The marked sheet behind the form: under Xvfb Mono does not honour TransparencyKey, so it is
     ' shown in a window of its own over the spots Timer1 reads, white, with a black mark on each
-    ' bubble given and a light grey one on the faint bubble; Timer1 then reads it.
-    Private Function Sheet(ByVal f As Form, ByVal marks() As Control, Optional ByVal faint As Control = Nothing) As Form
+    ' bubble given and a light grey one on the faint bubble; then Timer1 reads it twice.
+    Private Function Sheet(ByVal f As FastQuizSCAN.Form21, ByVal marks() As Control, Optional ByVal faint As Control = Nothing) As Form
         Dim s As New Form With {.FormBorderStyle = FormBorderStyle.None, .StartPosition = FormStartPosition.Manual, .TopMost = True,
                                 .ShowInTaskbar = False, .BackColor = Color.White, .Bounds = Screen.PrimaryScreen.Bounds}
+        Dim drawn = False, ticks = 0
         AddHandler s.Paint, Sub(sender, e)
                                 For Each b In marks.Concat({faint}).Where(Function(x) x IsNot Nothing)
                                     Using brush As New SolidBrush(If(b Is faint, Color.FromArgb(236, 236, 236), Color.Black))
                                         e.Graphics.FillRectangle(brush, New Rectangle(s.PointToClient(Spot(f, b)), New Size(33, 12)))
                                     End Using
                                 Next
+                                drawn = True
                             End Sub
+        Dim counter As EventHandler = Sub(sender, e) If drawn Then ticks += 1
+        AddHandler f.Timer1.Tick, counter
         s.Show()
-        Ui.Pump(1000)
+        Dim until = DateTime.Now.AddSeconds(60)
+        Do While ticks < 2 AndAlso DateTime.Now < until
+            Ui.Pump()
+        Loop
+        RemoveHandler f.Timer1.Tick, counter
         Return s
     End Function
 
