@@ -86,7 +86,8 @@ Public Class StartTests
         Assert.Equal("http://shop.example/buy-now.html", File.ReadAllText(opened).Trim())
     End Sub
 
-    ' Each button of the main menu and of the tests screen opens the screen whose title it bears.
+    ' Each button of the main menu and of the tests screen opens the screen whose title it bears;
+    ' each screen is closed again before its timers run.
     <Fact>
     Public Sub MenusOpenEveryScreen()
         Ui.Run(Sub()
@@ -96,8 +97,9 @@ Public Class StartTests
                    screens.AddRange(Ui.Open(Of FastQuizSCAN.Form20)().Controls.OfType(Of Button)())
                    For Each b In screens
                        b.PerformClick()
-                       Ui.Pump()
-                       Assert.True(Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Visible AndAlso f.Text.Trim() = b.Text), b.Text)
+                       Dim screen = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Text.Trim() = b.Text)
+                       Assert.True(screen IsNot Nothing, b.Text)
+                       If screen IsNot menu AndAlso b IsNot menu.Button9 Then screen.Dispose()
                    Next
                End Sub)
     End Sub
