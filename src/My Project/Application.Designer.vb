@@ -7,10 +7,6 @@
 ' </auto-generated>
 '------------------------------------------------------------------------------
 
-Option Strict On
-Option Explicit On
-
-
 Namespace My
 
     'NOTE: This file is auto-generated; do not modify it directly.  To make changes,

@@ -7,10 +7,6 @@
 ' </auto-generated>
 '------------------------------------------------------------------------------
 
-Option Strict On
-Option Explicit On
-
-
 Namespace My.Resources
 
     'EndTime.wav (a short silent placeholder for the end-of-time sound) is embedded as a

@@ -7,10 +7,6 @@
 ' </auto-generated>
 '------------------------------------------------------------------------------
 
-Option Strict On
-Option Explicit On
-
-
 Namespace My
 
     <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(), _

@@ -1,4 +1,3 @@
-Imports FastQuizSCAN._MyDatabase_2DataSetTableAdapters
 
 ' Jobs 13-17: the five exams, each from the program's start through the tests screen.
 Public Class ExamsTests
