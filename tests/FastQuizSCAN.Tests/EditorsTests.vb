@@ -3,26 +3,6 @@
 ' start through the main menu.
 Public Class EditorsTests
 
-    ' A mouse click: the button takes the focus (the box left behind validates), then clicks.
-    Private Shared Sub Click(ByVal button As Button)
-        button.FindForm().ActiveControl = button
-        button.PerformClick()
-    End Sub
-
-    ' Fills each box in turn, as a user moving through them: text into a text box, a tick into a
-    ' check box.
-    Private Shared Sub Fill(ByVal ParamArray pairs() As Object)
-        For i = 0 To pairs.Length - 1 Step 2
-            Dim c = CType(pairs(i), Control)
-            c.FindForm().ActiveControl = c
-            If TypeOf c Is CheckBox Then
-                CType(c, CheckBox).Checked = CBool(pairs(i + 1))
-            Else
-                c.Text = CStr(pairs(i + 1))
-            End If
-        Next
-    End Sub
-
     ' Saves the exercise on screen to Word through the save dialog and returns the file's text.
     Private Shared Function ExportToWord(ByVal button As Button, ByVal name As String) As String
         Dim doc = Path.Combine(Ui.Folder, name)

@@ -42,20 +42,6 @@ Public Class ExamsTests
         Return t.Rows(0)
     End Function
 
-    ' A mouse click: the button takes the focus (the box left behind validates), then clicks.
-    Private Shared Sub Click(ByVal button As Button)
-        button.FindForm().ActiveControl = button
-        button.PerformClick()
-    End Sub
-
-    ' Types into each box in turn, as a user tabbing through them.
-    Private Shared Sub TypeStudent(ByVal id As TextBox, ByVal surname As TextBox, ByVal name As TextBox)
-        For Each t In {Tuple.Create(id, "7"), Tuple.Create(surname, "Papadopoulos"), Tuple.Create(name, "Nikos")}
-            t.Item1.FindForm().ActiveControl = t.Item1
-            t.Item1.Text = t.Item2
-        Next
-    End Sub
-
     <Fact>
     Public Sub TrueFalseExamScoresAndStores()
         Ui.Run(Sub()
@@ -70,7 +56,7 @@ Public Class ExamsTests
                    f.Επιλογή_ενότητας_ομάδαςToolStripButton1.PerformClick()
                    Assert.Equal("Water boils at 100 C", f.Ερώτηση_1Label2.Text)
                    f.Button1.PerformClick()
-                   TypeStudent(f.Κωδικός_μαθητήTextBox, f.ΕπώνυμοTextBox, f.ΌνομαTextBox)
+                   Fill(f.Κωδικός_μαθητήTextBox, "7", f.ΕπώνυμοTextBox, "Papadopoulos", f.ΌνομαTextBox, "Nikos")
                    ' True, False, True, True (wrong), True.
                    f.RadioButton1.Checked = True
                    f.RadioButton4.Checked = True
@@ -105,7 +91,7 @@ Public Class ExamsTests
                    f.Επιλογή_ενότητας_ομάδαςToolStripButton.PerformClick()
                    Assert.Equal("Question 1", f.Ερώτηση_1Label2.Text)
                    f.Button1.PerformClick()
-                   TypeStudent(f.Κωδικός_μαθητήTextBox, f.ΕπώνυμοTextBox, f.ΌνομαTextBox)
+                   Fill(f.Κωδικός_μαθητήTextBox, "7", f.ΕπώνυμοTextBox, "Papadopoulos", f.ΌνομαTextBox, "Nikos")
                    ' γ is right: questions 1, 2 and 5 right, 3 and 4 wrong.
                    f.RadioButton3.Checked = True
                    f.RadioButton7.Checked = True
@@ -140,7 +126,7 @@ Public Class ExamsTests
                    f.Επιλογή_ενότητας_ομάδαςToolStripButton.PerformClick()
                    Assert.Equal("Sentence 1 with a ___", f.Ερώτηση_1Label2.Text)
                    f.Button7.PerformClick()
-                   TypeStudent(f.Κωδικός_μαθητήTextBox, f.ΕπώνυμοTextBox, f.ΌνομαTextBox)
+                   Fill(f.Κωδικός_μαθητήTextBox, "7", f.ΕπώνυμοTextBox, "Papadopoulos", f.ΌνομαTextBox, "Nikos")
                    ' B is right: option B is RadioButton2 in question 1, then 9, 14, 19, 24; question 5 gets D.
                    f.RadioButton2.Checked = True
                    f.RadioButton9.Checked = True
@@ -171,7 +157,7 @@ Public Class ExamsTests
                    f.Επιλογή_ενότητας_ομάδαςToolStripButton.PerformClick()
                    Assert.Equal("Paris", f.Απάντηση1Label1.Text)
                    f.Button5.PerformClick()
-                   TypeStudent(f.Κωδικός_μαθητήTextBox, f.ΕπώνυμοTextBox, f.ΌνομαTextBox)
+                   Fill(f.Κωδικός_μαθητήTextBox, "7", f.ΕπώνυμοTextBox, "Papadopoulos", f.ΌνομαTextBox, "Nikos")
                    ' Athens, Rome, Paris right; Berlin and Madrid swapped.
                    Drag(f.Απάντηση3Label1, f.Κενό1Label1)
                    Drag(f.Απάντηση5Label1, f.Κενό2Label1)
@@ -202,7 +188,7 @@ Public Class ExamsTests
                    f.Select1ToolStripButton.PerformClick()
                    Assert.Equal(New Point(300, 351), f.Κενό4Label1.Location)
                    f.Button5.PerformClick()
-                   TypeStudent(f.Κωδικός_μαθητήTextBox, f.ΕπώνυμοTextBox, f.ΌνομαTextBox)
+                   Fill(f.Κωδικός_μαθητήTextBox, "7", f.ΕπώνυμοTextBox, "Papadopoulos", f.ΌνομαTextBox, "Nikos")
                    ' All right but the last two, swapped.
                    Drag(f.Απάντηση1Label1, f.Κενό1Label1)
                    Drag(f.Απάντηση2Label1, f.Κενό2Label1)

@@ -21,21 +21,6 @@ Public Class PhotoquizTests
         End Using
     End Function
 
-    ' A mouse click: the button takes the focus (the box left behind validates), then clicks.
-    Private Shared Sub Click(ByVal button As Button)
-        button.FindForm().ActiveControl = button
-        button.PerformClick()
-    End Sub
-
-    ' Types into each box in turn, as a user tabbing through them.
-    Private Shared Sub Type(ByVal ParamArray boxes() As Object)
-        For i = 0 To boxes.Length - 1 Step 2
-            Dim box = CType(boxes(i), TextBox)
-            box.FindForm().ActiveControl = box
-            box.Text = CStr(boxes(i + 1))
-        Next
-    End Sub
-
     ' Raises a mouse event on a control as the mouse would (OnMouseDown, OnMouseMove, OnMouseUp).
     Private Shared Sub Mouse(ByVal target As Control, ByVal name As String, ByVal x As Integer, ByVal y As Integer)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
@@ -69,7 +54,7 @@ Public Class PhotoquizTests
                    Dim f = Ui.Open(Of FastQuizSCAN.Form17)()
 
                    Click(f.Button6)
-                   Type(f.ΕνότηταTextBox, "Biology", f.ΟμάδαTextBox, "A",
+                   Fill(f.ΕνότηταTextBox, "Biology", f.ΟμάδαTextBox, "A",
                         f.Όνομα1TextBox, "Cat", f.Όνομα2TextBox, "Dog", f.Όνομα3TextBox, "Owl", f.Όνομα4TextBox, "Fox", f.Όνομα5TextBox, "Bee",
                         f.Απάντηση1TextBox, "Owl", f.Απάντηση2TextBox, "Bee", f.Απάντηση3TextBox, "Cat", f.Απάντηση4TextBox, "Fox", f.Απάντηση5TextBox, "Dog")
                    Dim pictures As New List(Of String)
@@ -129,12 +114,12 @@ Public Class PhotoquizTests
                    menu.Button7.PerformClick()
                    Dim f = Ui.Open(Of FastQuizSCAN.Form17)()
                    Click(f.Button6)
-                   Type(f.ΕνότηταTextBox, "Biology", f.Όνομα1TextBox, "Cat")
+                   Fill(f.ΕνότηταTextBox, "Biology", f.Όνομα1TextBox, "Cat")
                    Assert.False(f.Button5.Enabled)
                    Click(f.Button7)
                    Assert.True(f.Button5.Enabled)
                    Click(f.Button6)
-                   Type(f.ΕνότηταTextBox, "Physics", f.Όνομα1TextBox, "Lens")
+                   Fill(f.ΕνότηταTextBox, "Physics", f.Όνομα1TextBox, "Lens")
                    Click(f.Button7)
                    Dim rows = Ui.Db("SELECT Ενότητα, Όνομα1 FROM [Ασκήσεις Φωτοκουίζ 1] ORDER BY Κωδικός").Rows.Cast(Of DataRow)()
                    Assert.Equal({"Biology Cat", "Physics Lens"}, rows.Select(Function(r) r(0) & " " & r(1)))
@@ -153,7 +138,7 @@ Public Class PhotoquizTests
                    menu.Button8.PerformClick()
                    Dim f = Ui.Open(Of FastQuizSCAN.Form19)()
                    Click(f.Button1)
-                   Type(f.ΕνότηταTextBox, "Houses", f.Κενό1TextBox, "A")
+                   Fill(f.ΕνότηταTextBox, "Houses", f.Κενό1TextBox, "A")
                    Dim labels = Blanks(f)
                    For i = 0 To 3
                        Drag(labels(i), -600, 30 * i)
@@ -181,7 +166,7 @@ Public Class PhotoquizTests
                    menu.Button7.PerformClick()
                    Dim f1 = Ui.Open(Of FastQuizSCAN.Form17)()
                    Click(f1.Button6)
-                   Type(f1.ΕνότηταTextBox, "Biology")
+                   Fill(f1.ΕνότηταTextBox, "Biology")
                    Click(f1.Button7)
                    Click(f1.Button9)
                    Ui.Pump(300)
@@ -193,7 +178,7 @@ Public Class PhotoquizTests
                    menu.Button8.PerformClick()
                    Dim f2 = Ui.Open(Of FastQuizSCAN.Form19)()
                    Click(f2.Button1)
-                   Type(f2.ΕνότηταTextBox, "Houses")
+                   Fill(f2.ΕνότηταTextBox, "Houses")
                    For Each l In Blanks(f2)
                        Drag(l, -600, 0)
                    Next
@@ -211,7 +196,7 @@ Public Class PhotoquizTests
     ' the five blank labels dragged onto the picture, each by (dx, dy) plus 30 down for the next.
     Private Shared Sub NewExercise2(ByVal f As FastQuizSCAN.Form19, ByVal course As String, ByVal dx As Integer, ByVal dy As Integer)
         Click(f.Button1)
-        Type(f.ΕνότηταTextBox, course, f.ΟμάδαTextBox, "1",
+        Fill(f.ΕνότηταTextBox, course, f.ΟμάδαTextBox, "1",
              f.Κενό1TextBox, "C", f.Κενό2TextBox, "A", f.Κενό3TextBox, "E", f.Κενό4TextBox, "B", f.Κενό5TextBox, "D",
              f.Απάντηση1TextBox, "Roof", f.Απάντηση2TextBox, "Door", f.Απάντηση3TextBox, "Window", f.Απάντηση4TextBox, "Chimney", f.Απάντηση5TextBox, "Garden")
         Ui.FileAnswers.Enqueue(Picture(course & ".png", Color.Green))

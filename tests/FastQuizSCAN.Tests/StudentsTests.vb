@@ -4,24 +4,12 @@ Public Class StudentsTests
     Private Const GeneralExport = "C:\Export Excel Filles\Fast Quiz\General Scoring Table\General Scoring Table.xlsx"
     Private Const AnalyticalExport = "C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table\Analytical Scoring Table.xlsx"
 
-    ' Types into a box as a user does: the box takes the focus first, and leaving it for the next
-    ' box or a button hands its text to the row.
-    Private Shared Sub Type(ByVal box As Control, ByVal text As String)
-        box.FindForm().ActiveControl = box
-        box.Text = text
-    End Sub
-
-    Private Shared Sub Click(ByVal button As Button)
-        button.FindForm().ActiveControl = button
-        button.PerformClick()
-    End Sub
-
     Private Shared Sub NewStudent(ByVal f As FastQuizSCAN.Form7, ByVal id As String, ByVal surname As String, ByVal name As String, ByVal klass As String)
         Click(f.Button2)
-        Type(f.Κωδικός_μαθητήTextBox, id)
-        Type(f.ΕπώνυμοTextBox, surname)
-        Type(f.ΌνομαTextBox, name)
-        Type(f.ΤάξηTextBox, klass)
+        Fill(f.Κωδικός_μαθητήTextBox, id)
+        Fill(f.ΕπώνυμοTextBox, surname)
+        Fill(f.ΌνομαTextBox, name)
+        Fill(f.ΤάξηTextBox, klass)
     End Sub
 
     Private Shared Function Shown(ByVal grid As DataGridView) As List(Of String)
@@ -60,7 +48,7 @@ Public Class StudentsTests
                    f.FillByStudentToolStripButton.PerformClick()
                    Assert.Equal({"2"}, Shown(f.Εισαγωγή_ΜαθητώνDataGridView))
 
-                   Type(f.PhoneTextBox, "2101234567")
+                   Fill(f.PhoneTextBox, "2101234567")
                    Click(f.Button5)
                    Assert.Equal("2101234567", Ui.Db("SELECT Phone FROM [Εισαγωγή Μαθητών] WHERE [Κωδικός μαθητή] = @p0", 2).Rows(0)(0))
 
@@ -90,8 +78,8 @@ Public Class StudentsTests
                    Assert.False(f.Button4.Enabled)
                    Assert.False(f.Button5.Enabled)
 
-                   Type(f.Κωδικός_μαθητήTextBox, "7")
-                   Type(f.ΕπώνυμοTextBox, "Papadopoulos")
+                   Fill(f.Κωδικός_μαθητήTextBox, "7")
+                   Fill(f.ΕπώνυμοTextBox, "Papadopoulos")
                    Click(f.Button3)
                    Assert.Equal("Papadopoulos", Ui.Db("SELECT Επώνυμο FROM [Εισαγωγή Μαθητών] WHERE [Κωδικός μαθητή] = @p0", 7).Rows(0)(0))
                    Assert.True(f.Button4.Enabled)

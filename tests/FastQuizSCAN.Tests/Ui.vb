@@ -74,9 +74,9 @@ Public Module Ui
                 Case "DialogForm"
                     If FileAnswers.Count > 0 Then
                         f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileAnswers.Dequeue()
-                        Click(f, "Save", "Open")
+                        ClickButton(f, "Save", "Open")
                     Else
-                        Click(f, "Cancel")
+                        ClickButton(f, "Cancel")
                     End If
             End Select
         Next
@@ -92,7 +92,7 @@ Public Module Ui
         Opened.Remove(f)
     End Sub
 
-    Private Sub Click(ByVal f As Form, ByVal ParamArray texts() As String)
+    Private Sub ClickButton(ByVal f As Form, ByVal ParamArray texts() As String)
         f.Controls.OfType(Of Button)().First(Function(b) texts.Contains(b.Text.Replace("&", ""))).PerformClick()
     End Sub
 
@@ -136,6 +136,27 @@ Public Module Ui
             Application.DoEvents()
             Threading.Thread.Sleep(5)
         Loop While DateTime.Now < until
+    End Sub
+
+    ' A mouse click: the button takes the focus (the box left behind validates; under Mono a box
+    ' hands its text to its row only when it loses the focus), then clicks.
+    Public Sub Click(ByVal button As Button)
+        button.FindForm().ActiveControl = button
+        button.PerformClick()
+    End Sub
+
+    ' Fills each box in turn, as a user moving through them: text into a text box, a tick into a
+    ' check box.
+    Public Sub Fill(ByVal ParamArray pairs() As Object)
+        For i = 0 To pairs.Length - 1 Step 2
+            Dim c = CType(pairs(i), Control)
+            c.FindForm().ActiveControl = c
+            If TypeOf c Is CheckBox Then
+                CType(c, CheckBox).Checked = CBool(pairs(i + 1))
+            Else
+                c.Text = CStr(pairs(i + 1))
+            End If
+        Next
     End Sub
 
     Public Function Open(Of T As Form)() As T
