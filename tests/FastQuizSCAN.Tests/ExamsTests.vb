@@ -4,10 +4,7 @@ Public Class ExamsTests
 
     ' Opens the tests screen from the main menu and clicks its button for the exam.
     Private Shared Function OpenExam(Of T As Form)(ByVal menu As FastQuizSCAN.InsertForm, ByVal button As Integer) As T
-        menu.Button9.PerformClick()
-        Ui.Open(Of FastQuizSCAN.Form20)().Controls.OfType(Of Button)().First(Function(b) b.Name = "Button" & button).PerformClick()
-        Ui.Pump()
-        Return Ui.Open(Of T)()
+        Return CType(Open(menu, button, GetType(T)), T)
     End Function
 
     ' Stores one exercise row through its table adapter, as the editor forms save it.
@@ -214,11 +211,11 @@ Public Class ExamsTests
         New Object() {4, GetType(FastQuizSCAN.Form16), "Button5", "Button6", "Button7", "Button4", "Button1", "Label2", "Please enter ID Student", "End Time!"},
         New Object() {5, GetType(FastQuizSCAN.Form18), "Button5", "Button6", "Button7", "Button4", "Button1", "Label2", "Enter ID Student", "End Time!"}}
 
-    Private Shared Function Open(ByVal menu As FastQuizSCAN.InsertForm, ByVal exam() As Object) As Form
+    Private Shared Function Open(ByVal menu As FastQuizSCAN.InsertForm, ByVal button As Integer, ByVal kind As Type) As Form
         menu.Button9.PerformClick()
-        Ui.Open(Of FastQuizSCAN.Form20)().Controls.OfType(Of Button)().First(Function(b) b.Name = "Button" & exam(0)).PerformClick()
+        Ui.Open(Of FastQuizSCAN.Form20)().Controls.OfType(Of Button)().First(Function(b) b.Name = "Button" & button).PerformClick()
         Ui.Pump()
-        Return Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType() Is exam(1))
+        Return Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType() Is kind)
     End Function
 
     Private Shared Function Control(Of T As Control)(ByVal f As Form, ByVal name As String) As T
@@ -232,7 +229,7 @@ Public Class ExamsTests
         Ui.Run(Sub()
                    Dim menu = Ui.StartProgram()
                    For Each exam As Object() In Exams
-                       Dim f = Open(menu, exam)
+                       Dim f = Open(menu, exam(0), exam(1))
                        Click(Control(Of Button)(f, exam(2)))
                        Control(Of TextBox)(f, "ΕπώνυμοTextBox").Text = "Papadopoulos"
                        Control(Of TextBox)(f, "ΌνομαTextBox").Text = "Nikos"
@@ -261,7 +258,7 @@ Public Class ExamsTests
                                            End Sub
                    answer.Start()
                    For Each exam As Object() In Exams
-                       Dim f = Open(menu, exam)
+                       Dim f = Open(menu, exam(0), exam(1))
                        Control(Of Button)(f, exam(5)).PerformClick()
                        Ui.Messages.Clear()
                        Control(Of Button)(f, exam(6)).PerformClick()
