@@ -231,6 +231,7 @@ Partial Class Form24
         '
         'Ασκήσεις_Φωτοκουίζ_1DataGridView
         '
+        Me.Ασκήσεις_Φωτοκουίζ_1DataGridView.AllowUserToAddRows = False
         Me.Ασκήσεις_Φωτοκουίζ_1DataGridView.AutoGenerateColumns = False
         Me.Ασκήσεις_Φωτοκουίζ_1DataGridView.BackgroundColor = System.Drawing.Color.MediumTurquoise
         Me.Ασκήσεις_Φωτοκουίζ_1DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

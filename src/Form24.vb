@@ -8,11 +8,7 @@ Public Class Form24
     End Sub
 
     Private Sub Form24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's grid takes the first row filled into an empty table for one the user is adding
-        ' and shows no other; its new-row line comes back once the rows are in.
-        Me.Ασκήσεις_Φωτοκουίζ_1DataGridView.AllowUserToAddRows = False
         Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)
-        Me.Ασκήσεις_Φωτοκουίζ_1DataGridView.AllowUserToAddRows = True
 
     End Sub
 

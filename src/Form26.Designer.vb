@@ -228,6 +228,7 @@ Partial Class Form26
         '
         'Φωτοκουίζ_2DataGridView
         '
+        Me.Φωτοκουίζ_2DataGridView.AllowUserToAddRows = False
         Me.Φωτοκουίζ_2DataGridView.AutoGenerateColumns = False
         Me.Φωτοκουίζ_2DataGridView.BackgroundColor = System.Drawing.Color.MediumTurquoise
         Me.Φωτοκουίζ_2DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -9,12 +9,8 @@ Public Class Form26
     End Sub
 
     Private Sub Form26_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's grid takes the first row filled into an empty table for one the user is adding
-        ' and shows no other; its new-row line comes back once the rows are in.
-        Me.Φωτοκουίζ_2DataGridView.AllowUserToAddRows = False
         ' ClearBeforeFill is set, so this replaces rows instead of appending.
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
-        Me.Φωτοκουίζ_2DataGridView.AllowUserToAddRows = True
 
     End Sub
 

@@ -44,6 +44,15 @@ Public Class PhotoquizTests
         Mouse(strip, "OnMouseUp", x, y)
     End Sub
 
+    ' Types into a cell of the first row (the last with one exercise) and presses Enter, as a user does.
+    Private Shared Sub Edit(ByVal grid As DataGridView, ByVal column As Integer, ByVal text As String)
+        grid.CurrentCell = grid.Rows(0).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        Dim m = Message.Create(grid.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+        grid.EditingControl.PreProcessMessage(m)
+    End Sub
+
     ' Job 11: insert a photoquiz 1 exercise with its five pictures and save it, export it to Word,
     ' see and edit it in the data table, and go back.
     <Fact>
@@ -94,9 +103,9 @@ Public Class PhotoquizTests
                    Dim table = Ui.Open(Of FastQuizSCAN.Form24)()
                    Dim grid = table.Ασκήσεις_Φωτοκουίζ_1DataGridView
                    Assert.Equal("Biology", grid.Rows(0).Cells(1).Value)
-                   grid.Rows(0).Cells(2).Value = "B"
+                   Edit(grid, 2, "B")
                    table.Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem.PerformClick()
-                   Assert.Equal("B", Ui.Db("SELECT Ομάδα FROM [Ασκήσεις Φωτοκουίζ 1]").Rows(0)(0))
+                   Assert.Equal({"B"}, Ui.Db("SELECT Ομάδα FROM [Ασκήσεις Φωτοκουίζ 1]").Rows.Cast(Of DataRow)().Select(Function(r) r(0)))
                    table.Button1.PerformClick()
                    Ui.Pump()
                    Assert.True(table.IsDisposed)
@@ -157,8 +166,7 @@ Public Class PhotoquizTests
                End Sub)
     End Sub
 
-    ' The data tables list exercises saved without their pictures, and take a new one in the
-    ' grid's new row.
+    ' The data tables list exercises saved without their pictures.
     <Fact>
     Public Sub PhotoquizTables_ShowExercisesWithoutPictures()
         Ui.Run(Sub()
@@ -172,8 +180,6 @@ Public Class PhotoquizTests
                    Ui.Pump(300)
                    Dim table1 = Ui.Open(Of FastQuizSCAN.Form24)()
                    Assert.Equal("Biology", table1.Ασκήσεις_Φωτοκουίζ_1DataGridView.Rows(0).Cells(1).Value)
-                   table1.Ασκήσεις_Φωτοκουίζ_1DataGridView.CurrentCell = table1.Ασκήσεις_Φωτοκουίζ_1DataGridView.Rows(1).Cells(1)
-                   Ui.Pump(300)
 
                    menu.Button8.PerformClick()
                    Dim f2 = Ui.Open(Of FastQuizSCAN.Form19)()
@@ -187,7 +193,6 @@ Public Class PhotoquizTests
                    Ui.Pump(300)
                    Dim table2 = Ui.Open(Of FastQuizSCAN.Form26)()
                    Assert.Equal("Houses", table2.Φωτοκουίζ_2DataGridView.Rows(0).Cells(1).Value)
-                   table2.Φωτοκουίζ_2DataGridView.CurrentCell = table2.Φωτοκουίζ_2DataGridView.Rows(1).Cells(1)
                    Ui.Pump(300)
                End Sub)
     End Sub
@@ -252,9 +257,9 @@ Public Class PhotoquizTests
                    Dim table = Ui.Open(Of FastQuizSCAN.Form26)()
                    Dim grid = table.Φωτοκουίζ_2DataGridView
                    Assert.Equal("Houses", grid.Rows(0).Cells(1).Value)
-                   grid.Rows(0).Cells(4).Value = "Match the proposals with the letters"
+                   Edit(grid, 4, "Match the proposals with the letters")
                    table.Φωτοκουίζ_2BindingNavigatorSaveItem.PerformClick()
-                   Assert.Equal("Match the proposals with the letters", Ui.Db("SELECT [Όνομα εικόνας] FROM [Φωτοκουίζ 2]").Rows(0)(0))
+                   Assert.Equal({"Match the proposals with the letters"}, Ui.Db("SELECT [Όνομα εικόνας] FROM [Φωτοκουίζ 2]").Rows.Cast(Of DataRow)().Select(Function(r) r(0)))
                    table.Button1.PerformClick()
                    Ui.Pump()
                    Assert.True(table.IsDisposed)
