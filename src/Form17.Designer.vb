@@ -830,7 +830,7 @@ Partial Class Form17
         Me.Φωτο1PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο1PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.Φωτο1PictureBox, 2)
-        Me.Φωτο1PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο1", True)
+        Me.Φωτο1PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1))
         Me.Φωτο1PictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτο1PictureBox.Location = New System.Drawing.Point(3, 38)
         Me.Φωτο1PictureBox.Name = "Φωτο1PictureBox"
@@ -845,7 +845,7 @@ Partial Class Form17
         Me.Φωτο5PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο5PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.Φωτο5PictureBox, 2)
-        Me.Φωτο5PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο5", True)
+        Me.Φωτο5PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1))
         Me.Φωτο5PictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτο5PictureBox.Location = New System.Drawing.Point(462, 338)
         Me.Φωτο5PictureBox.Name = "Φωτο5PictureBox"
@@ -860,7 +860,7 @@ Partial Class Form17
         Me.Φωτο2PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο2PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.Φωτο2PictureBox, 2)
-        Me.Φωτο2PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο2", True)
+        Me.Φωτο2PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1))
         Me.Φωτο2PictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτο2PictureBox.Location = New System.Drawing.Point(462, 38)
         Me.Φωτο2PictureBox.Name = "Φωτο2PictureBox"
@@ -875,7 +875,7 @@ Partial Class Form17
         Me.Φωτο3PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο3PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.Φωτο3PictureBox, 2)
-        Me.Φωτο3PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο3", True)
+        Me.Φωτο3PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1))
         Me.Φωτο3PictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτο3PictureBox.Location = New System.Drawing.Point(921, 38)
         Me.Φωτο3PictureBox.Name = "Φωτο3PictureBox"
@@ -890,7 +890,7 @@ Partial Class Form17
         Me.Φωτο4PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο4PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TableLayoutPanel1.SetColumnSpan(Me.Φωτο4PictureBox, 2)
-        Me.Φωτο4PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο4", True)
+        Me.Φωτο4PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1))
         Me.Φωτο4PictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Φωτο4PictureBox.Location = New System.Drawing.Point(3, 338)
         Me.Φωτο4PictureBox.Name = "Φωτο4PictureBox"

@@ -881,7 +881,7 @@ Partial Class Form19
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ΕικόναPictureBox.BackColor = System.Drawing.SystemColors.ControlLight
         Me.ΕικόναPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ΕικόναPictureBox.DataBindings.Add("Image", Me.Φωτοκουίζ_2BindingSource, "Εικόνα", True)
+        Me.ΕικόναPictureBox.DataBindings.Add("Image", Me.Φωτοκουίζ_2BindingSource, "Εικόνα", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1))
         Me.ΕικόναPictureBox.Location = New System.Drawing.Point(15, 160)
         Me.ΕικόναPictureBox.Name = "ΕικόναPictureBox"
         Me.ΕικόναPictureBox.Size = New System.Drawing.Size(959, 522)

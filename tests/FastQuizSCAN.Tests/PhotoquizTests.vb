@@ -21,6 +21,11 @@ Public Class PhotoquizTests
         End Using
     End Function
 
+    ' Whether a picture box shows a picture (an empty one shows none or a single dot).
+    Private Shared Function Shown(ByVal box As PictureBox) As Boolean
+        Return box.Image IsNot Nothing AndAlso box.Image.Width > 1
+    End Function
+
     ' Raises a mouse event on a control as the mouse would (OnMouseDown, OnMouseMove, OnMouseUp).
     Private Shared Sub Mouse(ByVal target As Control, ByVal name As String, ByVal x As Integer, ByVal y As Integer)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
@@ -114,8 +119,8 @@ Public Class PhotoquizTests
                End Sub)
     End Sub
 
-    ' Exit is off while a new exercise is unsaved; a second new exercise goes into a row of its own
-    ' and leaves the first as saved.
+    ' Exit is off while a new exercise is unsaved; a second new exercise goes into a row of its own,
+    ' with empty picture boxes, and leaves the first as saved; browsing shows each its own pictures.
     <Fact>
     Public Sub Photoquiz1_ExitOffUntilSavedAndEachNewExerciseInItsOwnRow()
         Ui.Run(Sub()
@@ -124,14 +129,22 @@ Public Class PhotoquizTests
                    Dim f = Ui.Open(Of FastQuizSCAN.Form17)()
                    Click(f.Button6)
                    Fill(f.ΕνότηταTextBox, "Biology", f.Όνομα1TextBox, "Cat")
+                   Ui.FileAnswers.Enqueue(Picture("cat.png", Color.Gray))
+                   Click(f.Button1)
                    Assert.False(f.Button5.Enabled)
                    Click(f.Button7)
                    Assert.True(f.Button5.Enabled)
                    Click(f.Button6)
+                   Assert.False(Shown(f.Φωτο1PictureBox))
                    Fill(f.ΕνότηταTextBox, "Physics", f.Όνομα1TextBox, "Lens")
                    Click(f.Button7)
                    Dim rows = Ui.Db("SELECT Ενότητα, Όνομα1 FROM [Ασκήσεις Φωτοκουίζ 1] ORDER BY Κωδικός").Rows.Cast(Of DataRow)()
                    Assert.Equal({"Biology Cat", "Physics Lens"}, rows.Select(Function(r) r(0) & " " & r(1)))
+                   Press(f.BindingNavigatorMoveFirstItem)
+                   Assert.True(Shown(f.Φωτο1PictureBox))
+                   Press(f.BindingNavigatorMoveNextItem)
+                   Assert.Equal("Physics", f.ΕνότηταTextBox.Text)
+                   Assert.False(Shown(f.Φωτο1PictureBox))
                    Click(f.Button5)
                    Assert.True(f.IsDisposed)
                    Assert.Empty(Ui.Messages)
@@ -197,14 +210,16 @@ Public Class PhotoquizTests
                End Sub)
     End Sub
 
-    ' A photoquiz 2 exercise as a user enters it: Insert New Exercise, the boxes, Enter Image, and
-    ' the five blank labels dragged onto the picture, each by (dx, dy) plus 30 down for the next.
-    Private Shared Sub NewExercise2(ByVal f As FastQuizSCAN.Form19, ByVal course As String, ByVal dx As Integer, ByVal dy As Integer)
+    ' A photoquiz 2 exercise as a user enters it: Insert New Exercise (an empty picture box), the
+    ' boxes, Enter Image (cancelled without a picture), and the five blank labels dragged onto the
+    ' picture, each by (dx, dy) plus 30 down for the next.
+    Private Shared Sub NewExercise2(ByVal f As FastQuizSCAN.Form19, ByVal course As String, ByVal dx As Integer, ByVal dy As Integer, Optional ByVal withPicture As Boolean = True)
         Click(f.Button1)
+        Assert.False(Shown(f.ΕικόναPictureBox))
         Fill(f.ΕνότηταTextBox, course, f.ΟμάδαTextBox, "1",
              f.Κενό1TextBox, "C", f.Κενό2TextBox, "A", f.Κενό3TextBox, "E", f.Κενό4TextBox, "B", f.Κενό5TextBox, "D",
              f.Απάντηση1TextBox, "Roof", f.Απάντηση2TextBox, "Door", f.Απάντηση3TextBox, "Window", f.Απάντηση4TextBox, "Chimney", f.Απάντηση5TextBox, "Garden")
-        Ui.FileAnswers.Enqueue(Picture(course & ".png", Color.Green))
+        If withPicture Then Ui.FileAnswers.Enqueue(Picture(course & ".png", Color.Green))
         Click(f.Button3)
         Dim labels = Blanks(f)
         For i = 0 To 4
@@ -268,8 +283,9 @@ Public Class PhotoquizTests
                End Sub)
     End Sub
 
-    ' The blanks stand where each exercise stored them: after a second exercise is saved, after
-    ' moving to it and back with the navigator, and when the screen is opened again.
+    ' The blanks stand where each exercise stored them: after a second exercise (without a picture)
+    ' is saved, after moving to it and back with the navigator, and when the screen is opened again;
+    ' the picture box shows each exercise's own picture.
     <Fact>
     Public Sub Photoquiz2_BlanksBackAtTheirStoredPlaces()
         Ui.Run(Sub()
@@ -279,7 +295,7 @@ Public Class PhotoquizTests
                    NewExercise2(f, "Houses", -700, 40)
                    Dim first = Places(f)
                    Click(f.Button2)
-                   NewExercise2(f, "Streets", -500, 200)
+                   NewExercise2(f, "Streets", -500, 200, False)
                    Dim second = Places(f)
                    Click(f.Button2)
 
@@ -288,8 +304,10 @@ Public Class PhotoquizTests
                    Press(f.BindingNavigatorMoveNextItem1)
                    Assert.Equal("Streets", f.ΕνότηταTextBox.Text)
                    Assert.Equal(second, Places(f))
+                   Assert.False(Shown(f.ΕικόναPictureBox))
                    Press(f.BindingNavigatorMovePreviousItem1)
                    Assert.Equal(first, Places(f))
+                   Assert.True(Shown(f.ΕικόναPictureBox))
                    Press(f.BindingNavigatorMoveLastItem1)
                    Assert.Equal(second, Places(f))
                    Press(f.BindingNavigatorMoveFirstItem1)
