@@ -670,6 +670,8 @@ Partial Class Form7
         'Κωδικός_μαθητήTextBox
         '
         Me.Κωδικός_μαθητήTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Εισαγωγή_ΜαθητώνBindingSource, "Κωδικός μαθητή", True))
+        ' An empty box stands for no ID, as on .NET; Mono cannot parse it as a number and keeps the focus in it.
+        AddHandler Me.Κωδικός_μαθητήTextBox.DataBindings("Text").Parse, Sub(sender As Object, e As System.Windows.Forms.ConvertEventArgs) If CStr(e.Value) = "" Then e.Value = System.DBNull.Value
         Me.Κωδικός_μαθητήTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Κωδικός_μαθητήTextBox.Location = New System.Drawing.Point(144, 53)
         Me.Κωδικός_μαθητήTextBox.Name = "Κωδικός_μαθητήTextBox"

@@ -222,8 +222,8 @@ Public Class ExamsTests
         Return CType(f.Controls.Find(name, True).Single(), T)
     End Function
 
-    ' An exam begun and not saved: Save with the student's ID empty shows the form's message and
-    ' stores nothing, and Exit is refused.
+    ' An exam begun and not saved: the student's ID box left empty lets the focus go, Save shows
+    ' the form's message and stores nothing, and Exit is refused.
     <Fact>
     Public Sub UnsavedExamIsNeitherSavedWithoutIdNorClosed()
         Ui.Run(Sub()
@@ -231,8 +231,7 @@ Public Class ExamsTests
                    For Each exam As Object() In Exams
                        Dim f = Open(menu, exam(0), exam(1))
                        Click(Control(Of Button)(f, exam(2)))
-                       Control(Of TextBox)(f, "ΕπώνυμοTextBox").Text = "Papadopoulos"
-                       Control(Of TextBox)(f, "ΌνομαTextBox").Text = "Nikos"
+                       Fill(Control(Of TextBox)(f, "Κωδικός_μαθητήTextBox"), "", Control(Of TextBox)(f, "ΕπώνυμοTextBox"), "Papadopoulos", Control(Of TextBox)(f, "ΌνομαTextBox"), "Nikos")
                        Ui.Messages.Clear()
                        Click(Control(Of Button)(f, exam(3)))
                        Click(Control(Of Button)(f, exam(4)))

@@ -62,7 +62,7 @@ Public Class StudentsTests
                End Sub)
     End Sub
 
-    ' Save New Student with the ID empty: the message, nothing stored, the new student still
+    ' Save New Student clicked from the empty ID box: the message, nothing stored, the new student still
     ' pending (only Save New Student enabled) until an ID is typed and it is saved.
     <Fact>
     Public Sub SaveNewStudentWithoutIdStoresNothingUntilAnIdIsTyped()

@@ -139,10 +139,11 @@ Public Module Ui
     End Sub
 
     ' A mouse click: the button takes the focus (the box left behind validates; under Mono a box
-    ' hands its text to its row only when it loses the focus), then clicks.
+    ' hands its text to its row only when it loses the focus), then clicks; a box that refuses to
+    ' let the focus go takes the click away, as it does under Mono.
     Public Sub Click(ByVal button As Button)
         button.FindForm().ActiveControl = button
-        button.PerformClick()
+        If button.FindForm().ActiveControl Is button Then button.PerformClick()
     End Sub
 
     ' Fills each box in turn, as a user moving through them: text into a text box, a tick into a
