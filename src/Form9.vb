@@ -19,6 +19,9 @@ Public Class Form9
             ' exam grid then follows the current student through the binding relation.
             Me.Εισαγωγή_ΜαθητώνTableAdapter.SelStud(Me._MyDatabase_2DataSet.Εισαγωγή_Μαθητών,
              ΕπώνυμοToolStripTextBox.Text, ΌνομαToolStripTextBox.Text)
+            ' Under Mono the exams follow the student only when the current student changes, so a
+            ' search that finds nobody would keep showing the last student's exams.
+            Me.Εισαγωγή_ΜαθητώνBindingSource.ResetCurrentItem()
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -86,7 +86,8 @@ Public Class StudentsTests
                End Sub)
     End Sub
 
-    ' Job 6: select a student, see only that student's exams, export both tables, exit.
+    ' Job 6: select a student, see only that student's exams, export both tables; a search that
+    ' finds nobody; exit.
     <Fact>
     Public Sub Performance_SelectStudentSeeExamsExportBoth()
         Ui.Run(Sub()
@@ -119,6 +120,15 @@ Public Class StudentsTests
                    Assert.StartsWith("ID Exercise" & vbTab & "ID Student", analytical(0))
                    Assert.Contains("History", analytical(1))
                    Assert.Contains("Physics", analytical(2))
+
+                   ' A search that finds nobody shows and exports no exams.
+                   f.ΌνομαToolStripTextBox.Text = "Maria"
+                   f.SelStudToolStripButton.PerformClick()
+                   Assert.Empty(Shown(f.Εισαγωγή_ΜαθητώνDataGridView))
+                   Assert.Empty(Shown(f.Εισαγωγή_εξέτασηςDataGridView))
+                   Ui.Answers.Enqueue(DialogResult.No)
+                   Click(f.Button2)
+                   Assert.Empty(File.ReadAllLines(Path.Combine(Ui.Folder, AnalyticalExport)))
 
                    Click(f.Button3)
                    Assert.Null(Ui.Open(Of FastQuizSCAN.Form9)())
