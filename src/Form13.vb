@@ -12,6 +12,7 @@ Partial Public Class Form13
 
         Me.Validate()
         Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.AddNew()
+        Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.MoveLast()
         ' AddNew leaves the new row pending until EndEdit, so this UpdateAll writes only earlier
         ' edits and not the blank row.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)

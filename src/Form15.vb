@@ -18,6 +18,7 @@ Public Class Form15
         Me.Validate()
         ' The added row stays in edit mode and is only committed by EndEdit in Button2_Click.
         Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.AddNew()
+        Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.MoveLast()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Button1.Enabled = False
         Button2.Enabled = True

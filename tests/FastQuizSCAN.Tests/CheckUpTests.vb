@@ -41,6 +41,16 @@ Public Class CheckUpTests
                    Ui.Pump()
                    Assert.True(table.IsDisposed)
                    Assert.True(Ui.Open(Of FastQuizSCAN.Form22)().Visible)
+
+                   ' A second paper test goes into a row of its own.
+                   Click(f.Button1)
+                   Fill(f.Course_PQ1TextBox, "Maths")
+                   f.ActiveControl = f.TF2TRadioButton
+                   f.TF2TRadioButton.PerformClick()
+                   Click(f.Button2)
+                   t = Ui.Db("SELECT [Course PQ1], TF2T FROM [Right Scanning Answers] ORDER BY rowid")
+                   Assert.Equal({"Geography", "Maths"}, t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+                   Assert.True(CBool(t.Rows(1)("TF2T")))
                End Sub)
     End Sub
 

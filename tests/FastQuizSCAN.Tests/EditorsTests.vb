@@ -28,6 +28,14 @@ Public Class EditorsTests
         Assert.True(editor.Visible)
     End Sub
 
+    ' Insert New Exercise after a save: the second exercise goes into a row of its own after the first.
+    Private Shared Sub SecondExercise(ByVal insert As Button, ByVal save As Button, ByVal course As TextBox, ByVal table As String, ByVal first As String)
+        Click(insert)
+        Fill(course, "Second")
+        Click(save)
+        Assert.Equal({first, "Second"}, Ui.Db("SELECT Ενότητα FROM [" & table & "] ORDER BY rowid").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+    End Sub
+
     <Fact>
     Public Sub TrueFalse_InsertSaveExportAndTable()
         Ui.Run(Sub()
@@ -62,6 +70,7 @@ Public Class EditorsTests
                    Assert.StartsWith("ID Exercise" & vbTab & "Course" & vbTab & "Chapter" & vbTab & "Question 1", sheet(0))
                    Assert.StartsWith(row(0) & vbTab & "Physics" & vbTab & "3" & vbTab & "The earth is round" & vbTab & "True", sheet(1))
                    GoBack(table, table.Button1, f)
+                   SecondExercise(f.Button1, f.Button2, f.ΕνότηταTextBox, "Ασκήσεις Σωστού-Λάθους", "Physics")
                End Sub)
     End Sub
 
@@ -105,6 +114,7 @@ Public Class EditorsTests
                    Assert.Equal(2, sheet.Length)
                    Assert.Contains(vbTab & "History" & vbTab, sheet(1))
                    GoBack(table, table.Button1, f)
+                   SecondExercise(f.Button1, f.Button2, f.ΕνότηταTextBox, "Ασκήσεις αντιστοίχησης", "History")
                End Sub)
     End Sub
 
@@ -142,6 +152,7 @@ Public Class EditorsTests
                    Assert.Equal(2, sheet.Length)
                    Assert.StartsWith(row(0) & vbTab & "Algebra" & vbTab & "4" & vbTab & "2 + 2 =", sheet(1))
                    GoBack(table, table.Button1, f)
+                   SecondExercise(f.Button1, f.Button2, f.ΕνότηταTextBox1, "Ασκήσεις επιλογής του σωστού", "Algebra")
                End Sub)
     End Sub
 
@@ -177,6 +188,7 @@ Public Class EditorsTests
                    Assert.Equal(2, sheet.Length)
                    Assert.StartsWith(row(0) & vbTab & "English" & vbTab & "B" & vbTab & "The cat ___ on the mat", sheet(1))
                    GoBack(table, table.Button1, f)
+                   SecondExercise(f.Button1, f.Button2, f.ΕνότηταTextBox, "Ασκήσεις συμπλήρωσης κενού", "English")
                End Sub)
     End Sub
 
