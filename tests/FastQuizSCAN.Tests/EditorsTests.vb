@@ -192,8 +192,8 @@ Public Class EditorsTests
                End Sub)
     End Sub
 
-    ' While a new exercise is unsaved, Show Data Table and Export are off and Exit refuses with its
-    ' message, leaving the editor open; once saved, Exit closes it.
+    ' Each editor is no taller than the screen. While a new exercise is unsaved, Show Data Table and Export are
+    ' off and Exit refuses with its message, leaving the editor open; once saved, Exit closes it.
     <Fact>
     Public Sub EditorsRefuseExitWhileNewExerciseIsUnsaved()
         Ui.Run(Sub()
@@ -206,6 +206,7 @@ Public Class EditorsTests
                    For Each e In editors
                        e.Item1.PerformClick()
                        Dim f = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.GetType() Is e.Item2)
+                       Assert.InRange(f.Height, 0, Screen.FromControl(f).Bounds.Height)
                        Dim button = Function(name As String) CType(f.Controls.Find(name, True).Single(), Button)
                        Click(button("Button1"))
                        Assert.False(button("Button3").Enabled)
