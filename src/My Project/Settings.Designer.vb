@@ -49,16 +49,13 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("FQS")> _
-        Public Property algorithm() As String
+        Public ReadOnly Property algorithm() As String
             Get
                 Return CType(Me("algorithm"), String)
             End Get
-            Set(value As String)
-                Me("algorithm") = value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _

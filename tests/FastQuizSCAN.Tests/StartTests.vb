@@ -12,18 +12,27 @@ Public Class StartTests
                End Sub)
     End Sub
 
+    ' A new user's first start (no settings saved yet), then a second start that reads the settings
+    ' the first saved as the program shut down. Mono keeps them in the file its settings provider
+    ' names UserLocalFullPath.
     <Fact>
     Public Sub ActivationScreenShowsSerialOrderCodeAndExpiry()
         Ui.Run(Sub()
                    Ui.StartProgram()
-                   FastQuizSCAN.My.MySettings.Default.Reset()
-                   Dim activation = FastQuizSCAN.My.MyProject.Forms.ActivationForm
-                   activation.Show()
+                   File.Delete(CStr(GetType(Configuration.LocalFileSettingsProvider).Assembly.GetType("System.Configuration.CustomizableFileSettingsProvider").GetProperty("UserLocalFullPath", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing)))
                    Dim serial = New FastQuizSCAN.SecurityManager().GetSerial()
-                   Assert.Equal(CStr(serial), activation.Maclbl.Text)
-                   Assert.Equal("FQS" & serial, activation.Label2.Text)
-                   Assert.Equal(CStr(CDate(DateTime.Now.AddDays(30).ToString())), activation.explbl.Text)
-                   Assert.True(activation.btnTrial.Enabled)
+                   Dim expiry = CStr(CDate(DateTime.Now.AddDays(30).ToString()))
+                   For start = 1 To 2
+                       FastQuizSCAN.My.MySettings.Default.Reload()
+                       Dim activation = FastQuizSCAN.My.MyProject.Forms.ActivationForm
+                       activation.Show()
+                       Assert.Equal(CStr(serial), activation.Maclbl.Text)
+                       Assert.Equal("FQS" & serial, activation.Label2.Text)
+                       Assert.Equal(expiry, activation.explbl.Text)
+                       Assert.True(activation.btnTrial.Enabled)
+                       activation.Close()
+                       FastQuizSCAN.My.MySettings.Default.Save()
+                   Next
                End Sub)
     End Sub
 
