@@ -69,18 +69,20 @@ Public Class StartTests
                End Sub)
     End Sub
 
-    ' Debian's Mono finds xdg-open for a web address but never runs it, so a program named as the
-    ' address, first on PATH, hands it to xdg-open as Mono's shell-execute would; xdg-open then runs
-    ' $BROWSER, a script that records the address.
+    ' As the README starts the program: stubs/opener first on PATH hands the address to xdg-open,
+    ' which runs $BROWSER, here a script that records the address.
     <Fact>
     Public Sub OrderOpensTheShopPageInTheBrowser()
         Dim dir = Path.Combine(Path.GetTempPath(), "fqs-browser-" & Guid.NewGuid().ToString("N"))
         Dim opened = Path.Combine(dir, "opened")
-        Directory.CreateDirectory(Path.Combine(dir, "http:", "shop.example"))
-        File.WriteAllText(Path.Combine(dir, "http:", "shop.example", "buy-now.html"), "#!/bin/sh" & vbLf & "exec xdg-open ""http://${0#*/http://}""" & vbLf)
+        Directory.CreateDirectory(dir)
         File.WriteAllText(Path.Combine(dir, "browser"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opened & """" & vbLf)
-        Process.Start("chmod", "+x """ & Path.Combine(dir, "browser") & """ """ & Path.Combine(dir, "http:", "shop.example", "buy-now.html") & """").WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Process.Start("chmod", "+x """ & Path.Combine(dir, "browser") & """").WaitForExit()
+        Dim root = Path.GetDirectoryName(New Uri(GetType(StartTests).Assembly.CodeBase).LocalPath)
+        Do Until Directory.Exists(Path.Combine(root, "stubs", "opener"))
+            root = Path.GetDirectoryName(root)
+        Loop
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(root, "stubs", "opener") & ":" & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("BROWSER", Path.Combine(dir, "browser"))
         Ui.Run(Sub()
                    Ui.StartProgram()
