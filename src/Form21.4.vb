@@ -3,6 +3,14 @@ Imports System.Data.SqlServerCe
 Partial Public Class Form21
     Inherits System.Windows.Forms.Form
 
+    ' The reads below add the frame of a window on Windows to the form's Location; counted from
+    ' the form's inside as it stands on the screen, they land on the bubbles with any frame or none.
+    Private Shadows ReadOnly Property Location As Point
+        Get
+            Return PointToScreen(Point.Empty) - New Size(8, 31)
+        End Get
+    End Property
+
     ''' <summary>
     ''' Runs on every Timer1 tick and takes one screen snapshot per answer bubble: PictureBoxz into
     ''' gfx and pic, then PictureBox1 through PictureBox194 into gfx1/pic1 through gfx194/pic194,
@@ -11,15 +19,18 @@ Partial Public Class Form21
     ''' moment is what ends up in the snapshot. Positions are recomputed from live Location values
     ''' on every tick, so a form moved between ticks is followed. The 195 copies still run one after
     ''' another, so anything that repaints or moves while the handler runs can leave early and late
-    ''' snapshots of the same tick out of step. Nothing here checks that the form is visible or that
-    ''' the computed rectangles lie on the desktop. If any gfxN is Nothing, or a call throws, the
-    ''' handler stops at that call. The snapshots after it then keep whatever they held from the
-    ''' previous tick.
+    ''' snapshots of the same tick out of step. Nothing here checks that the form is visible. A spot
+    ''' off the screen gives black on Windows, but under Mono its copy throws and logs an X error:
+    ''' so while the bubbles don't all stand on the screen nothing is read, and a copy that throws
+    ''' all the same (the form moved during the tick) is passed over. A snapshot not read keeps
+    ''' what it held: black at first (marked, as Windows' black), then what was last seen there.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        On Error Resume Next
+        If Not SystemInformation.VirtualScreen.Contains(TableLayoutPanel2.RectangleToScreen(TableLayoutPanel2.ClientRectangle)) Then Exit Sub
 
         ' The screen position is built by adding Locations up the parent chain. Me.Location is the
-        ' form's outer top-left in screen coordinates, and each TableLayoutPanel and picture box
+        ' form's inside on the screen less (8, 31) (see above), and each TableLayoutPanel and picture box
         ' Location is counted from its parent's client area. The chain must therefore name every
         ' container between the form and the bubble, with none missing and none extra. Fixed +8
         ' and +31 are then added, the same for every bubble in this handler. Example: form at

@@ -61,11 +61,15 @@ Public Class CheckUpTests
                End Sub)
     End Sub
 
-    ' Job 19: student 007 answers exercise 001 (true-false and multiple choice) on the sheet.
+    ' Job 19: student 007 answers exercise 001 (true-false and multiple choice) on the sheet. The
+    ' check-up window is first moved partly off the screen for a while, and the program goes on.
     <Fact>
     Public Sub CheckUpScoresTheMarkedSheetAndStoresTheExam()
         Ui.Run(Sub()
                    Dim f = OpenCheckUp()
+                   f.Location = New Point(900, 300)
+                   Ui.Pump(500)
+                   f.Location = Point.Empty
                    Using Sheet(f, Numbers(f).Concat({f.PictureBox185, f.PictureBox188, f.PictureBox189, f.PictureBox192, f.PictureBox194,
                                                      f.PictureBox135, f.PictureBox141, f.PictureBox147, f.PictureBox155}).ToArray())
                        f.Button1.PerformClick()
@@ -116,7 +120,7 @@ Public Class CheckUpTests
     ' Student 7 and the right answers of exercise 1 (true-false 1T 2F 3T 4T 5F, multiple choice
     ' 1A 2B 3C 4D 5E) are stored; the check-up screen is opened from the tests screen and put at
     ' the top left of the screen, where maximized it would stand (Xvfb has no window manager to
-    ' maximize it, and Mono's screen copy throws for a bubble off the screen).
+    ' maximize it, and a bubble off the screen can't be read).
     Private Function OpenCheckUp() As FastQuizSCAN.Form21
         Dim menu = Ui.StartProgram()
         Ui.Db("INSERT INTO [Εισαγωγή Μαθητών] ([Κωδικός μαθητή], Επώνυμο, Όνομα) VALUES (@p0, @p1, @p2)", 7, "Papadaki", "Maria")
@@ -135,8 +139,9 @@ Public Class CheckUpTests
     End Function
 
     ' The marked sheet behind the form: under Xvfb Mono does not honour TransparencyKey, so it is
-    ' shown in a window of its own over the spots Timer1 reads, white, with a black mark on each
-    ' bubble given and a light grey one on the faint bubble; then Timer1 reads it twice.
+    ' shown in a window of its own over the bubbles where they stand on the screen, white, with a
+    ' black mark on each bubble given and a light grey one on the faint bubble; then Timer1 reads
+    ' it twice.
     Private Function Sheet(ByVal f As FastQuizSCAN.Form21, ByVal marks() As Control, Optional ByVal faint As Control = Nothing) As Form
         Dim s As New Form With {.FormBorderStyle = FormBorderStyle.None, .StartPosition = FormStartPosition.Manual, .TopMost = True,
                                 .ShowInTaskbar = False, .BackColor = Color.White, .Bounds = Screen.PrimaryScreen.Bounds}
@@ -144,7 +149,7 @@ Public Class CheckUpTests
         AddHandler s.Paint, Sub(sender, e)
                                 For Each b In marks.Concat({faint}).Where(Function(x) x IsNot Nothing)
                                     Using brush As New SolidBrush(If(b Is faint, Color.FromArgb(236, 236, 236), Color.Black))
-                                        e.Graphics.FillRectangle(brush, New Rectangle(s.PointToClient(Spot(f, b)), New Size(33, 12)))
+                                        e.Graphics.FillRectangle(brush, New Rectangle(s.PointToClient(b.PointToScreen(Point.Empty)), New Size(33, 12)))
                                     End Using
                                 Next
                                 drawn = True
@@ -158,16 +163,6 @@ Public Class CheckUpTests
         Loop
         RemoveHandler f.Timer1.Tick, counter
         Return s
-    End Function
-
-    ' Where Timer1 reads a bubble: the form's location, each location up the chain, then +8, +31.
-    Private Function Spot(ByVal f As Form, ByVal c As Control) As Point
-        Dim p = f.Location + New Size(8, 31)
-        Do Until c Is f
-            p += New Size(c.Location)
-            c = c.Parent
-        Loop
-        Return p
     End Function
 
 End Class
