@@ -153,6 +153,8 @@ Partial Public Class Form12
         Me.Validate()
 
         Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; the new exam is the last row.
+        Εισαγωγή_εξέτασηςBindingSource.MoveLast()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 
         Έλεγχος_1αCheckBox.Visible = False

@@ -78,6 +78,10 @@ Partial Public Class Form12
     Private Sub Form12_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
         Ασκήσεις_επιλογής_του_σωστούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_επιλογής_του_σωστού)
+        ' Mono's Binding drops the designer's formattingEnabled; without it the empty score and
+        ' date of a new exam row throw as they reach the score label and the date picker.
+        Επιλογή_σωστούLabel2.DataBindings("Text").FormattingEnabled = True
+        ΗμερομηνίαDateTimePicker.DataBindings("Value").FormattingEnabled = True
 
         Έλεγχος_1αCheckBox.Visible = False
         Έλεγχος_1βCheckBox.Visible = False

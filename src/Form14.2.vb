@@ -9,6 +9,10 @@ Partial Public Class Form14
     Private Sub Form14_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Ασκήσεις_συμπλήρωσης_κενούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_συμπλήρωσης_κενού)
         Me.Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
+        ' Mono's Binding drops the designer's formattingEnabled; without it the empty score and
+        ' date of a new exam row throw as they reach the score label and the date picker.
+        Συμπλήρωση_κενούLabel1.DataBindings("Text").FormattingEnabled = True
+        ΗμερομηνίαDateTimePicker.DataBindings("Value").FormattingEnabled = True
 
         Απάντηση_1Label2.Visible = False
         Απάντηση_2Label2.Visible = False
@@ -48,6 +52,8 @@ Partial Public Class Form14
         ' the new row is added.
         Me.Validate()
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; the new exam is the last row.
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast()
 
         ' UpdateAll writes the pending changes of every table in the dataset, not only the exam
         ' table.

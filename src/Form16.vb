@@ -9,6 +9,10 @@ Public Class Form16
     Private Sub Form16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)
         Me.Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
+        ' Mono's Binding drops the designer's formattingEnabled; without it the empty score and
+        ' date of a new exam row throw as they reach the score label and the date picker.
+        Φωτοκουίζ_1Label1.DataBindings("Text").FormattingEnabled = True
+        ΗμερομηνίαDateTimePicker.DataBindings("Value").FormattingEnabled = True
 
         Όνομα1Label1.Visible = False
         Όνομα2Label1.Visible = False
@@ -58,6 +62,8 @@ Public Class Form16
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.Validate()
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; the new exam is the last row.
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast()
         ' AddNew followed by UpdateAll stores the new exam row before any answers are given.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Όνομα1Label1.Visible = False

@@ -32,6 +32,10 @@ Public Class Form18
         arxpos5Y = Κενό5Label1.Location.Y
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
         Me.Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
+        ' Mono's Binding drops the designer's formattingEnabled; without it the empty score and
+        ' date of a new exam row throw as they reach the score label and the date picker.
+        Φωτοκουίζ_2Label1.DataBindings("Text").FormattingEnabled = True
+        ΗμερομηνίαDateTimePicker.DataBindings("Value").FormattingEnabled = True
 
         Button6.Enabled = False
         Button5.Enabled = True
@@ -168,6 +172,8 @@ Public Class Form18
         ' enabled until that row is graded and saved.
         Validate()
         Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; the new exam is the last row.
+        Εισαγωγή_εξέτασηςBindingSource.MoveLast()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         ' Only one exam is open at a time. Button7 refuses to close the form while Button6 is
         ' enabled.

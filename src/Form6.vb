@@ -14,6 +14,10 @@ Public Class Form6
         ' the first row until a course and chapter are chosen.
         Me.Ασκήσεις_Σωστού_ΛάθουςTableAdapter.Fill(Me._MyDatabase_2DataSet._Ασκήσεις_Σωστού_Λάθους)
         Me.Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
+        ' Mono's Binding drops the designer's formattingEnabled; without it the empty score and
+        ' date of a new exam row throw as they reach the score label and the date picker.
+        Σωστό_ΛάθοςLabel2.DataBindings("Text").FormattingEnabled = True
+        ΗμερομηνίαDateTimePicker.DataBindings("Value").FormattingEnabled = True
 
         Button2.Enabled = False
 
@@ -98,6 +102,8 @@ Public Class Form6
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Validate()
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; the new exam is the last row.
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 
         Απάντηση_1Label.Visible = False

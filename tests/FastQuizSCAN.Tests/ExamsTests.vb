@@ -39,6 +39,20 @@ Public Class ExamsTests
         Return t.Rows(0)
     End Function
 
+    ' A second exam in the same window: Insert New Examination, another student, all answers
+    ' right, Save Examination. It gets a row of its own, and the first exam keeps its row.
+    Private Shared Sub SecondExam(ByVal insert As Button, ByVal save As Button, ByVal column As String, ByVal answer As Action)
+        Dim f = insert.FindForm()
+        Dim first = Exam(7)(column)
+        insert.PerformClick()
+        Fill(Control(Of TextBox)(f, "Κωδικός_μαθητήTextBox"), "8", Control(Of TextBox)(f, "ΕπώνυμοTextBox"), "Georgiou", Control(Of TextBox)(f, "ΌνομαTextBox"), "Maria")
+        answer()
+        Click(save)
+        Assert.Equal(first, Exam(7)(column))
+        Assert.Equal({"Georgiou", "Maria", 100L}, {Exam(8)("Επώνυμο"), Exam(8)("Όνομα"), CLng(Exam(8)(column))})
+        Assert.Empty(Ui.Messages)
+    End Sub
+
     <Fact>
     Public Sub TrueFalseExamScoresAndStores()
         Ui.Run(Sub()
@@ -65,7 +79,13 @@ Public Class ExamsTests
                    Dim r = Exam(7)
                    Assert.Equal(80L, CLng(r("Σωστό-Λάθος")))
                    Assert.Equal({"Papadopoulos", "Nikos", "1", "A"}, {r("Επώνυμο"), r("Όνομα"), r("Ενότητα"), r("Ομάδα")})
-                   Assert.Empty(Ui.Messages)
+                   SecondExam(f.Button1, f.Button2, "Σωστό-Λάθος", Sub()
+                       f.RadioButton1.Checked = True
+                       f.RadioButton4.Checked = True
+                       f.RadioButton5.Checked = True
+                       f.RadioButton8.Checked = True
+                       f.RadioButton9.Checked = True
+                   End Sub)
                End Sub)
     End Sub
 
@@ -100,7 +120,13 @@ Public Class ExamsTests
                    Dim r = Exam(7)
                    Assert.Equal(60L, CLng(r("Επιλογή σωστού")))
                    Assert.Equal({"Papadopoulos", "Nikos", "2", "B"}, {r("Επώνυμο"), r("Όνομα"), r("Ενότητα"), r("Ομάδα")})
-                   Assert.Empty(Ui.Messages)
+                   SecondExam(f.Button1, f.Button2, "Επιλογή σωστού", Sub()
+                       f.RadioButton3.Checked = True
+                       f.RadioButton7.Checked = True
+                       f.RadioButton11.Checked = True
+                       f.RadioButton15.Checked = True
+                       f.RadioButton23.Checked = True
+                   End Sub)
                End Sub)
     End Sub
 
@@ -135,7 +161,7 @@ Public Class ExamsTests
                    Dim r = Exam(7)
                    Assert.Equal(80L, CLng(r("Συμπλήρωση κενού")))
                    Assert.Equal({"Papadopoulos", "Nikos", "3", "C"}, {r("Επώνυμο"), r("Όνομα"), r("Ενότητα"), r("Ομάδα")})
-                   Assert.Empty(Ui.Messages)
+                   SecondExam(f.Button7, f.Button6, "Συμπλήρωση κενού", Sub() f.RadioButton24.Checked = True)
                End Sub)
     End Sub
 
@@ -167,7 +193,13 @@ Public Class ExamsTests
                    Dim r = Exam(7)
                    Assert.Equal(60L, CLng(r("Φωτοκουίζ 1")))
                    Assert.Equal({"Papadopoulos", "Nikos", "4", "D"}, {r("Επώνυμο"), r("Όνομα"), r("Ενότητα"), r("Ομάδα")})
-                   Assert.Empty(Ui.Messages)
+                   SecondExam(f.Button5, f.Button6, "Φωτοκουίζ 1", Sub()
+                       Drag(f.Απάντηση3Label1, f.Κενό1Label1)
+                       Drag(f.Απάντηση5Label1, f.Κενό2Label1)
+                       Drag(f.Απάντηση1Label1, f.Κενό3Label1)
+                       Drag(f.Απάντηση4Label1, f.Κενό4Label1)
+                       Drag(f.Απάντηση2Label1, f.Κενό5Label1)
+                   End Sub)
                End Sub)
     End Sub
 
@@ -198,7 +230,13 @@ Public Class ExamsTests
                    Dim r = Exam(7)
                    Assert.Equal(60L, CLng(r("Φωτοκουίζ 2")))
                    Assert.Equal({"Papadopoulos", "Nikos", "5", "E"}, {r("Επώνυμο"), r("Όνομα"), r("Ενότητα"), r("Ομάδα")})
-                   Assert.Empty(Ui.Messages)
+                   SecondExam(f.Button5, f.Button6, "Φωτοκουίζ 2", Sub()
+                       Drag(f.Απάντηση1Label1, f.Κενό1Label1)
+                       Drag(f.Απάντηση2Label1, f.Κενό2Label1)
+                       Drag(f.Απάντηση3Label1, f.Κενό3Label1)
+                       Drag(f.Απάντηση4Label1, f.Κενό4Label1)
+                       Drag(f.Απάντηση5Label1, f.Κενό5Label1)
+                   End Sub)
                End Sub)
     End Sub
 
