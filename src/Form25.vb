@@ -57,7 +57,7 @@ Public Class Form25
         myButton = MsgBox("Export Complete!" & System.Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx" & System.Environment.NewLine & "Would you like to open this file?", vbYesNo)
 
         If myButton = vbYes Then
-            System.Diagnostics.Process.Start("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")
+            System.Diagnostics.Process.Start("xdg-open", """" & IO.Path.GetFullPath("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx") & """")
         End If
 
     End Sub

@@ -61,7 +61,7 @@ Public Class Form27
         messageBoxVB.Append("Would you like to open this file?")
         Dim result As MsgBoxResult = MsgBox(messageBoxVB.ToString, MsgBoxStyle.YesNo)
         If result = MsgBoxResult.Yes Then
-            Process.Start("C:\Export Excel Filles\Fast Quiz\True-False Exercise\True-False Exercise.xlsx")
+            Process.Start("xdg-open", """" & IO.Path.GetFullPath("C:\Export Excel Filles\Fast Quiz\True-False Exercise\True-False Exercise.xlsx") & """")
         End If
 
 

@@ -60,7 +60,7 @@ Public Class Form28
         Select Case MsgBox("Export Complete!" & Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx." & Environment.NewLine & "Would you like to open this file?", vbYesNo)
 
             Case vbYes
-                System.Diagnostics.Process.Start("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx")
+                System.Diagnostics.Process.Start("xdg-open", """" & IO.Path.GetFullPath("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx") & """")
             Case vbNo
                 Exit Sub
 

@@ -76,7 +76,7 @@ Public Class Form29
                      "Would you like to open this file?", MsgBoxStyle.YesNo)
 
         If msg = MsgBoxResult.Yes Then
-            Process.Start("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx")
+            Process.Start("xdg-open", """" & IO.Path.GetFullPath("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx") & """")
 
         End If
     End Sub

@@ -138,7 +138,7 @@ Public Class Form7
         Style = MsgBoxStyle.YesNo
         Response = MsgBox(Msg, Style)
         If Response = MsgBoxResult.Yes Then
-            System.Diagnostics.Process.Start("C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx")
+            System.Diagnostics.Process.Start("xdg-open", """" & IO.Path.GetFullPath("C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx") & """")
         End If
 
     End Sub

@@ -79,7 +79,7 @@ Public Class Form9
         result = MsgBox("Export Complete!" & Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\General Scoring Table\" & "General Scoring Table" & ".xlsx" & Environment.NewLine & "Would you like to open this file?", MsgBoxStyle.YesNo)
 
         If result = MsgBoxResult.Yes Then
-            Process.Start("C:\Export Excel Filles\Fast Quiz\General Scoring Table\" & "General Scoring Table" & ".xlsx")
+            Process.Start("xdg-open", """" & IO.Path.GetFullPath("C:\Export Excel Filles\Fast Quiz\General Scoring Table\" & "General Scoring Table" & ".xlsx") & """")
         End If
 
     End Sub
@@ -129,7 +129,7 @@ Public Class Form9
         result = MsgBox("Export Complete!" & Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table\" & "Analytical Scoring Table" & ".xlsx" & Environment.NewLine & "Would you like to open this file?", MsgBoxStyle.YesNo)
 
         If result = MsgBoxResult.Yes Then
-            Process.Start("C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table\" & "Analytical Scoring Table" & ".xlsx")
+            Process.Start("xdg-open", """" & IO.Path.GetFullPath("C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table\" & "Analytical Scoring Table" & ".xlsx") & """")
         End If
     End Sub
 

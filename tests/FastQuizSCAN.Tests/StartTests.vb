@@ -69,14 +69,13 @@ Public Class StartTests
                End Sub)
     End Sub
 
-    ' As the README starts the program: stubs/opener first on PATH hands the address to xdg-open,
-    ' which runs $BROWSER, here a script that records the address.
-    <Fact>
-    Public Sub OrderOpensTheShopPageInTheBrowser()
+    ' As the README starts the program: stubs/opener first on PATH hands an address to xdg-open,
+    ' which runs $BROWSER, here a script that records what it is given into the file returned.
+    Friend Shared Function RecordingBrowser() As String
         Dim dir = Path.Combine(Path.GetTempPath(), "fqs-browser-" & Guid.NewGuid().ToString("N"))
         Dim opened = Path.Combine(dir, "opened")
         Directory.CreateDirectory(dir)
-        File.WriteAllText(Path.Combine(dir, "browser"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opened & """" & vbLf)
+        File.WriteAllText(Path.Combine(dir, "browser"), "#!/bin/sh" & vbLf & "printf '%s\n' ""$1"" > """ & opened & """" & vbLf)
         Process.Start("chmod", "+x """ & Path.Combine(dir, "browser") & """").WaitForExit()
         Dim root = Path.GetDirectoryName(New Uri(GetType(StartTests).Assembly.CodeBase).LocalPath)
         Do Until Directory.Exists(Path.Combine(root, "stubs", "opener"))
@@ -84,17 +83,28 @@ Public Class StartTests
         Loop
         Environment.SetEnvironmentVariable("PATH", Path.Combine(root, "stubs", "opener") & ":" & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("BROWSER", Path.Combine(dir, "browser"))
+        Return opened
+    End Function
+
+    ' What the recording browser was given, once xdg-open has run it (waiting up to 20 seconds).
+    Friend Shared Function Browsed(ByVal opened As String) As String
+        Dim until = DateTime.Now.AddSeconds(20)
+        Do Until File.Exists(opened) AndAlso File.ReadAllText(opened).Length > 0 OrElse DateTime.Now > until
+            Threading.Thread.Sleep(100)
+        Loop
+        Return File.ReadAllText(opened).Trim()
+    End Function
+
+    <Fact>
+    Public Sub OrderOpensTheShopPageInTheBrowser()
+        Dim opened = RecordingBrowser()
         Ui.Run(Sub()
                    Ui.StartProgram()
                    Dim activation = FastQuizSCAN.My.MyProject.Forms.ActivationForm
                    activation.Show()
                    activation.btnOrder.PerformClick()
                End Sub)
-        Dim until = DateTime.Now.AddSeconds(20)
-        Do Until File.Exists(opened) AndAlso File.ReadAllText(opened).Length > 0 OrElse DateTime.Now > until
-            Threading.Thread.Sleep(100)
-        Loop
-        Assert.Equal("http://shop.example/buy-now.html", File.ReadAllText(opened).Trim())
+        Assert.Equal("http://shop.example/buy-now.html", Browsed(opened))
     End Sub
 
     ' Each button of the main menu and of the tests screen opens the screen whose title it bears;

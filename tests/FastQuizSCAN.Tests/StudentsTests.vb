@@ -17,9 +17,10 @@ Public Class StudentsTests
     End Function
 
     ' Job 5: insert a student with a photo and save, search by surname, name and class, save an
-    ' edit, export the table to Excel.
+    ' edit, export the table to Excel and open the exported file (Yes): xdg-open hands it to $BROWSER.
     <Fact>
     Public Sub Students_InsertSaveSearchEditExport()
+        Dim opened = StartTests.RecordingBrowser()
         Ui.Run(Sub()
                    Dim menu = Ui.StartProgram()
                    menu.Button1.PerformClick()
@@ -52,7 +53,7 @@ Public Class StudentsTests
                    Click(f.Button5)
                    Assert.Equal("2101234567", Ui.Db("SELECT Phone FROM [Εισαγωγή Μαθητών] WHERE [Κωδικός μαθητή] = @p0", 2).Rows(0)(0))
 
-                   Ui.Answers.Enqueue(DialogResult.No)
+                   Ui.Answers.Enqueue(DialogResult.Yes)
                    Click(f.Button4)
                    Dim lines = File.ReadAllLines(Path.Combine(Ui.Folder, StudentsExport))
                    Assert.Equal(3, lines.Length)
@@ -60,6 +61,7 @@ Public Class StudentsTests
                    Assert.StartsWith("2" & vbTab & "Papadopoulos" & vbTab & "Maria", lines(2))
                    Assert.Contains("2101234567", lines(2))
                End Sub)
+        Assert.Equal(Path.Combine(Ui.Folder, StudentsExport), StartTests.Browsed(opened))
     End Sub
 
     ' Save New Student clicked from the empty ID box: the message, nothing stored, the new student still
