@@ -656,4 +656,9 @@ Public Class Form19
     End Sub
 
 
+    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
+    Private Sub Φωτοκουίζ_2BindingSource_ListChanged(sender As System.Object, e As System.ComponentModel.ListChangedEventArgs) Handles Φωτοκουίζ_2BindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Φωτοκουίζ_2BindingSource(e.NewIndex), DataRowView).IsNew Then Me.Φωτοκουίζ_2BindingSource.Position = e.NewIndex
+    End Sub
+
 End Class

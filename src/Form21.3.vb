@@ -14,4 +14,9 @@ Partial Public Class Form21
         Me.Cursor = Cursors.Default
     End Sub
 
+    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
+    Private Sub Εισαγωγή_ΜαθητώνBindingSource_ListChanged(sender As System.Object, e As System.ComponentModel.ListChangedEventArgs) Handles Εισαγωγή_ΜαθητώνBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Εισαγωγή_ΜαθητώνBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Εισαγωγή_ΜαθητώνBindingSource.Position = e.NewIndex
+    End Sub
+
 End Class

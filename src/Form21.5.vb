@@ -327,6 +327,7 @@ Partial Public Class Form21
         exam("Total Score %") = totsum
         exam("Total Score 20") = totsum20
         exam.EndEdit()
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast()
         Εισαγωγή_εξέτασηςBindingNavigatorSaveItem_Click(sender, e)
         Button3.Enabled = True
     End Sub

@@ -49,4 +49,9 @@ Public Class Form22
         End If
     End Sub
 
+    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
+    Private Sub Right_Scanning_AnswersBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Right_Scanning_AnswersBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Right_Scanning_AnswersBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Right_Scanning_AnswersBindingSource.Position = e.NewIndex
+    End Sub
+
 End Class

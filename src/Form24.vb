@@ -25,4 +25,9 @@ Public Class Form24
         Form17.Show()
         Me.Close()
     End Sub
+
+    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
+    Private Sub Ασκήσεις_Φωτοκουίζ_1BindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_Φωτοκουίζ_1BindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_Φωτοκουίζ_1BindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.Position = e.NewIndex
+    End Sub
 End Class

@@ -81,4 +81,9 @@ Public Class Form25
 
     End Sub
 
+    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
+    Private Sub Ασκήσεις_συμπλήρωσης_κενούBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_συμπλήρωσης_κενούBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.Position = e.NewIndex
+    End Sub
+
 End Class

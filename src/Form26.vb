@@ -27,4 +27,9 @@ Public Class Form26
         Form19.Show()
         Me.Close()
     End Sub
+
+    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
+    Private Sub Φωτοκουίζ_2BindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Φωτοκουίζ_2BindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Φωτοκουίζ_2BindingSource(e.NewIndex), DataRowView).IsNew Then Me.Φωτοκουίζ_2BindingSource.Position = e.NewIndex
+    End Sub
 End Class

@@ -83,4 +83,9 @@ Public Class Form27
         Me.Close()
 
     End Sub
+
+    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
+    Private Sub Ασκήσεις_Σωστού_ΛάθουςBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_Σωστού_ΛάθουςBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.Position = e.NewIndex
+    End Sub
 End Class

@@ -83,4 +83,9 @@ Public Class Form28
         Form11.Show()
         Me.Close()
     End Sub
+
+    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
+    Private Sub Ασκήσεις_αντιστοίχησηςBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_αντιστοίχησηςBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_αντιστοίχησηςBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_αντιστοίχησηςBindingSource.Position = e.NewIndex
+    End Sub
 End Class

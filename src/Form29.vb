@@ -101,4 +101,9 @@ Public Class Form29
         Me.Close()
 
     End Sub
+
+    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
+    Private Sub Ασκήσεις_επιλογής_του_σωστούBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_επιλογής_του_σωστούBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_επιλογής_του_σωστούBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.Position = e.NewIndex
+    End Sub
 End Class

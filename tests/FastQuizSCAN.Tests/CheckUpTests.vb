@@ -103,8 +103,11 @@ Public Class CheckUpTests
                    Dim f = OpenCheckUp()
                    Using Sheet(f, Numbers(f).Concat({f.PictureBox188, f.PictureBox189, f.PictureBox191, f.PictureBox194}).ToArray(), f.PictureBox185)
                        f.Button1.PerformClick()
+                       Assert.Equal("100", f.Σωστό_ΛάθοςLabel1.Text)
                        f.TrackBar1.Value = 230
                        f.Button1.PerformClick()
+                       ' The student's second sheet shows its own result.
+                       Assert.Equal("80", f.Σωστό_ΛάθοςLabel1.Text)
                    End Using
                    Dim t = Ui.Db("SELECT [Σωστό-Λάθος] FROM [Εισαγωγή εξέτασης] ORDER BY [Κωδικός εξέτασης]")
                    Assert.Equal({100L, 80L}, t.Rows.Cast(Of DataRow)().Select(Function(x) CLng(x(0))).ToArray())

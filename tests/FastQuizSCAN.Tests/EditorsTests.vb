@@ -66,6 +66,12 @@ Public Class EditorsTests
                    grid.Rows(0).Cells(2).Value = "3"
                    table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
                    Assert.Equal("3", Ui.Db("SELECT Ομάδα FROM [Ασκήσεις Σωστού-Λάθους]").Rows(0)(0))
+                   ' Add new makes its blank row current (2 of 2), and Delete right after removes only it.
+                   table.BindingNavigatorAddNewItem.PerformClick()
+                   Assert.Equal({"2", "of 2", "1"}, {table.BindingNavigatorPositionItem.Text, table.BindingNavigatorCountItem.Text, CStr(grid.CurrentCell.RowIndex)})
+                   table.BindingNavigatorDeleteItem.PerformClick()
+                   table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
+                   Assert.Equal({"Physics"}, Ui.Db("SELECT Ενότητα FROM [Ασκήσεις Σωστού-Λάθους]").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
                    Dim sheet = ExportToExcel(table.Button2, "True-False Exercise")
                    Assert.StartsWith("ID Exercise" & vbTab & "Course" & vbTab & "Chapter" & vbTab & "Question 1", sheet(0))
                    Assert.StartsWith(row(0) & vbTab & "Physics" & vbTab & "3" & vbTab & "The earth is round" & vbTab & "True", sheet(1))
