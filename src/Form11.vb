@@ -46,7 +46,7 @@ Public Class Form11
     End Sub
 
     Private Sub Ασκήσεις_αντιστοίχησηςBindingNavigatorSaveItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_αντιστοίχησηςBindingNavigatorSaveItem1.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.Ασκήσεις_αντιστοίχησηςBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Ασκήσεις_αντιστοίχησηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_αντιστοίχησης)

@@ -51,7 +51,7 @@ Partial Public Class Form13
     ''' form stays in new-record mode until Button2 is pressed.
     ''' </summary>
     Private Sub Ασκήσεις_επιλογής_του_σωστούBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_επιλογής_του_σωστούBindingNavigatorSaveItem.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 

@@ -47,7 +47,7 @@ Public Class Form15
     End Sub
 
     Private Sub Ασκήσεις_συμπλήρωσης_κενούBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_συμπλήρωσης_κενούBindingNavigatorSaveItem.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         ' Same save-and-reload order as Button2_Click.

@@ -59,7 +59,7 @@ Partial Public Class Form17
     End Sub
 
     Private Sub Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)

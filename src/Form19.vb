@@ -242,7 +242,7 @@ Public Class Form19
     ''' </summary>
     Private Sub Φωτοκουίζ_2BindingNavigatorSaveItem1_Click(sender As System.Object, e As System.EventArgs) Handles Φωτοκουίζ_2BindingNavigatorSaveItem1.Click
 
-        Me.Validate()
+        Me.ValidateChildren()
         Me.Φωτοκουίζ_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)

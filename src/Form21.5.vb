@@ -386,9 +386,9 @@ Partial Public Class Form21
     End Sub
 
     Private Sub Εισαγωγή_ΜαθητώνBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Εισαγωγή_ΜαθητώνBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit commit the pending edit of the current row first. Without them,
+        ' ValidateChildren and EndEdit commit the pending edit of the current row first. Without them,
         ' UpdateAll would miss that edit.
-        Me.Validate()
+        Me.ValidateChildren()
         Me.Εισαγωγή_ΜαθητώνBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 

@@ -30,7 +30,7 @@ Public Class Form22
     End Sub
 
     Private Sub Right_Scanning_AnswersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Right_Scanning_AnswersBindingNavigatorSaveItem.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.Right_Scanning_AnswersBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Right_Scanning_AnswersTableAdapter.Fill(Me._MyDatabase_2DataSet.Right_Scanning_Answers)

@@ -1,7 +1,8 @@
 Public Class Form24
 
     Private Sub Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem.Click
-        Me.Validate()
+        Me.ValidateChildren()
+        Me.Ασκήσεις_Φωτοκουίζ_1DataGridView.EndEdit()
         Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 

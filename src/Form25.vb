@@ -7,9 +7,10 @@ Public Class Form25
     End Sub
 
     Private Sub Ασκήσεις_συμπλήρωσης_κενούBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_συμπλήρωσης_κενούBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit push the pending cell and row edit into the dataset; otherwise
-        ' UpdateAll would miss it.
-        Me.Validate()
+        ' The grid's and the BindingSource's EndEdit push the pending cell and row edit into the
+        ' dataset; otherwise UpdateAll would miss it.
+        Me.ValidateChildren()
+        Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView.EndEdit()
         Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.EndEdit()
         ' Only this table's adapter is set on the manager, so only this table is written, with
         ' inserts before updates and deletes.

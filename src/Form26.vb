@@ -1,8 +1,9 @@
 Public Class Form26
 
     Private Sub Φωτοκουίζ_2BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Φωτοκουίζ_2BindingNavigatorSaveItem.Click
-        ' Validate and EndEdit commit the cell still being edited, so UpdateAll also saves it.
-        Me.Validate()
+        ' The grid's EndEdit commits the cell still being edited, so UpdateAll also saves it.
+        Me.ValidateChildren()
+        Me.Φωτοκουίζ_2DataGridView.EndEdit()
         Me.Φωτοκουίζ_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 

@@ -3,9 +3,10 @@ Imports Excel = Microsoft.Office.Interop.Excel
 Public Class Form27
 
     Private Sub Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.Click
-        ' Validate commits the value still being typed in a grid cell, so EndEdit and UpdateAll
-        ' see it; otherwise that last edit is not saved.
-        Me.Validate()
+        ' The grid's EndEdit commits the value still being typed or ticked in a cell, so the
+        ' BindingSource's EndEdit and UpdateAll see it; otherwise that last edit is not saved.
+        Me.ValidateChildren()
+        Me.Ασκήσεις_Σωστού_ΛάθουςDataGridView.EndEdit()
         Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.EndEdit()
         ' UpdateAll writes inserts, then updates, then deletes, following the UpdateOrder set in
         ' the designer.

@@ -6,9 +6,10 @@ Imports System.Reflection
 Public Class Form28
 
     Private Sub Ασκήσεις_αντιστοίχησηςBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_αντιστοίχησηςBindingNavigatorSaveItem.Click
-        ' Validate commits the cell being edited and EndEdit pushes the current row into the
+        ' The grid's EndEdit commits the cell being edited and EndEdit pushes the current row into the
         ' DataSet; without both, the last edit would not reach UpdateAll.
-        Me.Validate()
+        Me.ValidateChildren()
+        Me.Ασκήσεις_αντιστοίχησηςDataGridView.EndEdit()
         Me.Ασκήσεις_αντιστοίχησηςBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 

@@ -4,9 +4,10 @@ Imports Microsoft.Office.Interop
 Public Class Form29
 
     Private Sub Ασκήσεις_επιλογής_του_σωστούBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_επιλογής_του_σωστούBindingNavigatorSaveItem.Click
-        ' Validate commits the cell being edited before EndEdit pushes the row into the DataTable.
-        ' UpdateAll then writes only this table, because every other adapter is Nothing.
-        Me.Validate()
+        ' The grid's EndEdit commits the cell being edited before EndEdit pushes the row into the
+        ' DataTable. UpdateAll then writes only this table, because every other adapter is Nothing.
+        Me.ValidateChildren()
+        Me.Ασκήσεις_επιλογής_του_σωστούDataGridView.EndEdit()
         Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 

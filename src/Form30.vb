@@ -1,9 +1,10 @@
 Public Class Form30
 
     Private Sub Right_Scanning_AnswersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Right_Scanning_AnswersBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit commit the grid's pending cell edit to its row, or UpdateAll misses
-        ' the last change.
-        Me.Validate()
+        ' The grid's EndEdit commits its pending cell edit to its row, or UpdateAll misses the last
+        ' change.
+        Me.ValidateChildren()
+        Me.Right_Scanning_AnswersDataGridView.EndEdit()
         Me.Right_Scanning_AnswersBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 

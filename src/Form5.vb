@@ -36,7 +36,7 @@ Public Class Form5
     End Sub
 
     Private Sub Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem1.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Ασκήσεις_Σωστού_ΛάθουςTableAdapter.Fill(Me._MyDatabase_2DataSet._Ασκήσεις_Σωστού_Λάθους)

@@ -72,7 +72,8 @@ Public Class Form7
     End Sub
 
     Private Sub Εισαγωγή_ΜαθητώνBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles Εισαγωγή_ΜαθητώνBindingNavigatorSaveItem.Click
-        Me.Validate()
+        Me.ValidateChildren()
+        Me.Εισαγωγή_ΜαθητώνDataGridView.EndEdit()
         Εισαγωγή_ΜαθητώνBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Εισαγωγή_ΜαθητώνTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_Μαθητών)

@@ -63,9 +63,19 @@ Public Class EditorsTests
                    Dim table = Ui.Open(Of FastQuizSCAN.Form27)()
                    Dim grid = table.Ασκήσεις_Σωστού_ΛάθουςDataGridView
                    Assert.Equal("Physics", grid.Rows(0).Cells(1).Value)
-                   grid.Rows(0).Cells(2).Value = "3"
+                   ' Save Data with the cell still in edit: a typed text, then a tick just given.
+                   table.ActiveControl = grid
+                   grid.CurrentCell = grid.Rows(0).Cells(2)
+                   grid.BeginEdit(True)
+                   grid.EditingControl.Text = "3"
                    table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
                    Assert.Equal("3", Ui.Db("SELECT Ομάδα FROM [Ασκήσεις Σωστού-Λάθους]").Rows(0)(0))
+                   grid.CurrentCell = grid.Rows(0).Cells(grid.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.DataPropertyName = "Απάντηση 2").Index)
+                   grid.BeginEdit(True)
+                   CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+                   grid.NotifyCurrentCellDirty(True)
+                   table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
+                   Assert.Equal(Of Object)(True, Ui.Db("SELECT [Απάντηση 2] FROM [Ασκήσεις Σωστού-Λάθους]").Rows(0)(0))
                    Dim sheet = ExportToExcel(table.Button2, "True-False Exercise")
                    Assert.StartsWith("ID Exercise" & vbTab & "Course" & vbTab & "Chapter" & vbTab & "Question 1", sheet(0))
                    Assert.StartsWith(row(0) & vbTab & "Physics" & vbTab & "3" & vbTab & "The earth is round" & vbTab & "True", sheet(1))

@@ -51,6 +51,11 @@ Public Class StudentsTests
                    Fill(f.PhoneTextBox, "2101234567")
                    Click(f.Button5)
                    Assert.Equal("2101234567", Ui.Db("SELECT Phone FROM [Εισαγωγή Μαθητών] WHERE [Κωδικός μαθητή] = @p0", 2).Rows(0)(0))
+                   ' The navigator's Save Data with the focus still in the edited box.
+                   Dim id = f.Κωδικός_μαθητήTextBox.Text
+                   Fill(f.ΤάξηTextBox, "B2")
+                   f.Εισαγωγή_ΜαθητώνBindingNavigatorSaveItem.PerformClick()
+                   Assert.Equal("B2", Ui.Db("SELECT Τάξη FROM [Εισαγωγή Μαθητών] WHERE [Κωδικός μαθητή] = @p0", id).Rows(0)(0))
 
                    Ui.Answers.Enqueue(DialogResult.No)
                    Click(f.Button4)
