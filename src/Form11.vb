@@ -11,6 +11,7 @@ Public Class Form11
     End Sub
 
     Private Sub Form11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.Ασκήσεις_αντιστοίχησηςBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
         Me.Ασκήσεις_αντιστοίχησηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_αντιστοίχησης)
         Button1.Enabled = True
         ' Button2.Enabled doubles as the "new exercise not yet saved" flag that Button4 checks
@@ -107,10 +108,5 @@ Public Class Form11
             Me.Close()
         End If
        
-    End Sub
-
-    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
-    Private Sub Ασκήσεις_αντιστοίχησηςBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_αντιστοίχησηςBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_αντιστοίχησηςBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_αντιστοίχησηςBindingSource.Position = e.NewIndex
     End Sub
 End Class

@@ -44,6 +44,7 @@ Public Class Form19
     Dim isDragging As Boolean = False
 
     Private Sub Form19_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.Φωτοκουίζ_2BindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
 
         ' Read these before any record's positions move the markers. Otherwise the designer start
         ' points are lost.
@@ -655,10 +656,5 @@ Public Class Form19
 
     End Sub
 
-
-    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
-    Private Sub Φωτοκουίζ_2BindingSource_ListChanged(sender As System.Object, e As System.ComponentModel.ListChangedEventArgs) Handles Φωτοκουίζ_2BindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Φωτοκουίζ_2BindingSource(e.NewIndex), DataRowView).IsNew Then Me.Φωτοκουίζ_2BindingSource.Position = e.NewIndex
-    End Sub
 
 End Class

@@ -1,6 +1,7 @@
 Public Class Form22
 
     Private Sub Form22_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.Right_Scanning_AnswersBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
         Me.Right_Scanning_AnswersTableAdapter.Fill(Me._MyDatabase_2DataSet.Right_Scanning_Answers)
         Button1.Enabled = True
         Button2.Enabled = False
@@ -47,11 +48,6 @@ Public Class Form22
         Else
             Me.Close()
         End If
-    End Sub
-
-    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
-    Private Sub Right_Scanning_AnswersBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Right_Scanning_AnswersBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Right_Scanning_AnswersBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Right_Scanning_AnswersBindingSource.Position = e.NewIndex
     End Sub
 
 End Class

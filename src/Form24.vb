@@ -9,6 +9,7 @@ Public Class Form24
     End Sub
 
     Private Sub Form24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
         Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)
 
     End Sub
@@ -25,10 +26,5 @@ Public Class Form24
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form17.Show()
         Me.Close()
-    End Sub
-
-    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
-    Private Sub Ασκήσεις_Φωτοκουίζ_1BindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_Φωτοκουίζ_1BindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_Φωτοκουίζ_1BindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.Position = e.NewIndex
     End Sub
 End Class

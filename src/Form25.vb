@@ -1,6 +1,7 @@
 Public Class Form25
 
     Private Sub Form25_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
         ' ClearBeforeFill is set, so this replaces the table's rows.
         Me.Ασκήσεις_συμπλήρωσης_κενούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_συμπλήρωσης_κενού)
 
@@ -80,11 +81,6 @@ Public Class Form25
         Form15.Show()
         Me.Close()
 
-    End Sub
-
-    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
-    Private Sub Ασκήσεις_συμπλήρωσης_κενούBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_συμπλήρωσης_κενούBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.Position = e.NewIndex
     End Sub
 
 End Class

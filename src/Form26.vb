@@ -10,6 +10,7 @@ Public Class Form26
     End Sub
 
     Private Sub Form26_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.Φωτοκουίζ_2BindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
         ' ClearBeforeFill is set, so this replaces rows instead of appending.
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
 
@@ -27,10 +28,5 @@ Public Class Form26
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form19.Show()
         Me.Close()
-    End Sub
-
-    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
-    Private Sub Φωτοκουίζ_2BindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Φωτοκουίζ_2BindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Φωτοκουίζ_2BindingSource(e.NewIndex), DataRowView).IsNew Then Me.Φωτοκουίζ_2BindingSource.Position = e.NewIndex
     End Sub
 End Class

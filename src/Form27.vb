@@ -15,6 +15,7 @@ Public Class Form27
     End Sub
 
     Private Sub Form27_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
         ' ClearBeforeFill is True, so reloading replaces the rows instead of appending to them.
         Me.Ασκήσεις_Σωστού_ΛάθουςTableAdapter.Fill(Me._MyDatabase_2DataSet._Ασκήσεις_Σωστού_Λάθους)
 
@@ -83,10 +84,5 @@ Public Class Form27
         Form5.Show()
         Me.Close()
 
-    End Sub
-
-    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
-    Private Sub Ασκήσεις_Σωστού_ΛάθουςBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_Σωστού_ΛάθουςBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.Position = e.NewIndex
     End Sub
 End Class

@@ -16,6 +16,7 @@ Public Class Form28
     End Sub
 
     Private Sub Form28_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.Ασκήσεις_αντιστοίχησηςBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
         Me.Ασκήσεις_αντιστοίχησηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_αντιστοίχησης)
 
     End Sub
@@ -83,10 +84,5 @@ Public Class Form28
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form11.Show()
         Me.Close()
-    End Sub
-
-    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
-    Private Sub Ασκήσεις_αντιστοίχησηςBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_αντιστοίχησηςBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_αντιστοίχησηςBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_αντιστοίχησηςBindingSource.Position = e.NewIndex
     End Sub
 End Class

@@ -14,6 +14,7 @@ Public Class Form29
     End Sub
 
     Private Sub Form29_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
         Me.Ασκήσεις_επιλογής_του_σωστούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_επιλογής_του_σωστού)
 
     End Sub
@@ -101,10 +102,5 @@ Public Class Form29
         Form13.Show()
         Me.Close()
 
-    End Sub
-
-    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
-    Private Sub Ασκήσεις_επιλογής_του_σωστούBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_επιλογής_του_σωστούBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_επιλογής_του_σωστούBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.Position = e.NewIndex
     End Sub
 End Class

@@ -2,6 +2,7 @@ Imports Microsoft.Office.Interop
 Public Class Form5
 
     Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
         Me.Ασκήσεις_Σωστού_ΛάθουςTableAdapter.Fill(Me._MyDatabase_2DataSet._Ασκήσεις_Σωστού_Λάθους)
         Button2.Enabled = False
         Button1.Enabled = True
@@ -103,11 +104,6 @@ Public Class Form5
         Else
             Me.Close()
         End If
-    End Sub
-
-    ' Under Mono the navigator's Add new (BindingSource.AddNew) leaves the row shown current; the new row is made current.
-    Private Sub Ασκήσεις_Σωστού_ΛάθουςBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Ασκήσεις_Σωστού_ΛάθουςBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource(e.NewIndex), DataRowView).IsNew Then Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.Position = e.NewIndex
     End Sub
 
 End Class
