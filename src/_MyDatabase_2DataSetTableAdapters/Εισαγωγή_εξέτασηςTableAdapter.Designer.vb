@@ -244,6 +244,19 @@ Namespace _MyDatabase_2DataSetTableAdapters
                         "Κωδικός εξέτασης", Global.System.Data.DataRowVersion.Original, Nothing))
         End Sub
         
+        'The INSERT returns no rows: the key the database gave the new exam is read back on the same
+        'connection, so that a later UPDATE or DELETE of the row finds it.
+        Private Sub _adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.System.Data.Common.RowUpdatedEventArgs) Handles _adapter.RowUpdated
+            If ((e.StatementType = Global.System.Data.StatementType.Insert) AndAlso (e.Status = Global.System.Data.UpdateStatus.[Continue])) Then
+                Dim command As Global.System.Data.IDbCommand = e.Command.Connection.CreateCommand
+                command.Transaction = e.Command.Transaction
+                command.CommandText = "SELECT @@IDENTITY"
+                e.Row.Table.Columns("Κωδικός εξέτασης").ReadOnly = false
+                e.Row("Κωδικός εξέτασης") = command.ExecuteScalar
+                e.Row.Table.Columns("Κωδικός εξέτασης").ReadOnly = true
+            End If
+        End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()

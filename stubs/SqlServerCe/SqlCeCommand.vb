@@ -1,5 +1,6 @@
 ' Stands in for System.Data.SqlServerCe.SqlCeCommand (SQL Server Compact): each execution runs the
-' command text as an SQLite command on the connection, in its transaction, with its parameters.
+' command text as an SQLite command on the connection, in its transaction, with its parameters;
+' SELECT @@IDENTITY gives the key of the connection's last INSERT, as last_insert_rowid().
 Public Class SqlCeCommand
     Inherits DbCommand
 
@@ -13,7 +14,7 @@ Public Class SqlCeCommand
     Protected Overrides ReadOnly Property DbParameterCollection As DbParameterCollection = New SqlCeParameterCollection()
 
     Private Function ToSqlite() As SqliteCommand
-        Dim command As New SqliteCommand(CommandText, CType(Connection, SqlCeConnection).Inner)
+        Dim command As New SqliteCommand(CommandText.Replace("@@IDENTITY", "last_insert_rowid()"), CType(Connection, SqlCeConnection).Inner)
         If Transaction IsNot Nothing Then command.Transaction = CType(Transaction, SqlCeTransaction).Inner
         For Each parameter As DbParameter In Parameters
             command.Parameters.Add(New SqliteParameter(parameter.ParameterName, parameter.Value))

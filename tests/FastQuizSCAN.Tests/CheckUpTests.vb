@@ -96,7 +96,8 @@ Public Class CheckUpTests
                End Sub)
     End Sub
 
-    ' A light grey mark counts at the slider's middle (240) and not at its low end (230).
+    ' A light grey mark counts at the slider's middle (240) and not at its low end (230). Between
+    ' the two checks the date box is clicked into, which under Mono marks the stored exam changed.
     <Fact>
     Public Sub SensitivityDecidesWhichMarksCount()
         Ui.Run(Sub()
@@ -104,7 +105,8 @@ Public Class CheckUpTests
                    Using Sheet(f, Numbers(f).Concat({f.PictureBox188, f.PictureBox189, f.PictureBox191, f.PictureBox194}).ToArray(), f.PictureBox185)
                        f.Button1.PerformClick()
                        f.TrackBar1.Value = 230
-                       f.Button1.PerformClick()
+                       f.ActiveControl = f.ΗμερομηνίαDateTimePicker
+                       Click(f.Button1)
                    End Using
                    Dim t = Ui.Db("SELECT [Σωστό-Λάθος] FROM [Εισαγωγή εξέτασης] ORDER BY [Κωδικός εξέτασης]")
                    Assert.Equal({100L, 80L}, t.Rows.Cast(Of DataRow)().Select(Function(x) CLng(x(0))).ToArray())

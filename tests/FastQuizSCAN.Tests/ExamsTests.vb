@@ -39,15 +39,18 @@ Public Class ExamsTests
         Return t.Rows(0)
     End Function
 
-    ' A second exam in the same window: Insert New Examination, another student, all answers
-    ' right, Save Examination. It gets a row of its own, and the first exam keeps its row.
+    ' A second exam in the same window: the first exam's student-ID box clicked into (under Mono
+    ' leaving it marks the saved row changed), Insert New Examination, another student, all answers
+    ' right, Save Examination. It gets a row of its own, shown on the screen, and the first exam keeps its row.
     Private Shared Sub SecondExam(ByVal insert As Button, ByVal save As Button, ByVal column As String, ByVal answer As Action)
         Dim f = insert.FindForm()
         Dim first = Exam(7)(column)
-        insert.PerformClick()
+        f.ActiveControl = Control(Of TextBox)(f, "Κωδικός_μαθητήTextBox")
+        Click(insert)
         Fill(Control(Of TextBox)(f, "Κωδικός_μαθητήTextBox"), "8", Control(Of TextBox)(f, "ΕπώνυμοTextBox"), "Georgiou", Control(Of TextBox)(f, "ΌνομαTextBox"), "Maria")
         answer()
         Click(save)
+        Assert.Equal("8", Control(Of TextBox)(f, "Κωδικός_μαθητήTextBox").Text)
         Assert.Equal(first, Exam(7)(column))
         Assert.Equal({"Georgiou", "Maria", 100L}, {Exam(8)("Επώνυμο"), Exam(8)("Όνομα"), CLng(Exam(8)(column))})
         Assert.Empty(Ui.Messages)
