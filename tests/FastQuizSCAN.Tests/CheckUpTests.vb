@@ -96,7 +96,8 @@ Public Class CheckUpTests
                End Sub)
     End Sub
 
-    ' A light grey mark counts at the slider's middle (240) and not at its low end (230).
+    ' A light grey mark counts at the slider's middle (240) and not at its low end (230). Between
+    ' the two checks the date box is clicked into, which under Mono marks the stored exam changed.
     <Fact>
     Public Sub SensitivityDecidesWhichMarksCount()
         Ui.Run(Sub()
@@ -105,7 +106,8 @@ Public Class CheckUpTests
                        f.Button1.PerformClick()
                        Assert.Equal("100", f.Σωστό_ΛάθοςLabel1.Text)
                        f.TrackBar1.Value = 230
-                       f.Button1.PerformClick()
+                       f.ActiveControl = f.ΗμερομηνίαDateTimePicker
+                       Click(f.Button1)
                        ' The student's second sheet shows its own result.
                        Assert.Equal("80", f.Σωστό_ΛάθοςLabel1.Text)
                    End Using
