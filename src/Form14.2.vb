@@ -13,6 +13,7 @@ Partial Public Class Form14
         ' date of a new exam row throw as they reach the score label and the date picker.
         Συμπλήρωση_κενούLabel1.DataBindings("Text").FormattingEnabled = True
         ΗμερομηνίαDateTimePicker.DataBindings("Value").FormattingEnabled = True
+        KeepInView(Me, Me)
 
         Απάντηση_1Label2.Visible = False
         Απάντηση_2Label2.Visible = False

@@ -8,6 +8,7 @@ Public Class Form15
         Button1.Enabled = True
         Button2.Enabled = False
         Button5.Enabled = True
+        KeepInView(Me, Me)
     End Sub
 
     ''' <summary>

@@ -162,6 +162,7 @@ Public Class EditorsTests
                    Ui.StartProgram().Button6.PerformClick()
                    Dim f = Ui.Open(Of FastQuizSCAN.Form15)()
                    Click(f.Button1)
+                   TabInView(f, f.Button2)
                    Fill(f.ΕνότηταTextBox, "Language", f.ΟμάδαTextBox, "B",
                         f.Ερώτηση_1TextBox, "The cat ___ on the mat", f.Απάντηση_1TextBox, "sat",
                         f.Word1ATextBox, "sat", f.Word1BTextBox, "ran", f.Word1CTextBox, "flew", f.Word1DTextBox, "sang", f.Word1ETextBox, "swam",

@@ -150,6 +150,7 @@ Public Class ExamsTests
                    Assert.Equal("Sentence 1 with a ___", f.Ερώτηση_1Label2.Text)
                    f.Button7.PerformClick()
                    Fill(f.Κωδικός_μαθητήTextBox, "7", f.ΕπώνυμοTextBox, "Papadopoulos", f.ΌνομαTextBox, "Nikos")
+                   TabInView(f, f.Button6)
                    ' B is right: option B is RadioButton2 in question 1, then 9, 14, 19, 24; question 5 gets D.
                    f.RadioButton2.Checked = True
                    f.RadioButton9.Checked = True
