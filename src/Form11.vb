@@ -27,7 +27,6 @@ Public Class Form11
         Button5.Enabled = False
         ' The new row stays pending in the BindingSource until Button2 calls EndEdit.
         Me.Ασκήσεις_αντιστοίχησηςBindingSource.AddNew()
-        Me.Ασκήσεις_αντιστοίχησηςBindingSource.MoveLast()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.AutoScrollPosition = New Point(0, 0)
     End Sub

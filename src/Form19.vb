@@ -144,8 +144,6 @@ Public Class Form19
         ' Validate pushes any pending textbox edit into the current row before a new row is added.
         Me.Validate()
         Me.Φωτοκουίζ_2BindingSource.AddNew()
-        ' Mono's AddNew leaves the position where it was; the new exercise is the last row.
-        Me.Φωτοκουίζ_2BindingSource.MoveLast()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 
 

@@ -13,7 +13,6 @@ Public Class Form22
         Button2.Enabled = True
         Button3.Enabled = False
         Me.Right_Scanning_AnswersBindingSource.AddNew()
-        Me.Right_Scanning_AnswersBindingSource.MoveLast()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Course_PQ1TextBox.Focus()
         Me.AutoScrollPosition = New Point(0, 0)

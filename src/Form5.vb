@@ -16,7 +16,6 @@ Public Class Form5
         Button3.Enabled = False
         Button5.Enabled = False
         Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.AddNew()
-        Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.MoveLast()
         ' The new row stays pending until Button2 calls EndEdit. Button2 is the only way to
         ' re-enable Button1, Button3 and Button5.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
