@@ -5,6 +5,7 @@ Public Class Form24
         Me.Ασκήσεις_Φωτοκουίζ_1DataGridView.EndEdit()
         Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+        Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)
 
     End Sub
 

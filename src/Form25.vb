@@ -16,6 +16,7 @@ Public Class Form25
         ' Only this table's adapter is set on the manager, so only this table is written, with
         ' inserts before updates and deletes.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+        Me.Ασκήσεις_συμπλήρωσης_κενούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_συμπλήρωσης_κενού)
 
 
     End Sub

@@ -6,6 +6,7 @@ Public Class Form26
         Me.Φωτοκουίζ_2DataGridView.EndEdit()
         Me.Φωτοκουίζ_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+        Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
 
     End Sub
 

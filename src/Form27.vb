@@ -11,6 +11,7 @@ Public Class Form27
         ' UpdateAll writes inserts, then updates, then deletes, following the UpdateOrder set in
         ' the designer.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+        Me.Ασκήσεις_Σωστού_ΛάθουςTableAdapter.Fill(Me._MyDatabase_2DataSet._Ασκήσεις_Σωστού_Λάθους)
 
     End Sub
 

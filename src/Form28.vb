@@ -12,6 +12,7 @@ Public Class Form28
         Me.Ασκήσεις_αντιστοίχησηςDataGridView.EndEdit()
         Me.Ασκήσεις_αντιστοίχησηςBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+        Me.Ασκήσεις_αντιστοίχησηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_αντιστοίχησης)
 
     End Sub
 

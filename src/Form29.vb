@@ -10,6 +10,7 @@ Public Class Form29
         Me.Ασκήσεις_επιλογής_του_σωστούDataGridView.EndEdit()
         Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+        Me.Ασκήσεις_επιλογής_του_σωστούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_επιλογής_του_σωστού)
 
     End Sub
 

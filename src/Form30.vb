@@ -7,6 +7,7 @@ Public Class Form30
         Me.Right_Scanning_AnswersDataGridView.EndEdit()
         Me.Right_Scanning_AnswersBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+        Me.Right_Scanning_AnswersTableAdapter.Fill(Me._MyDatabase_2DataSet.Right_Scanning_Answers)
 
     End Sub
 

@@ -82,6 +82,19 @@ Public Class EditorsTests
                    table.BindingNavigatorDeleteItem.PerformClick()
                    table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
                    Assert.Equal({"Physics"}, Ui.Db("SELECT Ενότητα FROM [Ασκήσεις Σωστού-Λάθους]").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+                   ' A row added and saved shows its stored key, and a change to it, then its Delete, are stored.
+                   table.BindingNavigatorAddNewItem.PerformClick()
+                   grid.Rows(1).Cells(1).Value = "Chemistry"
+                   table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
+                   grid.Rows(1).Cells(1).Value = "Biology"
+                   table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
+                   Dim stored = Ui.Db("SELECT [Κωδικός άσκησης], Ενότητα FROM [Ασκήσεις Σωστού-Λάθους] ORDER BY rowid").Rows.Cast(Of DataRow)()
+                   Assert.Equal({"Physics", "Biology"}, stored.Select(Function(r) CStr(r(1))))
+                   Assert.Equal(stored.Select(Function(r) CInt(r(0))), grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells(0).Value)))
+                   grid.CurrentCell = grid.Rows(1).Cells(1)
+                   table.BindingNavigatorDeleteItem.PerformClick()
+                   table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
+                   Assert.Equal({"Physics"}, Ui.Db("SELECT Ενότητα FROM [Ασκήσεις Σωστού-Λάθους]").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
                    Dim sheet = ExportToExcel(table.Button2, "True-False Exercise")
                    Assert.StartsWith("ID Exercise" & vbTab & "Course" & vbTab & "Chapter" & vbTab & "Question 1", sheet(0))
                    Assert.StartsWith(row(0) & vbTab & "Physics" & vbTab & "3" & vbTab & "The earth is round" & vbTab & "True", sheet(1))
