@@ -11,6 +11,7 @@ Public Class Form24
 
     Private Sub Form24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
+        Navigators.KeepInStep(Me.Ασκήσεις_Φωτοκουίζ_1DataGridView, Me.Ασκήσεις_Φωτοκουίζ_1BindingNavigator)
         Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)
 
     End Sub

@@ -2,6 +2,7 @@ Public Class Form25
 
     Private Sub Form25_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
+        Navigators.KeepInStep(Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView, Me.Ασκήσεις_συμπλήρωσης_κενούBindingNavigator)
         ' ClearBeforeFill is set, so this replaces the table's rows.
         Me.Ασκήσεις_συμπλήρωσης_κενούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_συμπλήρωσης_κενού)
 

@@ -12,6 +12,7 @@ Public Class Form26
 
     Private Sub Form26_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler Me.Φωτοκουίζ_2BindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
+        Navigators.KeepInStep(Me.Φωτοκουίζ_2DataGridView, Me.Φωτοκουίζ_2BindingNavigator)
         ' ClearBeforeFill is set, so this replaces rows instead of appending.
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
 

@@ -17,6 +17,7 @@ Public Class Form27
 
     Private Sub Form27_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
+        Navigators.KeepInStep(Me.Ασκήσεις_Σωστού_ΛάθουςDataGridView, Me.Ασκήσεις_Σωστού_ΛάθουςBindingNavigator)
         ' ClearBeforeFill is True, so reloading replaces the rows instead of appending to them.
         Me.Ασκήσεις_Σωστού_ΛάθουςTableAdapter.Fill(Me._MyDatabase_2DataSet._Ασκήσεις_Σωστού_Λάθους)
 

@@ -18,6 +18,7 @@ Public Class Form28
 
     Private Sub Form28_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler Me.Ασκήσεις_αντιστοίχησηςBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
+        Navigators.KeepInStep(Me.Ασκήσεις_αντιστοίχησηςDataGridView, Me.Ασκήσεις_αντιστοίχησηςBindingNavigator)
         Me.Ασκήσεις_αντιστοίχησηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_αντιστοίχησης)
 
     End Sub

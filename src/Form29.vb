@@ -16,6 +16,7 @@ Public Class Form29
 
     Private Sub Form29_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
+        Navigators.KeepInStep(Me.Ασκήσεις_επιλογής_του_σωστούDataGridView, Me.Ασκήσεις_επιλογής_του_σωστούBindingNavigator)
         Me.Ασκήσεις_επιλογής_του_σωστούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_επιλογής_του_σωστού)
 
     End Sub

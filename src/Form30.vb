@@ -13,6 +13,7 @@ Public Class Form30
 
     Private Sub Form30_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler Me.Right_Scanning_AnswersBindingSource.ListChanged, AddressOf Navigators.ShowAddedRow
+        Navigators.KeepInStep(Me.Right_Scanning_AnswersDataGridView, Me.Right_Scanning_AnswersBindingNavigator)
         ' ClearBeforeFill is True, so Fill replaces existing rows rather than appending.
         Me.Right_Scanning_AnswersTableAdapter.Fill(Me._MyDatabase_2DataSet.Right_Scanning_Answers)
 

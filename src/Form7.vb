@@ -2,6 +2,7 @@ Imports System.Data.SqlServerCe
 Public Class Form7
 
     Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Navigators.KeepInStep(Me.Εισαγωγή_ΜαθητώνDataGridView, Me.Εισαγωγή_ΜαθητώνBindingNavigator)
         Me.Εισαγωγή_ΜαθητώνTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_Μαθητών)
         Button1.Enabled = False
         Button2.Enabled = True
