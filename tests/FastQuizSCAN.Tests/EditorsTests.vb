@@ -285,8 +285,9 @@ Public Class EditorsTests
                End Sub)
     End Sub
 
-    ' A table under Mono: a second Add new leaves no blank row beyond the table's, and Delete with a
-    ' cell still in edit removes just that row, the program going on to the next cell.
+    ' A table under Mono: a second Add new leaves no blank row beyond the table's, Delete with a cell
+    ' still in edit removes just that row, the program going on to the next cell, and a second Delete
+    ' removes the row that the first one left current.
     <Fact>
     Public Sub TableKeepsItsGridInStepWithItsRows()
         Ui.Run(Sub()
@@ -294,21 +295,23 @@ Public Class EditorsTests
                    Click(Ui.Open(Of FastQuizSCAN.Form5)().Button3)
                    Dim table = Ui.Open(Of FastQuizSCAN.Form27)()
                    Dim grid = table.Ασκήσεις_Σωστού_ΛάθουςDataGridView
-                   For Each course In {"Physics", "Chemistry"}
+                   For Each course In {"Physics", "Chemistry", "Biology", "Maths"}
                        table.BindingNavigatorAddNewItem.PerformClick()
                        grid.Rows(table.Ασκήσεις_Σωστού_ΛάθουςBindingSource.Position).Cells(1).Value = course
                    Next
                    table.BindingNavigatorAddNewItem.PerformClick()
-                   Assert.Equal({3, 3}, {grid.RowCount, table.Ασκήσεις_Σωστού_ΛάθουςBindingSource.Count})
+                   Assert.Equal({5, 5}, {grid.RowCount, table.Ασκήσεις_Σωστού_ΛάθουςBindingSource.Count})
                    table.BindingNavigatorDeleteItem.PerformClick()
                    table.ActiveControl = grid
-                   grid.CurrentCell = grid.Rows(1).Cells(1)
+                   grid.CurrentCell = grid.Rows(3).Cells(1)
                    grid.BeginEdit(True)
                    grid.EditingControl.Text = "Del me"
                    table.BindingNavigatorDeleteItem.PerformClick()
                    grid.CurrentCell = grid.Rows(0).Cells(2)
+                   table.BindingNavigatorDeleteItem.PerformClick()
+                   table.BindingNavigatorDeleteItem.PerformClick()
                    table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
-                   Assert.Equal({"Physics"}, Ui.Db("SELECT Ενότητα FROM [Ασκήσεις Σωστού-Λάθους]").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+                   Assert.Equal({"Biology"}, Ui.Db("SELECT Ενότητα FROM [Ασκήσεις Σωστού-Λάθους]").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
                    Assert.Equal(1, grid.RowCount)
                End Sub)
     End Sub
