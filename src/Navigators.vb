@@ -6,15 +6,16 @@ Module Navigators
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(source(e.NewIndex), DataRowView).IsNew Then source.Position = e.NewIndex
     End Sub
 
-    ' Under Mono a grid goes out of step with its BindingSource: a new row, once committed, is added
-    ' to the grid a second time (a blank row that the table doesn't have); a row removed while one
-    ' of its cells is in edit leaves the grid's current cell on the gone row (the next click ends the
-    ' program); and after a row other than the last is removed, the BindingSource stands one row past
-    ' the grid's current row, so a second Delete removes a row not shown as current. Each table's
-    ' grid is handed here from its form's Load with its navigator: the grid's extra rows are dropped
-    ' after each ItemAdded, the BindingSource is moved to the grid's current row after each
-    ' ItemDeleted, and the edit is cancelled before the navigator's Delete removes the row (its own
-    ' handler is set again so that it runs after).
+    ' Under Mono a grid goes out of step with its BindingSource; each table's grid is handed here
+    ' from its form's Load with its navigator.
+    ' - A committed new row is added to the grid a second time: the extra rows go after ItemAdded.
+    ' - A Delete with a cell in edit leaves the current cell on the gone row: the edit is cancelled
+    '   first (the navigator's own handler is set again so that it runs after).
+    ' - After a Delete the BindingSource stands a row past the grid's: it is moved to the grid's.
+    ' - A row moved in a sorted list makes the grid rebuild in mid-move, end the program or commit an
+    '   edit into other rows: no list change is passed on while a row is stored, the grid repaints.
+    ' - Bound boxes keep the old values of a row edited in the grid and write them back: they read
+    '   their row again after each change.
     Public Sub KeepInStep(ByVal grid As DataGridView, ByVal navigator As BindingNavigator)
         Dim source = CType(grid.DataSource, BindingSource)
         AddHandler source.ListChanged, Sub(sender, e)
@@ -23,6 +24,20 @@ Module Navigators
                                            Loop
                                            If e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted AndAlso grid.CurrentCell IsNot Nothing Then source.Position = grid.CurrentCell.RowIndex
                                        End Sub
+        Dim readBoxes = Sub()
+                            For Each b As Binding In source.CurrencyManager.Bindings
+                                b.ReadValue()
+                            Next
+                        End Sub
+        Dim table = CType(source.List, DataView).Table
+        AddHandler table.RowChanging, Sub() source.RaiseListChangedEvents = Not source.IsSorted
+        AddHandler table.RowChanged, Sub()
+                                         If source.RaiseListChangedEvents Then Return
+                                         source.RaiseListChangedEvents = True
+                                         grid.Invalidate()
+                                         readBoxes()
+                                     End Sub
+        AddHandler grid.CellValueChanged, Sub() readBoxes()
         Dim delete = navigator.DeleteItem
         navigator.DeleteItem = Nothing
         AddHandler delete.Click, Sub() grid.CancelEdit()

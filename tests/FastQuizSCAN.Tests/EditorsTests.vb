@@ -316,4 +316,30 @@ Public Class EditorsTests
                End Sub)
     End Sub
 
+    ' A table sorted by a header under Mono: an edit of the sorted column that moves its row, then
+    ' another current cell and Save Data, stores the value in that row alone and the program goes on.
+    <Fact>
+    Public Sub SortedTableStoresAnEditThatMovesItsRowInThatRowAlone()
+        Ui.Run(Sub()
+                   Ui.StartProgram()
+                   For Each chapter In {"A1", "B2", "C3", "D4", "E5"}
+                       Ui.Db("INSERT INTO [Ασκήσεις Σωστού-Λάθους] (Ενότητα, Ομάδα) VALUES (@p0, @p1)", "Course " & chapter, chapter)
+                   Next
+                   FastQuizSCAN.My.MyProject.Forms.InsertForm.Button3.PerformClick()
+                   Click(Ui.Open(Of FastQuizSCAN.Form5)().Button3)
+                   Dim table = Ui.Open(Of FastQuizSCAN.Form27)()
+                   Dim grid = table.Ασκήσεις_Σωστού_ΛάθουςDataGridView
+                   grid.Sort(grid.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
+                   table.ActiveControl = grid
+                   grid.CurrentCell = grid.Rows(3).Cells(2)
+                   grid.BeginEdit(True)
+                   grid.EditingControl.Text = "A0"
+                   grid.CurrentCell = grid.Rows(1).Cells(1)
+                   grid.CurrentCell = grid.Rows(4).Cells(2)
+                   table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
+                   Assert.Equal({"Course A1 A1", "Course B2 B2", "Course C3 C3", "Course D4 A0", "Course E5 E5"},
+                                Ui.Db("SELECT Ενότητα || ' ' || Ομάδα FROM [Ασκήσεις Σωστού-Λάθους] ORDER BY rowid").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+               End Sub)
+    End Sub
+
 End Class

@@ -142,4 +142,24 @@ Public Class StudentsTests
                End Sub)
     End Sub
 
+    ' A Name typed into the grid's current row, then another cell of that row: Save Data stores it
+    ' (the bound boxes no longer write their old values back).
+    <Fact>
+    Public Sub GridEditOfTheCurrentStudentIsSaved()
+        Ui.Run(Sub()
+                   Ui.StartProgram()
+                   Ui.Db("INSERT INTO [Εισαγωγή Μαθητών] ([Κωδικός μαθητή], Επώνυμο, Όνομα) VALUES (1, 'Papadopoulos', 'Nikos')")
+                   FastQuizSCAN.My.MyProject.Forms.InsertForm.Button1.PerformClick()
+                   Dim f = Ui.Open(Of FastQuizSCAN.Form7)()
+                   Dim grid = f.Εισαγωγή_ΜαθητώνDataGridView
+                   f.ActiveControl = grid
+                   grid.CurrentCell = grid.Rows(0).Cells(2)
+                   grid.BeginEdit(True)
+                   grid.EditingControl.Text = "Kostas"
+                   grid.CurrentCell = grid.Rows(0).Cells(3)
+                   f.Εισαγωγή_ΜαθητώνBindingNavigatorSaveItem.PerformClick()
+                   Assert.Equal("Kostas", Ui.Db("SELECT Όνομα FROM [Εισαγωγή Μαθητών]").Rows(0)(0))
+               End Sub)
+    End Sub
+
 End Class
