@@ -9,8 +9,9 @@ Module Navigators
     ' Under Mono a grid goes out of step with its BindingSource; each table's grid is handed here
     ' from its form's Load with its navigator.
     ' - A committed new row is added to the grid a second time: the extra rows go after ItemAdded.
-    ' - A Delete with a cell in edit leaves the current cell on the gone row: the edit is cancelled
-    '   first (the navigator's own handler is set again so that it runs after).
+    ' - A Delete with a cell in edit leaves the current cell on the gone row, and the keyboard with
+    '   the gone edit box: the edit is cancelled first and the grid takes the focus (the navigator's
+    '   own handler is set again so that it runs after).
     ' - After a Delete the BindingSource stands a row past the grid's: it is moved to the grid's.
     ' - A row moved in a sorted list makes the grid rebuild in mid-move, end the program or commit an
     '   edit into other rows: no list change is passed on while a row is stored, the grid repaints.
@@ -40,7 +41,7 @@ Module Navigators
         AddHandler grid.CellValueChanged, Sub() readBoxes()
         Dim delete = navigator.DeleteItem
         navigator.DeleteItem = Nothing
-        AddHandler delete.Click, Sub() grid.CancelEdit()
+        AddHandler delete.Click, Sub() If grid.IsCurrentCellInEditMode Then grid.CancelEdit() : grid.Focus()
         navigator.DeleteItem = delete
     End Sub
 End Module

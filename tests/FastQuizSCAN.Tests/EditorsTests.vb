@@ -286,8 +286,8 @@ Public Class EditorsTests
     End Sub
 
     ' A table under Mono: a second Add new leaves no blank row beyond the table's, Delete with a cell
-    ' still in edit removes just that row, the program going on to the next cell, and a second Delete
-    ' removes the row that the first one left current.
+    ' still in edit removes just that row, the grid keeping the keyboard and the program going on to
+    ' the next cell, and a second Delete removes the row that the first one left current.
     <Fact>
     Public Sub TableKeepsItsGridInStepWithItsRows()
         Ui.Run(Sub()
@@ -307,6 +307,7 @@ Public Class EditorsTests
                    grid.BeginEdit(True)
                    grid.EditingControl.Text = "Del me"
                    table.BindingNavigatorDeleteItem.PerformClick()
+                   Assert.True(grid.Focused)
                    grid.CurrentCell = grid.Rows(0).Cells(2)
                    table.BindingNavigatorDeleteItem.PerformClick()
                    table.BindingNavigatorDeleteItem.PerformClick()
