@@ -12,7 +12,8 @@ Module Navigators
     ' - A Delete with a cell in edit leaves the current cell on the gone row, and the keyboard with
     '   the gone edit box: the edit is cancelled first and the grid takes the focus (the navigator's
     '   own handler is set again so that it runs after).
-    ' - After a Delete the BindingSource stands a row past the grid's: it is moved to the grid's.
+    ' - After a Delete the grid's own place and the BindingSource stand a row past the grid's current
+    '   row (past the end after the row before the last, so Tab ends the program): both are set again.
     ' - A row moved in a sorted list makes the grid rebuild in mid-move, end the program or commit an
     '   edit into other rows: no list change is passed on while a row is stored, the grid repaints.
     ' - Bound boxes keep the old values of a row edited in the grid and write them back: they read
@@ -23,7 +24,10 @@ Module Navigators
                                            Do While e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso grid.RowCount > source.Count
                                                grid.Rows.RemoveAt(grid.RowCount - 1)
                                            Loop
-                                           If e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted AndAlso grid.CurrentCell IsNot Nothing Then source.Position = grid.CurrentCell.RowIndex
+                                           If e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted AndAlso grid.CurrentCell IsNot Nothing Then
+                                               grid.CurrentCell = grid.CurrentCell
+                                               source.Position = grid.CurrentCell.RowIndex
+                                           End If
                                        End Sub
         Dim readBoxes = Sub()
                             For Each b As Binding In source.CurrencyManager.Bindings

@@ -286,8 +286,9 @@ Public Class EditorsTests
     End Sub
 
     ' A table under Mono: a second Add new leaves no blank row beyond the table's, Delete with a cell
-    ' still in edit removes just that row, the grid keeping the keyboard and the program going on to
-    ' the next cell, and a second Delete removes the row that the first one left current.
+    ' still in edit of the row before the last removes just that row, the grid keeping the keyboard
+    ' and its current cell on the next row, and a second Delete removes the row that the first one
+    ' left current.
     <Fact>
     Public Sub TableKeepsItsGridInStepWithItsRows()
         Ui.Run(Sub()
@@ -303,16 +304,17 @@ Public Class EditorsTests
                    Assert.Equal({5, 5}, {grid.RowCount, table.Ασκήσεις_Σωστού_ΛάθουςBindingSource.Count})
                    table.BindingNavigatorDeleteItem.PerformClick()
                    table.ActiveControl = grid
-                   grid.CurrentCell = grid.Rows(3).Cells(1)
+                   grid.CurrentCell = grid.Rows(2).Cells(1)
                    grid.BeginEdit(True)
                    grid.EditingControl.Text = "Del me"
                    table.BindingNavigatorDeleteItem.PerformClick()
                    Assert.True(grid.Focused)
+                   Assert.Equal(New Point(1, 2), grid.CurrentCellAddress)
                    grid.CurrentCell = grid.Rows(0).Cells(2)
                    table.BindingNavigatorDeleteItem.PerformClick()
                    table.BindingNavigatorDeleteItem.PerformClick()
                    table.Ασκήσεις_Σωστού_ΛάθουςBindingNavigatorSaveItem.PerformClick()
-                   Assert.Equal({"Biology"}, Ui.Db("SELECT Ενότητα FROM [Ασκήσεις Σωστού-Λάθους]").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+                   Assert.Equal({"Maths"}, Ui.Db("SELECT Ενότητα FROM [Ασκήσεις Σωστού-Λάθους]").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
                    Assert.Equal(1, grid.RowCount)
                End Sub)
     End Sub
