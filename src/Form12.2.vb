@@ -435,11 +435,12 @@ RadioButton23.Checked Or RadioButton24.Checked Or RadioButton25.Checked) Then
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Label2.Text = xrm
 
-        ' xrm is a String, so this compares it after converting it to a number, and text that is
-        ' not a number throws here on the first tick. Label2 shows the value before it is lowered.
+        ' xrm is a String, so it is parsed as a number first, and text that is not a number or a
+        ' value at or below zero ends the countdown. Label2 shows the value before it is lowered.
         ' A start time of "3" therefore shows 3, 2, 1, 0 and ends on the fourth tick, about four
         ' seconds in at 1000 ms.
-        If xrm = 0 Then
+        Dim remaining As Double
+        If Not Double.TryParse(xrm, remaining) OrElse remaining <= 0 Then
             ' The timer is stopped before the sound and the modal message box. A Windows Forms
             ' timer keeps ticking while a message box is open, so leaving it on would run this
             ' branch again.
