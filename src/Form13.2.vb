@@ -84,7 +84,7 @@ Partial Public Class Form13
         Me.Cursor = Cursors.Default
 
         'save document as user input name
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         ' The name is read after the dialog closes; only an empty string is treated as no choice.
         Dim filepathUser As String = SaveFileDialog1.FileName
         ' An empty name means no file was chosen, so saving is skipped. The document is still
