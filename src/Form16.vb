@@ -268,9 +268,15 @@ Public Class Form16
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Label2.Text = xrm
-        ' xrm is a String, so this comparison and the decrement below depend on VB converting it
-        ' to a number. xrm must hold a whole number for the countdown to work.
-        If xrm = 0 Then
+        ' xrm is a String, so it is parsed first. Text that is not a whole number stops the timer
+        ' and asks for a new time, and a value at or below zero ends the countdown.
+        Dim remaining As Integer
+        If Not Integer.TryParse(xrm, remaining) Then
+            Timer1.Enabled = False
+            MsgBox("Please enter new time.")
+            Return
+        End If
+        If remaining <= 0 Then
             Timer1.Enabled = False
             ' Label3 holds the configured duration. Reloading it here leaves the timer ready to
             ' start again from the full time.
