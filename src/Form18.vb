@@ -87,6 +87,7 @@ Public Class Form18
             End If
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         Κενό1Label1.Left = PosX1Label1.Text
@@ -312,9 +313,9 @@ Public Class Form18
         Label2.Text = xrm
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' An empty time, for example after the InputBox is cancelled, asks again and does not
-        ' start. START must be pressed again.
-        If xrm = "" Then
+        ' An empty or non-numeric time, for example after the InputBox is cancelled, asks again
+        ' and does not start. START must be pressed again.
+        If Not IsNumeric(xrm) Then
             Timer1.Enabled = False
             MsgBox("Please enter new time.")
             xrm = InputBox("Change Time:", "Introduction New Time", Label2.Text)
@@ -340,7 +341,9 @@ Public Class Form18
         ' The value is shown before it is decremented. Starting from 120, 0 is shown on the 121st
         ' tick, and that same tick raises the alarm.
         Label2.Text = xrm
-        If xrm = 0 Then
+        ' Text that is not a number, and a value at or below zero, end the countdown.
+        Dim remaining As Double
+        If Not Double.TryParse(xrm, remaining) OrElse remaining <= 0 Then
             Timer1.Enabled = False
             ' Restores the full duration so the next START begins a fresh countdown.
             xrm = Label3.Text
