@@ -79,57 +79,47 @@ Public Class Form19
            String.IsNullOrEmpty(PosX3Label1.Text) And String.IsNullOrEmpty(PosY3Label1.Text) And
            String.IsNullOrEmpty(PosX4Label1.Text) And String.IsNullOrEmpty(PosY4Label1.Text) And
            String.IsNullOrEmpty(PosX5Label1.Text) And String.IsNullOrEmpty(PosY5Label1.Text) Then
-            ' Skip only when all ten positions are empty. If any one is filled, all ten must hold
-            ' integers.
+            ' Skip only when all ten positions are empty. A marker whose position is empty stays at
+            ' its start point.
             Exit Sub
         Else
             ' Positions are form client coordinates, not image pixels. The picture box sits at
             ' (15,160) and stretches its image.
-            stoA1 = Convert.ToInt32(PosX1Label1.Text)
-            stoA1 = Int32.Parse(PosX1Label1.Text)
+            stoA1 = PosOrStart(PosX1Label1.Text, arxpos1X)
 
-            stoA2 = Convert.ToInt32(PosY1Label1.Text)
-            stoA2 = Int32.Parse(PosY1Label1.Text)
+            stoA2 = PosOrStart(PosY1Label1.Text, arxpos1Y)
 
             Κενό1Label1.Left = stoA1
             Κενό1Label1.Top = stoA2
             Κενό1Label1.Text = Κενό1TextBox.Text
 
-            stoB1 = Convert.ToInt32(PosX2Label1.Text)
-            stoB1 = Int32.Parse(PosX2Label1.Text)
+            stoB1 = PosOrStart(PosX2Label1.Text, arxpos2X)
 
-            stoB2 = Convert.ToInt32(PosY2Label1.Text)
-            stoB2 = Int32.Parse(PosY2Label1.Text)
+            stoB2 = PosOrStart(PosY2Label1.Text, arxpos2Y)
 
             Κενό2Label1.Left = stoB1
             Κενό2Label1.Top = stoB2
             Κενό2Label1.Text = Κενό2TextBox.Text
 
-            stoC1 = Convert.ToInt32(PosX3Label1.Text)
-            stoC1 = Int32.Parse(PosX3Label1.Text)
+            stoC1 = PosOrStart(PosX3Label1.Text, arxpos3X)
 
-            stoC2 = Convert.ToInt32(PosY3Label1.Text)
-            stoC2 = Int32.Parse(PosY3Label1.Text)
+            stoC2 = PosOrStart(PosY3Label1.Text, arxpos3Y)
 
             Κενό3Label1.Left = stoC1
             Κενό3Label1.Top = stoC2
             Κενό3Label1.Text = Κενό3TextBox.Text
 
-            stoD1 = Convert.ToInt32(PosX4Label1.Text)
-            stoD1 = Int32.Parse(PosX4Label1.Text)
+            stoD1 = PosOrStart(PosX4Label1.Text, arxpos4X)
 
-            stoD2 = Convert.ToInt32(PosY4Label1.Text)
-            stoD2 = Int32.Parse(PosY4Label1.Text)
+            stoD2 = PosOrStart(PosY4Label1.Text, arxpos4Y)
 
             Κενό4Label1.Left = stoD1
             Κενό4Label1.Top = stoD2
             Κενό4Label1.Text = Κενό4TextBox.Text
 
-            stoE1 = Convert.ToInt32(PosX5Label1.Text)
-            stoE1 = Int32.Parse(PosX5Label1.Text)
+            stoE1 = PosOrStart(PosX5Label1.Text, arxpos5X)
 
-            stoE2 = Convert.ToInt32(PosY5Label1.Text)
-            stoE2 = Int32.Parse(PosY5Label1.Text)
+            stoE2 = PosOrStart(PosY5Label1.Text, arxpos5Y)
 
             Κενό5Label1.Left = stoE1
             Κενό5Label1.Top = stoE2
@@ -216,20 +206,20 @@ Public Class Form19
             Κενό4Label1.Text = Κενό4TextBox.Text
             Κενό5Label1.Text = Κενό5TextBox.Text
 
-            Κενό1Label1.Left = CInt(PosX1Label1.Text)
-            Κενό1Label1.Top = CInt(PosY1Label1.Text)
+            Κενό1Label1.Left = PosOrStart(PosX1Label1.Text, arxpos1X)
+            Κενό1Label1.Top = PosOrStart(PosY1Label1.Text, arxpos1Y)
 
-            Κενό2Label1.Left = CInt(PosX2Label1.Text)
-            Κενό2Label1.Top = CInt(PosY2Label1.Text)
+            Κενό2Label1.Left = PosOrStart(PosX2Label1.Text, arxpos2X)
+            Κενό2Label1.Top = PosOrStart(PosY2Label1.Text, arxpos2Y)
 
-            Κενό3Label1.Left = CInt(PosX3Label1.Text)
-            Κενό3Label1.Top = CInt(PosY3Label1.Text)
+            Κενό3Label1.Left = PosOrStart(PosX3Label1.Text, arxpos3X)
+            Κενό3Label1.Top = PosOrStart(PosY3Label1.Text, arxpos3Y)
 
-            Κενό4Label1.Left = CInt(PosX4Label1.Text)
-            Κενό4Label1.Top = CInt(PosY4Label1.Text)
+            Κενό4Label1.Left = PosOrStart(PosX4Label1.Text, arxpos4X)
+            Κενό4Label1.Top = PosOrStart(PosY4Label1.Text, arxpos4Y)
 
-            Κενό5Label1.Left = CInt(PosX5Label1.Text)
-            Κενό5Label1.Top = CInt(PosY5Label1.Text)
+            Κενό5Label1.Left = PosOrStart(PosX5Label1.Text, arxpos5X)
+            Κενό5Label1.Top = PosOrStart(PosY5Label1.Text, arxpos5Y)
 
         End If
 
@@ -246,7 +236,30 @@ Public Class Form19
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
 
+        Κενό1Label1.Text = Κενό1TextBox.Text
+        Κενό2Label1.Text = Κενό2TextBox.Text
+        Κενό3Label1.Text = Κενό3TextBox.Text
+        Κενό4Label1.Text = Κενό4TextBox.Text
+        Κενό5Label1.Text = Κενό5TextBox.Text
+
+        Κενό1Label1.Left = PosOrStart(PosX1Label1.Text, arxpos1X)
+        Κενό1Label1.Top = PosOrStart(PosY1Label1.Text, arxpos1Y)
+        Κενό2Label1.Left = PosOrStart(PosX2Label1.Text, arxpos2X)
+        Κενό2Label1.Top = PosOrStart(PosY2Label1.Text, arxpos2Y)
+        Κενό3Label1.Left = PosOrStart(PosX3Label1.Text, arxpos3X)
+        Κενό3Label1.Top = PosOrStart(PosY3Label1.Text, arxpos3Y)
+        Κενό4Label1.Left = PosOrStart(PosX4Label1.Text, arxpos4X)
+        Κενό4Label1.Top = PosOrStart(PosY4Label1.Text, arxpos4Y)
+        Κενό5Label1.Left = PosOrStart(PosX5Label1.Text, arxpos5X)
+        Κενό5Label1.Top = PosOrStart(PosY5Label1.Text, arxpos5Y)
+
     End Sub
+
+    ' An empty position means the marker was never placed, so it goes back to its start point.
+    Private Function PosOrStart(text As String, start As Integer) As Integer
+        If String.IsNullOrEmpty(text) Then Return start
+        Return CInt(text)
+    End Function
 
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
@@ -462,25 +475,25 @@ Public Class Form19
     End Sub
 
     ''' <summary>
-    ''' Markers are placed from the PosX/PosY labels of the shown record. All ten must be integers,
-    ''' because CInt throws on an empty or non-numeric string.
+    ''' Markers are placed from the PosX/PosY labels of the shown record; a marker whose position
+    ''' is empty goes back to its start point.
     ''' </summary>
     Private Sub BindingNavigatorMoveNextItem1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles BindingNavigatorMoveNextItem1.MouseUp
 
-        Κενό1Label1.Left = CInt(PosX1Label1.Text)
-        Κενό1Label1.Top = CInt(PosY1Label1.Text)
+        Κενό1Label1.Left = PosOrStart(PosX1Label1.Text, arxpos1X)
+        Κενό1Label1.Top = PosOrStart(PosY1Label1.Text, arxpos1Y)
 
-        Κενό2Label1.Left = CInt(PosX2Label1.Text)
-        Κενό2Label1.Top = CInt(PosY2Label1.Text)
+        Κενό2Label1.Left = PosOrStart(PosX2Label1.Text, arxpos2X)
+        Κενό2Label1.Top = PosOrStart(PosY2Label1.Text, arxpos2Y)
 
-        Κενό3Label1.Left = CInt(PosX3Label1.Text)
-        Κενό3Label1.Top = CInt(PosY3Label1.Text)
+        Κενό3Label1.Left = PosOrStart(PosX3Label1.Text, arxpos3X)
+        Κενό3Label1.Top = PosOrStart(PosY3Label1.Text, arxpos3Y)
 
-        Κενό4Label1.Left = CInt(PosX4Label1.Text)
-        Κενό4Label1.Top = CInt(PosY4Label1.Text)
+        Κενό4Label1.Left = PosOrStart(PosX4Label1.Text, arxpos4X)
+        Κενό4Label1.Top = PosOrStart(PosY4Label1.Text, arxpos4Y)
 
-        Κενό5Label1.Left = CInt(PosX5Label1.Text)
-        Κενό5Label1.Top = CInt(PosY5Label1.Text)
+        Κενό5Label1.Left = PosOrStart(PosX5Label1.Text, arxpos5X)
+        Κενό5Label1.Top = PosOrStart(PosY5Label1.Text, arxpos5Y)
 
         ' Copy the TextBox's content into the label.
         Κενό1Label1.Text = Κενό1TextBox.Text
@@ -497,20 +510,20 @@ Public Class Form19
 
     Private Sub BindingNavigatorMovePreviousItem1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles BindingNavigatorMovePreviousItem1.MouseUp
 
-        Κενό1Label1.Left = CInt(PosX1Label1.Text)
-        Κενό1Label1.Top = CInt(PosY1Label1.Text)
+        Κενό1Label1.Left = PosOrStart(PosX1Label1.Text, arxpos1X)
+        Κενό1Label1.Top = PosOrStart(PosY1Label1.Text, arxpos1Y)
 
-        Κενό2Label1.Left = CInt(PosX2Label1.Text)
-        Κενό2Label1.Top = CInt(PosY2Label1.Text)
+        Κενό2Label1.Left = PosOrStart(PosX2Label1.Text, arxpos2X)
+        Κενό2Label1.Top = PosOrStart(PosY2Label1.Text, arxpos2Y)
 
-        Κενό3Label1.Left = CInt(PosX3Label1.Text)
-        Κενό3Label1.Top = CInt(PosY3Label1.Text)
+        Κενό3Label1.Left = PosOrStart(PosX3Label1.Text, arxpos3X)
+        Κενό3Label1.Top = PosOrStart(PosY3Label1.Text, arxpos3Y)
 
-        Κενό4Label1.Left = CInt(PosX4Label1.Text)
-        Κενό4Label1.Top = CInt(PosY4Label1.Text)
+        Κενό4Label1.Left = PosOrStart(PosX4Label1.Text, arxpos4X)
+        Κενό4Label1.Top = PosOrStart(PosY4Label1.Text, arxpos4Y)
 
-        Κενό5Label1.Left = CInt(PosX5Label1.Text)
-        Κενό5Label1.Top = CInt(PosY5Label1.Text)
+        Κενό5Label1.Left = PosOrStart(PosX5Label1.Text, arxpos5X)
+        Κενό5Label1.Top = PosOrStart(PosY5Label1.Text, arxpos5Y)
 
         ' Copy the TextBox's content into the label.
         Κενό1Label1.Text = Κενό1TextBox.Text
@@ -527,20 +540,20 @@ Public Class Form19
 
     Private Sub BindingNavigatorMoveLastItem1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles BindingNavigatorMoveLastItem1.MouseUp
 
-        Κενό1Label1.Left = CInt(PosX1Label1.Text)
-        Κενό1Label1.Top = CInt(PosY1Label1.Text)
+        Κενό1Label1.Left = PosOrStart(PosX1Label1.Text, arxpos1X)
+        Κενό1Label1.Top = PosOrStart(PosY1Label1.Text, arxpos1Y)
 
-        Κενό2Label1.Left = CInt(PosX2Label1.Text)
-        Κενό2Label1.Top = CInt(PosY2Label1.Text)
+        Κενό2Label1.Left = PosOrStart(PosX2Label1.Text, arxpos2X)
+        Κενό2Label1.Top = PosOrStart(PosY2Label1.Text, arxpos2Y)
 
-        Κενό3Label1.Left = CInt(PosX3Label1.Text)
-        Κενό3Label1.Top = CInt(PosY3Label1.Text)
+        Κενό3Label1.Left = PosOrStart(PosX3Label1.Text, arxpos3X)
+        Κενό3Label1.Top = PosOrStart(PosY3Label1.Text, arxpos3Y)
 
-        Κενό4Label1.Left = CInt(PosX4Label1.Text)
-        Κενό4Label1.Top = CInt(PosY4Label1.Text)
+        Κενό4Label1.Left = PosOrStart(PosX4Label1.Text, arxpos4X)
+        Κενό4Label1.Top = PosOrStart(PosY4Label1.Text, arxpos4Y)
 
-        Κενό5Label1.Left = CInt(PosX5Label1.Text)
-        Κενό5Label1.Top = CInt(PosY5Label1.Text)
+        Κενό5Label1.Left = PosOrStart(PosX5Label1.Text, arxpos5X)
+        Κενό5Label1.Top = PosOrStart(PosY5Label1.Text, arxpos5Y)
 
         ' Copy the TextBox's content into the label.
         Κενό1Label1.Text = Κενό1TextBox.Text
@@ -557,20 +570,20 @@ Public Class Form19
 
     Private Sub BindingNavigatorMoveFirstItem1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles BindingNavigatorMoveFirstItem1.MouseUp
 
-        Κενό1Label1.Left = CInt(PosX1Label1.Text)
-        Κενό1Label1.Top = CInt(PosY1Label1.Text)
+        Κενό1Label1.Left = PosOrStart(PosX1Label1.Text, arxpos1X)
+        Κενό1Label1.Top = PosOrStart(PosY1Label1.Text, arxpos1Y)
 
-        Κενό2Label1.Left = CInt(PosX2Label1.Text)
-        Κενό2Label1.Top = CInt(PosY2Label1.Text)
+        Κενό2Label1.Left = PosOrStart(PosX2Label1.Text, arxpos2X)
+        Κενό2Label1.Top = PosOrStart(PosY2Label1.Text, arxpos2Y)
 
-        Κενό3Label1.Left = CInt(PosX3Label1.Text)
-        Κενό3Label1.Top = CInt(PosY3Label1.Text)
+        Κενό3Label1.Left = PosOrStart(PosX3Label1.Text, arxpos3X)
+        Κενό3Label1.Top = PosOrStart(PosY3Label1.Text, arxpos3Y)
 
-        Κενό4Label1.Left = CInt(PosX4Label1.Text)
-        Κενό4Label1.Top = CInt(PosY4Label1.Text)
+        Κενό4Label1.Left = PosOrStart(PosX4Label1.Text, arxpos4X)
+        Κενό4Label1.Top = PosOrStart(PosY4Label1.Text, arxpos4Y)
 
-        Κενό5Label1.Left = CInt(PosX5Label1.Text)
-        Κενό5Label1.Top = CInt(PosY5Label1.Text)
+        Κενό5Label1.Left = PosOrStart(PosX5Label1.Text, arxpos5X)
+        Κενό5Label1.Top = PosOrStart(PosY5Label1.Text, arxpos5Y)
 
 
         ' Copy the TextBox's content into the label.
@@ -583,11 +596,10 @@ Public Class Form19
 
     ''' <summary>
     ''' Mono raises no MouseUp on a navigator button that its own click has just disabled (at the
-    ''' first or last exercise), but the navigator's MouseUp comes all the same. An exercise whose
-    ''' markers are not placed yet has no positions to show.
+    ''' first or last exercise), but the navigator's MouseUp comes all the same.
     ''' </summary>
     Private Sub Φωτοκουίζ_2BindingNavigator_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Φωτοκουίζ_2BindingNavigator.MouseUp
-        If Not String.IsNullOrEmpty(PosX1Label1.Text) Then BindingNavigatorMoveFirstItem1_MouseUp(sender, e)
+        BindingNavigatorMoveFirstItem1_MouseUp(sender, e)
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
