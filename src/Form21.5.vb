@@ -354,7 +354,7 @@ Partial Public Class Form21
         Dim area As Rectangle = Screen.FromHandle(Me.Handle).WorkingArea
         Using bmp As New Bitmap(area.Width, area.Height)
             Using graph As Graphics = Graphics.FromImage(bmp)
-                graph.CopyFromScreen(New Point(0, 0), New Point(0, 0), area.Size)
+                graph.CopyFromScreen(area.Location, New Point(0, 0), area.Size)
             End Using
             Using sfd As New SaveFileDialog With {.FileName = ΕπώνυμοLabel1.Text + " " + ΌνομαLabel1.Text,
                                                   .Filter = "PNG Image|*.png",
