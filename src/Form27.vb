@@ -48,16 +48,19 @@ Public Class Form27
 
         Dim myFileExist As Boolean = My.Computer.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\True-False Exercise\True-False Exercise.xlsx")
         'Αν υπάρχει το off γίνεται delete
-        If myFileExist Then My.Computer.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\True-False Exercise\True-False Exercise.xlsx")
-        ' Deleting the old file first keeps SaveAs from stopping on Excel's overwrite prompt.
-        xlWorkSheet1.SaveAs("C:\Export Excel Filles\Fast Quiz\True-False Exercise\True-False Exercise.xlsx")
-        ' Release object references.
-        xlWorkBook.Close()
-        xlApp.Quit()
-        releaseObject(xlApp)
-        releaseObject(xlWorkBook)
-        releaseObject(xlWorkSheet1)
-        Cursor = Cursors.Default
+        Try
+            If myFileExist Then My.Computer.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\True-False Exercise\True-False Exercise.xlsx")
+            ' Deleting the old file first keeps SaveAs from stopping on Excel's overwrite prompt.
+            xlWorkSheet1.SaveAs("C:\Export Excel Filles\Fast Quiz\True-False Exercise\True-False Exercise.xlsx")
+        Finally
+            ' Release object references.
+            xlWorkBook.Close(False)
+            xlApp.Quit()
+            releaseObject(xlApp)
+            releaseObject(xlWorkBook)
+            releaseObject(xlWorkSheet1)
+            Cursor = Cursors.Default
+        End Try
         Dim messageBoxVB As New System.Text.StringBuilder()
 
         messageBoxVB.Append("Export Complete!" + Environment.NewLine)
