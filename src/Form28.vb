@@ -30,6 +30,7 @@ Public Class Form28
         Dim xlApp As New Excel.Application()
         Dim xlWorkBook As Excel.Workbook = xlApp.Workbooks.Add(misValue)
         Dim xlWorkSheet As Excel.Worksheet = CType(xlWorkBook.ActiveSheet, Excel.Worksheet)
+        Try
 
         For i As Integer = 0 To Ασκήσεις_αντιστοίχησηςDataGridView.RowCount - 1
             For y As Integer = 0 To Ασκήσεις_αντιστοίχησηςDataGridView.ColumnCount - 1
@@ -51,15 +52,17 @@ Public Class Form28
 
         xlWorkSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx")
 
-        ' Close and Quit come before the COM references are released so the Excel process can
-        ' exit.
-        xlWorkBook.Close()
-        xlApp.Quit()
-        releaseObject(xlApp)
-        releaseObject(xlWorkBook)
-        releaseObject(xlWorkSheet)
+        Finally
+            ' Close and Quit come before the COM references are released so the Excel process can
+            ' exit.
+            xlWorkBook.Close(False)
+            xlApp.Quit()
+            releaseObject(xlApp)
+            releaseObject(xlWorkBook)
+            releaseObject(xlWorkSheet)
 
-        Me.Cursor = Cursors.Default
+            Me.Cursor = Cursors.Default
+        End Try
 
         Select Case MsgBox("Export Complete!" & Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx." & Environment.NewLine & "Would you like to open this file?", vbYesNo)
 
