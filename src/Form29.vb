@@ -30,11 +30,12 @@ Public Class Form29
         Dim misValue As Object = System.Reflection.Missing.Value
 
 
-        Dim oExcel As Excel.Application
-        Dim oBook As Excel.Workbook
-        Dim oSheet As Excel.Worksheet
+        Dim oExcel As Excel.Application = Nothing
+        Dim oBook As Excel.Workbook = Nothing
+        Dim oSheet As Excel.Worksheet = Nothing
 
 
+        Try
         oExcel = New Excel.Application
         oBook = oExcel.Workbooks.Add(misValue)
 
@@ -66,14 +67,16 @@ Public Class Form29
 
         oSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx")
 
-        oBook.Close()
-        oExcel.Quit()
+        Finally
+        If oBook IsNot Nothing Then oBook.Close(False)
+        If oExcel IsNot Nothing Then oExcel.Quit()
 
         ' Each COM reference is released after Quit so that the Excel process can exit.
         releaseObject(oExcel)
         releaseObject(oBook)
         releaseObject(oSheet)
         Me.Cursor = Cursors.Default
+        End Try
 
         Dim msg As MsgBoxResult = MsgBox("Export Complete!" & Environment.NewLine & _
                                         "The file was saved in position C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx." & Environment.NewLine & _
