@@ -311,9 +311,10 @@ Public Class Form6
         ' The label shows the value before it is decremented. From 120 it reads 120, 119, … 0,
         ' then the timer stops and the label returns to the Label4 setting.
         Label5.Text = xrm
-        ' xrm is a String, so this comparison and the subtraction below go through VB numeric
-        ' conversion. It must hold a whole number, or the tick raises InvalidCastException.
-        If xrm = 0 Then
+        ' xrm is a String, so it is parsed first. A value that is not a number, or is below 1,
+        ' ends the countdown.
+        Dim remaining As Double
+        If Not Double.TryParse(xrm, remaining) OrElse Not (remaining >= 1) Then
             Timer1.Enabled = False
             xrm = Label4.Text
             My.Computer.Audio.Play(My.Resources.EndTime, AudioPlayMode.Background)
@@ -321,7 +322,7 @@ Public Class Form6
             Label5.Text = xrm
         Else
             ' Each subtraction turns the result back into a string, e.g. "120" - 1 gives "119".
-            xrm = xrm - 1
+            xrm = remaining - 1
         End If
 
     End Sub
