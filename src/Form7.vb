@@ -94,6 +94,7 @@ Public Class Form7
         Dim MissVal As Object = System.Reflection.Missing.Value
         Dim AppEXCL As Microsoft.Office.Interop.Excel.Application
         AppEXCL = New Microsoft.Office.Interop.Excel.Application()
+        Try
 
         Dim WKBKEXCL As Microsoft.Office.Interop.Excel.Workbook
         WKBKEXCL = AppEXCL.Workbooks.Add(MissVal)
@@ -133,6 +134,13 @@ Public Class Form7
         releaseObject(AppEXCL)
         releaseObject(WKBKEXCL)
         releaseObject(WKSHTEXCL)
+        Catch
+            AppEXCL.DisplayAlerts = False
+            AppEXCL.Quit()
+            releaseObject(AppEXCL)
+            Cursor = Cursors.Default
+            Throw
+        End Try
 
         Cursor = Cursors.Default
         Dim Msg As String, Style As MsgBoxStyle, Response As MsgBoxResult

@@ -5,6 +5,7 @@
 ''' <summary>Excel itself; the forms start it with New Excel.Application.</summary>
 Public Class Application
     Public ReadOnly Property Workbooks As New Workbooks
+    Public Property DisplayAlerts As Boolean
 
     Public Sub Quit()
     End Sub
