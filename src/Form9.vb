@@ -58,13 +58,15 @@ Public Class Form9
             Next
         Next
 
+        Try
         Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\General Scoring Table")
         ' The old file is deleted first so that SaveAs does not stop on Excel's overwrite prompt.
         If FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\General Scoring Table\" & "General Scoring Table" & ".xlsx") Then
             FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\General Scoring Table\" & "General Scoring Table" & ".xlsx")
         End If
         m_XlSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\General Scoring Table\" & "General Scoring Table" & ".xlsx")
-        m_XlBook.Close()
+        Finally
+        m_XlBook.Close(False)
         m_XlApp.Quit()
 
         ' Releasing each COM reference lets the Excel process end after Quit.
@@ -73,6 +75,7 @@ Public Class Form9
         releaseObject(m_XlSheet)
 
         Cursor = Cursors.Default
+        End Try
 
         Dim result As MsgBoxResult
         ' This path must stay the same as the one used by SaveAs and Process.Start.
@@ -111,12 +114,14 @@ Public Class Form9
             Next
         Next
 
+        Try
         Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table")
         If FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table\" & "Analytical Scoring Table" & ".xlsx") Then
             FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table\" & "Analytical Scoring Table" & ".xlsx")
         End If
         m_XlSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table\" & "Analytical Scoring Table" & ".xlsx")
-        m_XlBook.Close()
+        Finally
+        m_XlBook.Close(False)
         m_XlApp.Quit()
 
         releaseObject(m_XlApp)
@@ -124,6 +129,7 @@ Public Class Form9
         releaseObject(m_XlSheet)
 
         Cursor = Cursors.Default
+        End Try
 
         Dim result As MsgBoxResult
         result = MsgBox("Export Complete!" & Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Analytical Scoring Table\" & "Analytical Scoring Table" & ".xlsx" & Environment.NewLine & "Would you like to open this file?", MsgBoxStyle.YesNo)
