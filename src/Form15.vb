@@ -147,7 +147,7 @@ Public Class Form15
 
         'Save document
         '=============
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         ' FileName is empty when the dialog is cancelled, and then nothing is written.
         fileName = SaveFileDialog1.FileName
         If fileName <> "" Then
