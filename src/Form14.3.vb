@@ -202,7 +202,9 @@ Partial Public Class Form14
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Label2.Text = xrm
-        If CDbl(xrm) = 0 Then
+        ' Text that is not a number, and a value at or below zero, end the countdown.
+        Dim remaining As Double
+        If Not Double.TryParse(xrm, remaining) OrElse remaining <= 0 Then
             Timer1.Enabled = False
             ' Restores the starting time from Label3, so the next Start runs the same length
             ' again.
