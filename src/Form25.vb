@@ -42,20 +42,22 @@ Public Class Form25
                 Next
             Next
         Next
+        Try
         IO.Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise")
         ' An existing export is deleted first so SaveAs never meets a file already at this path.
         If FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx") Then
             FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")
         End If
         objSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")
-
+        Finally
         ' The workbook is closed and Excel quit before the COM references are released.
-        objBook.Close()
+        objBook.Close(False)
         objApp.Quit()
         releaseObject(objApp)
         releaseObject(objBook)
         releaseObject(objSheet)
         Me.Cursor = Cursors.Default
+        End Try
 
         Dim myButton As MsgBoxResult
         myButton = MsgBox("Export Complete!" & System.Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx" & System.Environment.NewLine & "Would you like to open this file?", vbYesNo)
