@@ -286,15 +286,17 @@ Public Class ExamsTests
 
     ' Change Time sets the time (its input box answered with 1 second), START counts it down, and
     ' at zero the EndTime sound plays, the form says so once (the timer stops) and the time is set back.
+    ' A time that is not a number, set while the countdown runs, stops it with one message.
     <Fact>
     Public Sub TimerReachingZeroShowsEndTime()
         Ui.Run(Sub()
                    Dim menu = Ui.StartProgram()
+                   Dim time = "1"
                    Dim answer As New Timer With {.Interval = 100}
                    AddHandler answer.Tick, Sub()
                                                Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.Text = "Introduction New Time")
                                                If box Is Nothing Then Return
-                                               box.Controls.OfType(Of TextBox)().Single().Text = "1"
+                                               box.Controls.OfType(Of TextBox)().Single().Text = time
                                                box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                                            End Sub
                    answer.Start()
@@ -310,6 +312,16 @@ Public Class ExamsTests
                        Ui.Pump(1200)
                        Assert.Equal({CStr(exam(9))}, Ui.Messages)
                        Assert.Equal("1", Control(Of Label)(f, exam(7)).Text)
+
+                       time = "5"
+                       Control(Of Button)(f, exam(5)).PerformClick()
+                       Control(Of Button)(f, exam(6)).PerformClick()
+                       Ui.Messages.Clear()
+                       time = "x"
+                       Control(Of Button)(f, exam(5)).PerformClick()
+                       Ui.Pump(2500)
+                       Assert.Single(Ui.Messages)
+                       time = "1"
                    Next
                    answer.Stop()
                End Sub)

@@ -285,7 +285,8 @@ Public Class PhotoquizTests
 
     ' The blanks stand where each exercise stored them: after a second exercise (without a picture)
     ' is saved, after moving to it and back with the navigator, and when the screen is opened again;
-    ' the picture box shows each exercise's own picture.
+    ' the picture box shows each exercise's own picture. A third one saved from the navigator with
+    ' one blank placed keeps the others at their start.
     <Fact>
     Public Sub Photoquiz2_BlanksBackAtTheirStoredPlaces()
         Ui.Run(Sub()
@@ -316,7 +317,16 @@ Public Class PhotoquizTests
                    Click(f.Button4)
                    menu.Button8.PerformClick()
                    Ui.Pump()
-                   Assert.Equal(first, Places(Ui.Open(Of FastQuizSCAN.Form19)()))
+                   f = Ui.Open(Of FastQuizSCAN.Form19)()
+                   Assert.Equal(first, Places(f))
+
+                   Click(f.Button1)
+                   Drag(f.Κενό1Label1, -600, 0)
+                   Dim third = Places(f)
+                   Press(f.Φωτοκουίζ_2BindingNavigatorSaveItem1)
+                   Assert.Equal(first, Places(f))
+                   Press(f.BindingNavigatorMoveLastItem1)
+                   Assert.Equal(third, Places(f))
                End Sub)
     End Sub
 
