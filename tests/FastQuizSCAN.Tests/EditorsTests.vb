@@ -169,6 +169,10 @@ Public Class EditorsTests
                    Assert.Contains("Course: Maths                         Chapter: 4", doc)
                    Assert.Contains("Question 1:  2 + 2 =" & Environment.NewLine & "Answer 1A: 3" & Environment.NewLine & "Answer 1B: 4", doc)
                    Assert.Contains("Answer 5E: 9", doc)
+                   ' A second export whose save dialog is cancelled leaves the file as it is.
+                   File.WriteAllText(Path.Combine(Ui.Folder, "choice.doc"), "kept")
+                   Click(f.Button5)
+                   Assert.Equal("kept", File.ReadAllText(Path.Combine(Ui.Folder, "choice.doc")))
 
                    Click(f.Button3)
                    Dim table = Ui.Open(Of FastQuizSCAN.Form29)()
