@@ -236,22 +236,8 @@ Public Class Form19
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
 
-        Κενό1Label1.Text = Κενό1TextBox.Text
-        Κενό2Label1.Text = Κενό2TextBox.Text
-        Κενό3Label1.Text = Κενό3TextBox.Text
-        Κενό4Label1.Text = Κενό4TextBox.Text
-        Κενό5Label1.Text = Κενό5TextBox.Text
-
-        Κενό1Label1.Left = PosOrStart(PosX1Label1.Text, arxpos1X)
-        Κενό1Label1.Top = PosOrStart(PosY1Label1.Text, arxpos1Y)
-        Κενό2Label1.Left = PosOrStart(PosX2Label1.Text, arxpos2X)
-        Κενό2Label1.Top = PosOrStart(PosY2Label1.Text, arxpos2Y)
-        Κενό3Label1.Left = PosOrStart(PosX3Label1.Text, arxpos3X)
-        Κενό3Label1.Top = PosOrStart(PosY3Label1.Text, arxpos3Y)
-        Κενό4Label1.Left = PosOrStart(PosX4Label1.Text, arxpos4X)
-        Κενό4Label1.Top = PosOrStart(PosY4Label1.Text, arxpos4Y)
-        Κενό5Label1.Left = PosOrStart(PosX5Label1.Text, arxpos5X)
-        Κενό5Label1.Top = PosOrStart(PosY5Label1.Text, arxpos5Y)
+        ' The refill shows the first exercise; its blanks are placed as a move to it places them.
+        BindingNavigatorMoveFirstItem1_MouseUp(sender, Nothing)
 
     End Sub
 
