@@ -68,9 +68,11 @@ Public Class Form11
         newPara.Range.Text = "                                       " & _
           "MATCHING EXERCISE " & vbNewLine
 
+        newPara = newDoc.Content.Paragraphs.Add
         newPara.Range.Font.Size = 10
         newPara.Range.Font.Bold = True
         newPara.Range.Text = "NAME:" & vbNewLine & "SURNAME:" & vbNewLine & "DATE:" & vbNewLine & ΕνότηταLabel.Text & " " & ΕνότηταTextBox.Text & "                         " & ΟμάδαLabel.Text & " " & ΟμάδαTextBox.Text & vbNewLine & vbNewLine
+        newPara = newDoc.Content.Paragraphs.Add
         newPara.Range.Font.Bold = False
         newPara.Range.Text = Label1.Text & vbNewLine & Πρόταση_ΑLabel.Text & "  " & Πρόταση_ΑTextBox.Text & vbNewLine & Πρόταση_ΒLabel.Text & "  " & Πρόταση_ΒTextBox.Text & vbNewLine & Πρόταση_ΓLabel.Text & "  " & Πρόταση_ΓTextBox.Text & vbNewLine & Πρόταση_ΔLabel.Text & "  " & Πρόταση_ΔTextBox.Text & vbNewLine & Πρόταση_ΕLabel.Text & "  " & Πρόταση_ΕTextBox.Text & vbNewLine & vbNewLine & _
           Label3.Text & vbNewLine & Πρόταση_1Label.Text & "  " & Πρόταση_1TextBox.Text & vbNewLine & Πρόταση_2Label.Text & "  " & Πρόταση_2TextBox.Text & vbNewLine & Πρόταση_3Label.Text & "  " & Πρόταση_3TextBox.Text & vbNewLine & Πρόταση_4Label.Text & "  " & Πρόταση_4TextBox.Text & vbNewLine & Πρόταση_5Label.Text & "  " & Πρόταση_5TextBox.Text & vbNewLine

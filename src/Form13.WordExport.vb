@@ -19,9 +19,9 @@ Partial Public Class Form13
         ' The document belongs to this new Word instance and is closed with it at the end of this
         ' handler.
         Dim newDoc As Microsoft.Office.Interop.Word.Document = newWord.Documents.Add
-        ' All text is written through this paragraph's range. The font settings are made on the
-        ' range before each text assignment, so changing their order changes which text gets which
-        ' font.
+        ' The title, the header and the questions are each written through a new paragraph's range.
+        ' The font settings are made on the range before each text assignment, so changing their
+        ' order changes which text gets which font.
         Dim newPara As Microsoft.Office.Interop.Word.Paragraph = newDoc.Content.Paragraphs.Add
 
         'set title whole document
@@ -31,6 +31,7 @@ Partial Public Class Form13
         ' The leading spaces push the title toward the middle of the line; it is not centred by
         ' paragraph alignment.
         newPara.Range.Text = "                                       MULTIPLE CHOICE EXERCISE " & Environment.NewLine
+        newPara = newDoc.Content.Paragraphs.Add
         newPara.Range.Font.Size = 10
         newPara.Range.Font.Bold = True
         ' The unit and group share one line, separated by a run of spaces. The two trailing new
@@ -40,6 +41,7 @@ Partial Public Class Form13
                              ΟμάδαLabel1.Text & " " & ΟμάδαTextBox1.Text & _
                              Environment.NewLine & Environment.NewLine
         ' The questions and answers are written in regular weight at the 10 point size set above.
+        newPara = newDoc.Content.Paragraphs.Add
         newPara.Range.Font.Bold = False
         ' print entire text paragraph
         newPara.Range.Text = Ερώτηση_1Label.Text & "  " & Ερώτηση_1TextBox.Text & Environment.NewLine & _

@@ -93,12 +93,16 @@ Public Class Form15
             .Font.Size = 15
             .Text = "                                       FILLING WORD EXERCISE " _
             & Environment.NewLine
+        End With
+        myParagraph = myParagraphs.Add
+        With myParagraph.Range
             .Font.Size = 10
             .Font.Bold = True
             .Text = "NAME:" + Environment.NewLine + "SURNAME:" + Environment.NewLine + "DATE:" + Environment.NewLine + ΕνότηταLabel.Text + " " + ΕνότηταTextBox.Text + "                         " + ΟμάδαLabel.Text + " " + ΟμάδαTextBox.Text & Environment.NewLine & Environment.NewLine
 
         End With
 
+        myParagraph = myParagraphs.Add
         myParagraph.Range.Font.Bold = 0
         With myParagraph.Range
             ' Each question prints its five word choices, one per line, with a blank line before

@@ -146,9 +146,11 @@ Partial Public Class Form17
         newPara.Range.Font.Size = 15
         newPara.Range.Text = "                                       PHOTOQUIZ 1 EXERCISE " & vbNewLine
 
+        newPara = newDoc.Content.Paragraphs.Add
         newPara.Range.Font.Size = 10
         newPara.Range.Font.Bold = 1
         newPara.Range.Text = "NAME:" & vbNewLine & "SURNAME:" & vbNewLine & "DATE:" & vbNewLine & ΕνότηταLabel.Text & " " & ΕνότηταTextBox.Text & "                         " & ΟμάδαLabel.Text & " " & ΟμάδαTextBox.Text & vbNewLine & vbNewLine
+        newPara = newDoc.Content.Paragraphs.Add
         newPara.Range.Font.Bold = 0
         ' Each photo is named by its file and gets a line for its title; the answers follow as
         ' they stand on screen.

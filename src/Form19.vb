@@ -607,9 +607,11 @@ Public Class Form19
         newPara.Range.Font.Size = 15
         newPara.Range.Text = "                                       PHOTOQUIZ 2 EXERCISE " & vbNewLine
 
+        newPara = newDoc.Content.Paragraphs.Add
         newPara.Range.Font.Size = 10
         newPara.Range.Font.Bold = True
         newPara.Range.Text = "NAME:" & vbNewLine & "SURNAME:" & vbNewLine & "DATE:" & vbNewLine & ΕνότηταLabel.Text & " " & ΕνότηταTextBox.Text & "                         " & ΟμάδαLabel.Text & " " & ΟμάδαTextBox.Text & vbNewLine & vbNewLine
+        newPara = newDoc.Content.Paragraphs.Add
         newPara.Range.Font.Bold = False
         ' The image carries the letters; each proposal gets a line for the matching letter.
         newPara.Range.Text = Όνομα_εικόναςTextBox.Text & vbNewLine & vbNewLine & _

@@ -57,11 +57,13 @@ Public Class Form5
         newPara.Range.Text = "                                       " & _
           "TRUE-FALSE EXERCISE " & vbNewLine
 
+        newPara = newDoc.Content.Paragraphs.Add
         newPara.Range.Font.Size = 10
         newPara.Range.Font.Bold = True
         ' Values come from the bound controls, so the export shows the record on screen, including
         ' edits that have not been saved.
         newPara.Range.Text = "NAME:" & vbNewLine & "SURNAME:" & vbNewLine & "DATE:" & vbNewLine & ΕνότηταLabel.Text & " " & ΕνότηταTextBox.Text & "                         " & ΟμάδαLabel.Text & " " & ΟμάδαTextBox.Text & vbNewLine & vbNewLine
+        newPara = newDoc.Content.Paragraphs.Add
         newPara.Range.Font.Bold = False
         newPara.Range.Text = Ερώτηση_1Label.Text & "  " & Ερώτηση_1TextBox.Text & vbNewLine & Ερώτηση_2Label.Text & "  " & Ερώτηση_2TextBox.Text & vbNewLine & Ερώτηση_3Label.Text & "  " & Ερώτηση_3TextBox.Text & vbNewLine & Ερώτηση_4Label.Text & "  " & Ερώτηση_4TextBox.Text & vbNewLine & Ερώτηση_5Label.Text & "  " & Ερώτηση_5TextBox.Text & vbNewLine
         newPara.Range.InsertParagraphAfter()

@@ -64,7 +64,6 @@ End Class
 Public Class Range
     Private ReadOnly owner As Paragraphs
     Private ReadOnly para As Paragraph
-    Private written As String = ""
 
     Friend Sub New(owner As Paragraphs, Optional para As Paragraph = Nothing)
         Me.owner = owner
@@ -79,18 +78,8 @@ Public Class Range
 
     Public ReadOnly Property Font As New Font
 
-    ''' <summary>
-    ''' The forms write a paragraph's text in pieces through its range, setting the font before
-    ''' each piece; as in Word, each piece lands after the ones before it.
-    ''' </summary>
-    Public Property Text As String
-        Get
-            Return written
-        End Get
-        Set(value As String)
-            written &= value
-        End Set
-    End Property
+    ''' <summary>As in Word, setting the text replaces what the range held.</summary>
+    Public Property Text As String = ""
 
     ''' <summary>Adds an empty paragraph after this range's paragraph.</summary>
     Public Sub InsertParagraphAfter()
